@@ -1,0 +1,9 @@
+Partial Friend Class frmBaciasDissipacao
+    Inherits System.Windows.Forms.Form
+#Region "Código gerado pelo Windows Form Designer "
+    Public WithEvents cmdTerminar3_bacias As System.Windows.Forms.Button
+	Public WithEvents fraEscadas7 As System.Windows.Forms.GroupBox
+    Public WithEvents _SSTabBacias_TabPage3 As System.Windows.Forms.TabPage
+    Public WithEvents SSTabBacias As System.Windows.Forms.TabControl
+#End Region
+End Class

@@ -1,0 +1,229 @@
+Option Strict Off
+Option Explicit On
+''' <summary>
+''' Dialog that offers Manning roughness triples for a chosen channel kind and lining, and copies
+''' one of them into the irregular-section form.
+''' </summary>
+Friend Class frmSecoesGVTabMP
+	Inherits System.Windows.Forms.Form
+
+    Dim Y As Short
+
+    ''' <summary>
+    ''' CheckedChanged also fires on the button being unchecked, so the If lets only the newly
+    ''' checked button act. Switching kind clears the old list, values and choice, and disables
+    ''' Inserir until a value is picked again.
+    ''' </summary>
+    Private Sub optsr_TM_artificial_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles optsr_TM_artificial.CheckedChanged
+		If eventSender.Checked Then
+			optsr_TM_1.Enabled = False
+			optsr_TM_2.Enabled = False
+			optsr_TM_3.Enabled = False
+			frasr_TM_2.Text = " Revestimento "
+			cbosr_TM_1.Enabled = True
+			cmdsr_TM_Inserir.Enabled = False
+			cbosr_TM_1.Items.Clear()
+			lblsr_TM_11.Text = ""
+			lblsr_TM_22.Text = ""
+			lblsr_TM_33.Text = ""
+			optsr_TM_1.Checked = False
+			optsr_TM_2.Checked = False
+			optsr_TM_3.Checked = False
+            ' Item order here must match the Case numbers in cbosr_TM_1_SelectedIndexChanged;
+            ' inserting or reordering an item shifts every value.
+            With cbosr_TM_1
+                .Items.Add("Concreto pré-moldado")
+                .Items.Add("Concreto com acabamento")
+                .Items.Add("Concreto sem acabamento")
+                .Items.Add("Concreto projetado")
+                .Items.Add("Gabiões")
+                .Items.Add("Espécies vegetais")
+                .Items.Add("Rocha sem revestimento")
+            End With
+        End If
+
+    End Sub
+ 
+	
+    Private Sub optsr_TM_natural_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles optsr_TM_natural.CheckedChanged
+		If eventSender.Checked Then
+			optsr_TM_1.Enabled = False
+			optsr_TM_2.Enabled = False
+			optsr_TM_3.Enabled = False
+			frasr_TM_2.Text = "Tipo - Características"
+			cbosr_TM_1.Enabled = True
+			cmdsr_TM_Inserir.Enabled = False
+			cbosr_TM_1.Items.Clear()
+			lblsr_TM_11.Text = ""
+			lblsr_TM_22.Text = ""
+			lblsr_TM_33.Text = ""
+			optsr_TM_1.Checked = False
+			optsr_TM_2.Checked = False
+			optsr_TM_3.Checked = False
+            ' Same rule as the artificial list: item order must match the Case numbers of the
+            ' natural table.
+            With cbosr_TM_1
+                .Items.Add("Canais estreitos em planície - Limpos")
+                .Items.Add("Canais estreitos em planície - Com obstáculos")
+                .Items.Add("Canais estreitos em trechos íngrimes - Limpos")
+                .Items.Add("Canais estreitos em trechos íngrimes - Com obstáculos")
+                .Items.Add("Canais de grande porte - Seções regulares")
+                .Items.Add("Canais de grande porte - Seções irregulares")
+                .Items.Add("Planícies de inundação - Pastagens")
+                .Items.Add("Planícies de inundação - Culturas")
+                .Items.Add("Planícies de inundação - Vegetação densa")
+            End With
+		End If
+	End Sub
+
+    ''' <summary>
+    ''' Labels are filled as minimum (11), usual (22), maximum (33). Picking a new entry unchecks
+    ''' all three options, so a value chosen for the previous entry is not carried over.
+    ''' </summary>
+    Private Sub cbosr_TM_1_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cbosr_TM_1.SelectedIndexChanged
+        optsr_TM_1.Enabled = True
+        optsr_TM_2.Enabled = True
+        optsr_TM_3.Enabled = True
+        optsr_TM_1.Checked = False
+        optsr_TM_2.Checked = False
+        optsr_TM_3.Checked = False
+        If optsr_TM_artificial.Checked = True Then
+            Select Case cbosr_TM_1.SelectedIndex
+                Case 0
+                    ' With Option Strict Off the Double becomes text in the current culture, so
+                    ' the decimal separator shown and later copied follows regional settings, e.g.
+                    ' 0.011 may read "0,011".
+                    lblsr_TM_11.Text = 0.011
+                    lblsr_TM_22.Text = 0.013
+                    lblsr_TM_33.Text = 0.015
+                Case 1
+                    lblsr_TM_11.Text = 0.013
+                    lblsr_TM_22.Text = 0.015
+                    lblsr_TM_33.Text = 0.018
+                Case 2
+                    lblsr_TM_11.Text = 0.014
+                    lblsr_TM_22.Text = 0.017
+                    lblsr_TM_33.Text = 0.02
+                Case 3
+                    lblsr_TM_11.Text = 0.018
+                    lblsr_TM_22.Text = 0.02
+                    lblsr_TM_33.Text = 0.022
+                Case 4
+                    lblsr_TM_11.Text = 0.022
+                    lblsr_TM_22.Text = 0.03
+                    lblsr_TM_33.Text = 0.035
+                Case 5
+                    lblsr_TM_11.Text = 0.025
+                    lblsr_TM_22.Text = 0.035
+                    lblsr_TM_33.Text = 0.07
+                Case 6
+                    lblsr_TM_11.Text = 0.01
+                    lblsr_TM_22.Text = 0.012
+                    lblsr_TM_33.Text = 0.014
+                Case 7
+                    lblsr_TM_11.Text = 0.011
+                    lblsr_TM_22.Text = 0.014
+                    lblsr_TM_33.Text = 0.016
+                Case 8
+                    lblsr_TM_11.Text = 0.019
+                    lblsr_TM_22.Text = 0.022
+                    lblsr_TM_33.Text = 0.028
+                Case 9
+                    lblsr_TM_11.Text = 0.016
+                    lblsr_TM_22.Text = 0.023
+                    lblsr_TM_33.Text = 0.028
+
+                Case 10
+                    lblsr_TM_11.Text = 0.025
+                    lblsr_TM_22.Text = 0.035
+                    lblsr_TM_33.Text = 0.04
+            End Select
+            ' Keeps an artificial choice from running into the natural table below.
+            Exit Sub
+        End If
+        Select Case cbosr_TM_1.SelectedIndex
+            Case 0
+                lblsr_TM_11.Text = 0.025
+                lblsr_TM_22.Text = 0.033
+                lblsr_TM_33.Text = 0.045
+            Case 1
+                lblsr_TM_11.Text = 0.05
+                lblsr_TM_22.Text = 0.07
+                lblsr_TM_33.Text = 0.08
+            Case 2
+                lblsr_TM_11.Text = 0.03
+                lblsr_TM_22.Text = 0.04
+                lblsr_TM_33.Text = 0.05
+            Case 3
+                lblsr_TM_11.Text = 0.04
+                lblsr_TM_22.Text = 0.05
+                lblsr_TM_33.Text = 0.07
+            Case 4
+                lblsr_TM_11.Text = 0.025
+                ' This entry has no usual value; disabling the middle option keeps the " - " text
+                ' from being copied.
+                lblsr_TM_22.Text = " - "
+                lblsr_TM_33.Text = 0.06
+                optsr_TM_2.Enabled = False
+            Case 5
+                lblsr_TM_11.Text = 0.035
+                lblsr_TM_22.Text = " - "
+                lblsr_TM_33.Text = 0.1
+                optsr_TM_2.Enabled = False
+            Case 6
+                lblsr_TM_11.Text = 0.025
+                lblsr_TM_22.Text = 0.03
+                lblsr_TM_33.Text = 0.035
+            Case 7
+                lblsr_TM_11.Text = 0.02
+                lblsr_TM_22.Text = 0.04
+                lblsr_TM_33.Text = 0.05
+            Case 8
+                lblsr_TM_11.Text = 0.045
+                lblsr_TM_22.Text = 0.07
+                lblsr_TM_33.Text = 0.16
+        End Select
+    End Sub
+
+    Private Sub optsr_TM_1_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles optsr_TM_1.CheckedChanged
+		If eventSender.Checked Then
+			Y = 1
+			cmdsr_TM_Inserir.Enabled = True
+		End If
+	End Sub
+	
+	Private Sub optsr_TM_2_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles optsr_TM_2.CheckedChanged
+		If eventSender.Checked Then
+			Y = 2
+			cmdsr_TM_Inserir.Enabled = True
+		End If
+	End Sub
+
+    Private Sub optsr_TM_3_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles optsr_TM_3.CheckedChanged
+        If eventSender.Checked Then
+            Y = 3
+            cmdsr_TM_Inserir.Enabled = True
+        End If
+    End Sub
+
+    Private Sub cmdsr_TM_cancelar_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdsr_TM_cancelar.Click
+        Me.Close()
+    End Sub
+
+    Private Sub frmSecoesIrregularesTabM_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+    End Sub
+
+    Private Sub cmdsr_TM_Inserir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdsr_TM_Inserir.Click
+        ' If no option is checked, txtVariavel04 is left unchanged and the dialog still closes.
+        If optsr_TM_1.Checked Then
+            ' Writes through the default form instance of frmSecoesIrregularesGV.
+            frmSecoesIrregularesGV.txtVariavel04.Text = lblsr_TM_11.Text
+        ElseIf optsr_TM_2.Checked Then
+            frmSecoesIrregularesGV.txtVariavel04.Text = lblsr_TM_22.Text
+        ElseIf optsr_TM_3.Checked Then
+            frmSecoesIrregularesGV.txtVariavel04.Text = lblsr_TM_33.Text
+        End If
+        Me.Close()
+    End Sub
+End Class

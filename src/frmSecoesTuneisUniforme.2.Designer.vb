@@ -1,0 +1,61 @@
+Partial Class frmSecoesTuneisUniforme
+  Inherits System.Windows.Forms.Form
+
+  Friend WithEvents TabControl As System.Windows.Forms.TabControl
+  Friend WithEvents TabPage00 As System.Windows.Forms.TabPage
+  Friend WithEvents frameDados As System.Windows.Forms.GroupBox
+  Public WithEvents frameVariavel As System.Windows.Forms.GroupBox
+  Public WithEvents optProfundidade As System.Windows.Forms.RadioButton
+  Public WithEvents optVazao As System.Windows.Forms.RadioButton
+  Public WithEvents optCManning As System.Windows.Forms.RadioButton
+  Public WithEvents optDeclividade As System.Windows.Forms.RadioButton
+  Friend WithEvents TabPage01 As System.Windows.Forms.TabPage
+  Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+  Friend WithEvents TimerModulo As System.Windows.Forms.Timer
+  Friend WithEvents txtVariavel03 As System.Windows.Forms.TextBox
+  Friend WithEvents txtVariavel02 As System.Windows.Forms.TextBox
+  Friend WithEvents txtVariavel01 As System.Windows.Forms.TextBox
+  Friend WithEvents lblVariavel03 As System.Windows.Forms.Label
+  Friend WithEvents lblVariavel02 As System.Windows.Forms.Label
+  Friend WithEvents lblVariavel01 As System.Windows.Forms.Label
+  Public WithEvents frameComandos As System.Windows.Forms.GroupBox
+  Friend WithEvents btnCalcular As System.Windows.Forms.Button
+  Friend WithEvents btnTerminar As System.Windows.Forms.Button
+  Friend WithEvents ProgressBarModulo As System.Windows.Forms.ProgressBar
+  Public WithEvents btnOk As System.Windows.Forms.Button
+  Friend WithEvents Label10 As System.Windows.Forms.Label
+  Friend WithEvents Label11 As System.Windows.Forms.Label
+  Friend WithEvents Label12 As System.Windows.Forms.Label
+  Friend WithEvents Label13 As System.Windows.Forms.Label
+  Friend WithEvents Label14 As System.Windows.Forms.Label
+  Friend WithEvents Label15 As System.Windows.Forms.Label
+  Friend WithEvents Label16 As System.Windows.Forms.Label
+  Friend WithEvents Label6 As System.Windows.Forms.Label
+  Friend WithEvents Label7 As System.Windows.Forms.Label
+  Friend WithEvents Label8 As System.Windows.Forms.Label
+  Friend WithEvents Label1 As System.Windows.Forms.Label
+  Friend WithEvents Label2 As System.Windows.Forms.Label
+  Friend WithEvents Label3 As System.Windows.Forms.Label
+  Friend WithEvents Label4 As System.Windows.Forms.Label
+  Friend WithEvents picGraphic As System.Windows.Forms.PictureBox
+  Friend WithEvents GridPontos As System.Windows.Forms.DataGridView
+  Public WithEvents frameComandosSecao As System.Windows.Forms.GroupBox
+  Friend WithEvents btnMontaSecao As System.Windows.Forms.Button
+  Friend WithEvents btnLimpaGrid As System.Windows.Forms.Button
+  Friend WithEvents lblStatus As System.Windows.Forms.Label
+  Friend WithEvents ProgressBarSecao As System.Windows.Forms.ProgressBar
+  Friend WithEvents TimerSecao As System.Windows.Forms.Timer
+  Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+  Friend WithEvents TabPage02 As System.Windows.Forms.TabPage
+  Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+  Friend WithEvents lblEntradaDados As System.Windows.Forms.Label
+  Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+  Friend WithEvents cmdSalvarExcel As System.Windows.Forms.Button
+  Friend WithEvents cmdTerminar As System.Windows.Forms.Button
+
+  Friend WithEvents DataGridViewTextBoxColumn3 As System.Windows.Forms.DataGridViewTextBoxColumn
+  Friend WithEvents DataGridViewTextBoxColumn4 As System.Windows.Forms.DataGridViewTextBoxColumn
+  Friend WithEvents DataGridViewTextBoxColumn5 As System.Windows.Forms.DataGridViewTextBoxColumn
+  Friend WithEvents DataGridViewTextBoxColumn6 As System.Windows.Forms.DataGridViewTextBoxColumn
+  Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
+End Class
