@@ -119,7 +119,7 @@ Module Escadas
 
     End Function
 
-    Public Function coef_atrito_Escadas(ByVal Var_Escadas1, ByVal Var_Escadas2 As String, ByRef Var_Escadas3) As Single
+    Public Function coef_atrito_Escadas(ByVal Var_Escadas1 As Object, ByVal Var_Escadas2 As String, ByRef Var_Escadas3 As Object) As Single
         'Planilha VBA: CENTROBACIASHIDROGRAFICASCSU, Macro: Funções em Visual Basic.
 
         Dim alfa As Double
@@ -279,12 +279,12 @@ Module Escadas
     End Function
 
     Public Function Energ_residual_Escadas(
-ByVal Var_Escadas1,
-ByVal Var_Escadas2,
-ByVal Var_Escadas3,
-ByVal Var_Escadas4,
-ByVal Var_Escadas5,
-ByVal Var_Escadas6,
+ByVal Var_Escadas1 As Object,
+ByVal Var_Escadas2 As Object,
+ByVal Var_Escadas3 As Object,
+ByVal Var_Escadas4 As Object,
+ByVal Var_Escadas5 As Object,
+ByVal Var_Escadas6 As Object,
 ByVal Var_Escadas7 As String,
 ByVal Var_Escadas8 As String) As Single
         'Planilha VBA: CENTROBACIASHIDROGRAFICASCSU, Macro: Funções em Visual Basic.

@@ -16,16 +16,16 @@ Friend Class frmPrincipal
     ''' often, not just once at startup.
     ''' </summary>
     Private Sub frmPrincipal_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.GotFocus
-        Dim openform = Application.OpenForms.OfType(Of frmTuneisUniformes)()
+        Dim openform = Application.OpenForms.OfType(Of frmSecoesTuneisUniforme)()
         Dim _formOpen = openform.Count > 0
-        ' The folder is emptied only while no frmTuneisUniformes window is open, so a running
+        ' The folder is emptied only while no frmSecoesTuneisUniforme window is open, so a running
         ' tunnel calculation keeps its files.
         If _formOpen = True Then
             Exit Sub
         Else
             ' The pattern deletes every file in that folder, whatever created it; subfolders are
             ' not touched.
-            Kill(frmTuneisUniformes.path & "\*.*")
+            Kill(frmSecoesTuneisUniforme.path & "\*.*")
         End If
     End Sub
 
@@ -68,7 +68,7 @@ Friend Class frmPrincipal
     End Sub
 
     Private Sub cmdAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAbout.Click
-        frmApresentação.Show()
+        CopyOffrmApresentação.Show()
     End Sub
 
     Private Sub EscoamentoPermanenteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EscoamentoPermanenteToolStripMenuItem.Click

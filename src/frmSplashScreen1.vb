@@ -19,7 +19,7 @@ Public Class frmSplashScreen1
             Label1.Text = "Concluído!"
             Me.Close()
             frmPrincipal.Show()
-            frmApresentação.Show()
+            CopyOffrmApresentação.Show()
 
             frmSplashScreen3.Visible = False
             frmSplashScreen2.Visible = False

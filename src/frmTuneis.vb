@@ -3,7 +3,7 @@ Public Class frmTuneis
     Private Sub cmdOk_Click(sender As Object, e As EventArgs) Handles cmdOk.Click
         If optUniforme.Checked = True Then
             ' Uses the project's default instance of the form rather than creating one.
-            frmTuneisUniformes.Show()
+            frmSecoesTuneisUniforme.Show()
 
         ElseIf optCritico.Checked = True Then
         ElseIf optGradVariado.Checked = True Then
