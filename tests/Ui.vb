@@ -6,7 +6,14 @@ Imports System.Reflection
 ''' Drives the program's forms as a user does: pumps the message loop, waits for a condition, and
 ''' answers the modal message boxes the code shows, keeping their texts.
 ''' </summary>
-Public Module Ui
+Friend Module Ui
+    ''' <summary>The program's default form instances, as its own code reaches them.</summary>
+    Friend ReadOnly Property App As Global.SisCCoH.My.MyProject.MyForms
+        Get
+            Return Global.SisCCoH.My.MyProject.Forms
+        End Get
+    End Property
+
     ''' <summary>Texts of the message boxes closed since the last Clear.</summary>
     Public ReadOnly Messages As New List(Of String)
     Private WithEvents closer As Timer
