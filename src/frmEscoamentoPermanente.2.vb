@@ -173,7 +173,7 @@ Partial Friend Class frmEscoamentoPermanente
                 Case False
                     rotina1("Vazão (m³/s)", "Velocidade (m/s)", "Coeficiente C", " ", "Diâmetro (m)", "Perda de Carga Unitária (m/m)", " ")
                 Case condição
-                    rotina1("Vazão (m³/s)", "Velocidade (m/s)", "Aspereza Relativa (mm)", "Viscosidade Cinemática (m²/s)", "Diâmetro (mm)", "Perda de Carga Unitária (m/m)", "Coeficiente f")
+                    rotina1("Vazão (m³/s)", "Velocidade (m/s)", "Aspereza Relativa (mm)", "Viscosidade Cinemática (m²/s)", "Diâmetro (m)", "Perda de Carga Unitária (m/m)", "Coeficiente f")
             End Select
         End If
     End Sub
