@@ -186,7 +186,7 @@ Module Redes
                     hg = frmRedesRamificadas.GridVazoes(3, j1).Value
                     uI = (movd + hg) / 2
                     uQ = Format(uI, "###0.00")
-                    frmRedesRamificadas.GridVazoes(3, j1).Value = uQ
+                    frmRedesRamificadas.GridVazoes(4, j1).Value = uQ
                     movae = frmRedesRamificadas.GridVazoes(2, j1).Value
                     movad1 = movae + hg
                     uD = Format(movad1, "###0.00")
@@ -269,21 +269,21 @@ Module Redes
                 frmRedesRamificadas.GridPressao(3, j).Value = (Format(maien, "###0.00"))
             End If
         Next
-        ' Row 1 must have a starting level. If none was set, the form is closed and no pressures
+        ' The first row must have a starting level. If none was set, the form is closed and no pressures
         ' are computed.
-        x1 = CStr(frmRedesRamificadas.GridPressao(3, 1).Value)
+        x1 = CStr(frmRedesRamificadas.GridPressao(3, 0).Value)
         If x1 = "" Then
             MsgBox("Entre com valores apropriados para as cotas.", MsgBoxStyle.Exclamation, "Entrada incorreta de dados!")
             frmRedesRamificadas.Close()
         Else
             Dim movc1, movs1, cmpig1 As Double
-            movc1 = frmRedesRamificadas.GridPressao(3, 1).Value
-            movs1 = frmRedesRamificadas.GridPressao(7, 1).Value
-            ' The downstream level of row 1 is its upstream level minus its head loss in column 7.
+            movc1 = frmRedesRamificadas.GridPressao(3, 0).Value
+            movs1 = frmRedesRamificadas.GridPressao(7, 0).Value
+            ' The downstream level of the first row is its upstream level minus its head loss in column 7.
             cmpig1 = CDec(movc1 - movs1)
             Dim uC As Double
             uC = Format(cmpig1, "###0.00")
-            frmRedesRamificadas.GridPressao(4, 1).Value = uC
+            frmRedesRamificadas.GridPressao(4, 0).Value = uC
             Dim Treco1, Treco2 As Double
             Dim si As Integer
             Dim s1, s2 As Double
@@ -341,228 +341,228 @@ Module Redes
                 q1 = 20
                 frmRedesRamificadas.GridDRecomendado(1, K).Value = q1
                 ' The recommended diameter is always written to GridDRecomendado. Column 4 of
-                ' GridVazoes receives it only when that cell does not already hold a positive
+                ' GridTrechos (the diameter) receives it only when that cell does not already hold a positive
                 ' value.
-                If frmRedesRamificadas.GridVazoes(4, K).Value > 0 Then
+                If frmRedesRamificadas.GridTrechos(4, K).Value > 0 Then
                     Continue For
                 End If
-                frmRedesRamificadas.GridVazoes(4, K).Value = q1
+                frmRedesRamificadas.GridTrechos(4, K).Value = q1
             End If
 
             If 0.2 <= Q And Q < 0.3 Then
                 q1 = 25
                 frmRedesRamificadas.GridDRecomendado(1, K).Value = q1
-                If frmRedesRamificadas.GridVazoes(4, K).Value > 0 Then
+                If frmRedesRamificadas.GridTrechos(4, K).Value > 0 Then
                     Continue For
                 End If
-                frmRedesRamificadas.GridVazoes(4, K).Value = q1
+                frmRedesRamificadas.GridTrechos(4, K).Value = q1
             End If
 
             If 0.3 <= Q And Q < 1.3 Then
                 q1 = 50
                 frmRedesRamificadas.GridDRecomendado(1, K).Value = q1
-                If frmRedesRamificadas.GridVazoes(4, K).Value > 0 Then
+                If frmRedesRamificadas.GridTrechos(4, K).Value > 0 Then
                     Continue For
                 End If
-                frmRedesRamificadas.GridVazoes(4, K).Value = q1
+                frmRedesRamificadas.GridTrechos(4, K).Value = q1
             End If
 
             If 1.3 <= Q And Q < 2 Then
                 q1 = 60
                 frmRedesRamificadas.GridDRecomendado(1, K).Value = q1
-                If frmRedesRamificadas.GridVazoes(4, K).Value > 0 Then
+                If frmRedesRamificadas.GridTrechos(4, K).Value > 0 Then
                     Continue For
                 End If
-                frmRedesRamificadas.GridVazoes(4, K).Value = q1
+                frmRedesRamificadas.GridTrechos(4, K).Value = q1
             End If
 
             If 2 <= Q And Q < 3.6 Then
                 q1 = 80
                 frmRedesRamificadas.GridDRecomendado(1, K).Value = q1
-                If frmRedesRamificadas.GridVazoes(4, K).Value > 0 Then
+                If frmRedesRamificadas.GridTrechos(4, K).Value > 0 Then
                     Continue For
                 End If
-                frmRedesRamificadas.GridVazoes(4, K).Value = q1
+                frmRedesRamificadas.GridTrechos(4, K).Value = q1
             End If
 
             If 3.6 <= Q And Q < 5.9 Then
                 q1 = 100
                 frmRedesRamificadas.GridDRecomendado(1, K).Value = q1
-                If frmRedesRamificadas.GridVazoes(4, K).Value > 0 Then
+                If frmRedesRamificadas.GridTrechos(4, K).Value > 0 Then
                     Continue For
                 End If
-                frmRedesRamificadas.GridVazoes(4, K).Value = q1
+                frmRedesRamificadas.GridTrechos(4, K).Value = q1
             End If
 
             If 5.9 <= Q And Q < 14.6 Then
                 q1 = 150
                 frmRedesRamificadas.GridDRecomendado(1, K).Value = q1
-                If frmRedesRamificadas.GridVazoes(4, K).Value > 0 Then
+                If frmRedesRamificadas.GridTrechos(4, K).Value > 0 Then
                     Continue For
                 End If
-                frmRedesRamificadas.GridVazoes(4, K).Value = q1
+                frmRedesRamificadas.GridTrechos(4, K).Value = q1
             End If
 
             If 14.6 <= Q And Q < 28.3 Then
                 q1 = 200
                 frmRedesRamificadas.GridDRecomendado(1, K).Value = q1
-                If frmRedesRamificadas.GridVazoes(4, K).Value > 0 Then
+                If frmRedesRamificadas.GridTrechos(4, K).Value > 0 Then
                     Continue For
                 End If
-                frmRedesRamificadas.GridVazoes(4, K).Value = q1
+                frmRedesRamificadas.GridTrechos(4, K).Value = q1
             End If
 
             If 28.3 <= Q And Q < 47.9 Then
                 q1 = 250
                 frmRedesRamificadas.GridDRecomendado(1, K).Value = q1
-                If frmRedesRamificadas.GridVazoes(4, K).Value > 0 Then
+                If frmRedesRamificadas.GridTrechos(4, K).Value > 0 Then
                     Continue For
                 End If
-                frmRedesRamificadas.GridVazoes(4, K).Value = q1
+                frmRedesRamificadas.GridTrechos(4, K).Value = q1
             End If
 
             If 47.9 <= Q And Q < 74.2 Then
                 q1 = 300
                 frmRedesRamificadas.GridDRecomendado(1, K).Value = q1
-                If frmRedesRamificadas.GridVazoes(4, K).Value > 0 Then
+                If frmRedesRamificadas.GridTrechos(4, K).Value > 0 Then
                     Continue For
                 End If
-                frmRedesRamificadas.GridVazoes(4, K).Value = q1
+                frmRedesRamificadas.GridTrechos(4, K).Value = q1
             End If
 
             If 74.2 <= Q And Q < 108.2 Then
                 q1 = 350
                 frmRedesRamificadas.GridDRecomendado(1, K).Value = q1
-                If frmRedesRamificadas.GridVazoes(4, K).Value > 0 Then
+                If frmRedesRamificadas.GridTrechos(4, K).Value > 0 Then
                     Continue For
                 End If
-                frmRedesRamificadas.GridVazoes(4, K).Value = q1
+                frmRedesRamificadas.GridTrechos(4, K).Value = q1
             End If
 
             If 108.2 <= Q And Q < 150.8 Then
                 q1 = 400
                 frmRedesRamificadas.GridDRecomendado(1, K).Value = q1
-                If frmRedesRamificadas.GridVazoes(4, K).Value > 0 Then
+                If frmRedesRamificadas.GridTrechos(4, K).Value > 0 Then
                     Continue For
                 End If
-                frmRedesRamificadas.GridVazoes(4, K).Value = q1
+                frmRedesRamificadas.GridTrechos(4, K).Value = q1
             End If
 
             If 150.8 <= Q And Q < 202.8 Then
                 q1 = 450
                 frmRedesRamificadas.GridDRecomendado(1, K).Value = q1
-                If frmRedesRamificadas.GridVazoes(4, K).Value > 0 Then
+                If frmRedesRamificadas.GridTrechos(4, K).Value > 0 Then
                     Continue For
                 End If
-                frmRedesRamificadas.GridVazoes(4, K).Value = q1
+                frmRedesRamificadas.GridTrechos(4, K).Value = q1
             End If
 
             If 202.8 <= Q And Q < 265.1 Then
                 q1 = 500
                 frmRedesRamificadas.GridDRecomendado(1, K).Value = q1
-                If frmRedesRamificadas.GridVazoes(4, K).Value > 0 Then
+                If frmRedesRamificadas.GridTrechos(4, K).Value > 0 Then
                     Continue For
                 End If
-                frmRedesRamificadas.GridVazoes(4, K).Value = q1
+                frmRedesRamificadas.GridTrechos(4, K).Value = q1
             End If
 
             If 265.1 <= Q And Q < 424.1 Then
                 q1 = 600
                 frmRedesRamificadas.GridDRecomendado(1, K).Value = q1
-                If frmRedesRamificadas.GridVazoes(4, K).Value > 0 Then
+                If frmRedesRamificadas.GridTrechos(4, K).Value > 0 Then
                     Continue For
                 End If
-                frmRedesRamificadas.GridVazoes(4, K).Value = q1
+                frmRedesRamificadas.GridTrechos(4, K).Value = q1
             End If
 
             If 424.1 <= Q And Q < 635 Then
                 q1 = 700
                 frmRedesRamificadas.GridDRecomendado(1, K).Value = q1
-                If frmRedesRamificadas.GridVazoes(4, K).Value > 0 Then
+                If frmRedesRamificadas.GridTrechos(4, K).Value > 0 Then
                     Continue For
                 End If
-                frmRedesRamificadas.GridVazoes(4, K).Value = q1
+                frmRedesRamificadas.GridTrechos(4, K).Value = q1
             End If
 
             If 635 <= Q And Q < 904.8 Then
                 q1 = 800
                 frmRedesRamificadas.GridDRecomendado(1, K).Value = q1
-                If frmRedesRamificadas.GridVazoes(4, K).Value > 0 Then
+                If frmRedesRamificadas.GridTrechos(4, K).Value > 0 Then
                     Continue For
                 End If
-                frmRedesRamificadas.GridVazoes(4, K).Value = q1
+                frmRedesRamificadas.GridTrechos(4, K).Value = q1
             End If
 
             If 904.8 <= Q And Q < 1240.5 Then
                 q1 = 900
                 frmRedesRamificadas.GridDRecomendado(1, K).Value = q1
-                If frmRedesRamificadas.GridVazoes(4, K).Value > 0 Then
+                If frmRedesRamificadas.GridTrechos(4, K).Value > 0 Then
                     Continue For
                 End If
-                frmRedesRamificadas.GridVazoes(4, K).Value = q1
+                frmRedesRamificadas.GridTrechos(4, K).Value = q1
             End If
 
             If 1240.5 <= Q And Q < 1649.3 Then
                 q1 = 1000
                 frmRedesRamificadas.GridDRecomendado(1, K).Value = q1
-                If frmRedesRamificadas.GridVazoes(4, K).Value > 0 Then
+                If frmRedesRamificadas.GridTrechos(4, K).Value > 0 Then
                     Continue For
                 End If
-                frmRedesRamificadas.GridVazoes(4, K).Value = q1
+                frmRedesRamificadas.GridTrechos(4, K).Value = q1
             End If
 
             If 1649.3 <= Q And Q < 2714.3 Then
                 q1 = 1200
                 frmRedesRamificadas.GridDRecomendado(1, K).Value = q1
-                If frmRedesRamificadas.GridVazoes(4, K).Value > 0 Then
+                If frmRedesRamificadas.GridTrechos(4, K).Value > 0 Then
                     Continue For
                 End If
-                frmRedesRamificadas.GridVazoes(4, K).Value = q1
+                frmRedesRamificadas.GridTrechos(4, K).Value = q1
             End If
 
             If 2714.3 <= Q And Q < 4156.3 Then
                 q1 = 1400
                 frmRedesRamificadas.GridDRecomendado(1, K).Value = q1
-                If frmRedesRamificadas.GridVazoes(4, K).Value > 0 Then
+                If frmRedesRamificadas.GridTrechos(4, K).Value > 0 Then
                     Continue For
                 End If
-                frmRedesRamificadas.GridVazoes(4, K).Value = q1
+                frmRedesRamificadas.GridTrechos(4, K).Value = q1
             End If
 
             If 4156.3 <= Q And Q < 5036.4 Then
                 q1 = 1500
                 frmRedesRamificadas.GridDRecomendado(1, K).Value = q1
-                If frmRedesRamificadas.GridVazoes(4, K).Value > 0 Then
+                If frmRedesRamificadas.GridTrechos(4, K).Value > 0 Then
                     Continue For
                 End If
-                frmRedesRamificadas.GridVazoes(4, K).Value = q1
+                frmRedesRamificadas.GridTrechos(4, K).Value = q1
             End If
 
             If 5036.4 <= Q And Q < 6031.9 Then
                 q1 = 1600
                 frmRedesRamificadas.GridDRecomendado(1, K).Value = q1
-                If frmRedesRamificadas.GridVazoes(4, K).Value > 0 Then
+                If frmRedesRamificadas.GridTrechos(4, K).Value > 0 Then
                     Continue For
                 End If
-                frmRedesRamificadas.GridVazoes(4, K).Value = q1
+                frmRedesRamificadas.GridTrechos(4, K).Value = q1
             End If
 
             If 6031.9 <= Q And Q < 8397.5 Then
                 q1 = 1800
                 frmRedesRamificadas.GridDRecomendado(1, K).Value = q1
-                If frmRedesRamificadas.GridVazoes(4, K).Value > 0 Then
+                If frmRedesRamificadas.GridTrechos(4, K).Value > 0 Then
                     Continue For
                 End If
-                frmRedesRamificadas.GridVazoes(4, K).Value = q1
+                frmRedesRamificadas.GridTrechos(4, K).Value = q1
             End If
 
             If 8397.5 <= Q And Q < 11309.7 Then
                 q1 = 2000
                 frmRedesRamificadas.GridDRecomendado(1, K).Value = q1
-                If frmRedesRamificadas.GridVazoes(4, K).Value > 0 Then
+                If frmRedesRamificadas.GridTrechos(4, K).Value > 0 Then
                     Continue For
                 End If
-                frmRedesRamificadas.GridVazoes(4, K).Value = q1
+                frmRedesRamificadas.GridTrechos(4, K).Value = q1
             End If
 
             ' Above the last band the recommendation stays at 2000. Flows below 0 match no band
@@ -570,19 +570,18 @@ Module Redes
             If Q > 11309.7 Then
                 q1 = 2000
                 frmRedesRamificadas.GridDRecomendado(1, K).Value = q1
-                If frmRedesRamificadas.GridVazoes(4, K).Value > 0 Then
+                If frmRedesRamificadas.GridTrechos(4, K).Value > 0 Then
                     Continue For
                 End If
-                frmRedesRamificadas.GridVazoes(4, K).Value = q1
+                frmRedesRamificadas.GridTrechos(4, K).Value = q1
             End If
         Next
     End Sub
     Sub ClassUmax()
         Dim ums As Integer
         Dim prpa As Double
-        ' Reads rows 1 through numt, while the loops elsewhere start at row 0.
-        For j = 1 To numt
-            ums = frmRedesRamificadas.GridVazoes(4, j).Value 'ums = q em l/s
+        For j = 0 To numt - 1
+            ums = frmRedesRamificadas.GridTrechos(4, j).Value 'ums = diâmetro (mm)
             Dim ums2 As Double
             ' Maximum velocity in m/s from the diameter in metres: 0.6 + 1.5 D. Example: 100 mm
             ' gives 0.75 m/s. ums is Integer, so a fractional value is rounded first.
@@ -601,8 +600,8 @@ Module Redes
         Dim VQ As Double
         Dim Q As Double
         Dim Diam As Double
-        For H = 1 To numt
-            Diam = frmRedesRamificadas.GridVazoes(4, H).Value
+        For H = 0 To numt - 1
+            Diam = frmRedesRamificadas.GridTrechos(4, H).Value
             Q = frmRedesRamificadas.GridVazoes(1, H).Value
             ' V = 4Q / (π D²), with Q from column 1 in l/s and the diameter from column 4 in mm.
             ' Example: 10 l/s in 100 mm gives 1.27 m/s.

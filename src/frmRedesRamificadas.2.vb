@@ -352,7 +352,8 @@ Partial Friend Class frmRedesRamificadas
         tempag.Text = CStr(vis)
     End Sub
     ''' <summary>
-    ''' Only checks the inputs for a concentrated consumption: node count, value and node.
+    ''' Checks the inputs for a concentrated consumption (node count, value and node), then stores
+    ''' it in column 3 of GridVazoes for the segments that end at node No3.
     ''' </summary>
     Private Sub Comcon_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Comcon.Click
         If Text1.Text = "" Then 'Verifica se os arquivos contem dados
@@ -382,5 +383,11 @@ Partial Friend Class frmRedesRamificadas
             No3.Text = 1
             Exit Sub
         End If
+        For contatrecho As Integer = 0 To GridTrechos.Rows.Count - 1
+            If CStr(GridTrechos.Item(2, contatrecho).Value) = No3.Text Then
+                consumos(contatrecho) = Textcon.Text
+                GridVazoes.Item(3, contatrecho).Value = Textcon.Text
+            End If
+        Next
     End Sub
 End Class

@@ -50,6 +50,8 @@ Partial Friend Class frmRedesRamificadas
         Me.Option1.Checked = False
         Me.Option2.Checked = False
         Me.Text1.Focus()
+        ' Water temperatures (°C) for the Universal formula; roterro2 falls back to 20.
+        Me.tempa.Items.AddRange(New Object() {"0", "5", "10", "15", "20", "25", "30", "35", "40"})
 
 
         ' The indices follow the order of the Columns collection, not the on-screen DisplayIndex.
