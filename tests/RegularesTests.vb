@@ -1,0 +1,29 @@
+''' <summary>Critical and uniform flow in regular sections, driven as the user does.</summary>
+Public Class RegularesTests
+
+    <Fact>
+    Public Sub Critico_retangular_calcula_relata_e_exporta()
+        Dim f = App.frmEscoamentoCritico
+        f.Show()
+        Ui.Answer()
+        f.optcr_retangular.Checked = True
+        f.optcr_profundidade.Checked = True
+        f.txtcr_variável1.Text = "10"
+        f.txtcr_variável2.Text = "2"
+        Ui.Click(f.cmdcr_calcular)
+        Assert.True(Ui.WaitFor(Function() f.cmdOk.Enabled))
+        Ui.Click(f.cmdOk)
+        Assert.Equal(1, f.SSTabcr.SelectedIndex)
+        Assert.Equal(2.732, CDbl(f.lblcr_resultados11.Text), 3)
+        Assert.Equal(1.3659, CDbl(f.lblcr_resultados44.Text), 4)
+        Assert.Equal(3.661, CDbl(f.lblcr_resultados66.Text), 3)
+        Assert.Equal(2.049, CDbl(f.lblcr_resultados77.Text), 3)
+        Ui.Click(f.cmdcr_relatório)
+        Assert.Equal(2, f.SSTabcr.SelectedIndex)
+        Assert.Equal("Resultados", f.GridRelatorioDados(0, 4).Value)
+        Ui.Click(f.cmdExcel)
+        Assert.Equal({"Deseja exportar o relatório para uma planilha do Excel?"}, Ui.Messages)
+        f.Close()
+    End Sub
+
+End Class
