@@ -261,7 +261,7 @@ Erro:
 
             Case 2
                 ' For K 2 this gives 26 rows (0 to 25): the fifth input pushes the blank to 6, the
-                ' header to 7, results to 8-16 and the quantities block to 17-23. Moving any block
+                ' header to 7, results to 8-17 and the quantities block to 18-24. Moving any block
                 ' means shifting every later row index.
                 For I = 0 To 24
                     GridRelatorioDados.Rows.Add()
@@ -347,7 +347,8 @@ Erro:
                 GridRelatorioDados(0, 13).Value = lblsr_resultados6.Text
                 GridRelatorioDados(0, 14).Value = lblsr_resultados7.Text
                 GridRelatorioDados(0, 15).Value = lblsr_resultados8.Text
-                GridRelatorioDados(0, 16).Value = lblsr_resultadosx1.Text
+                GridRelatorioDados(0, 16).Value = lblsr_resultados9.Text
+                GridRelatorioDados(0, 17).Value = lblsr_resultadosx1.Text
 
                 GridRelatorioDados(1, 8).Value = lblsr_resultados11.Text
                 GridRelatorioDados(1, 9).Value = lblsr_resultados22.Text
@@ -357,7 +358,8 @@ Erro:
                 GridRelatorioDados(1, 13).Value = lblsr_resultados66.Text
                 GridRelatorioDados(1, 14).Value = lblsr_resultados77.Text
                 GridRelatorioDados(1, 15).Value = lblsr_resultados88.Text
-                GridRelatorioDados(1, 16).Value = lblsr_resultadosx11.Text
+                GridRelatorioDados(1, 16).Value = lblsr_resultados99.Text
+                GridRelatorioDados(1, 17).Value = lblsr_resultadosx11.Text
 
         End Select
 
@@ -397,32 +399,32 @@ Erro:
 
             Case 2
                 For I = 0 To 1
-                    GridRelatorioDados.Rows(17).Cells(I) = New HMergedCell
-                    cellRange = GridRelatorioDados.Rows(17).Cells(I)
-                    cellRange.LeftColumn = 0
-                    cellRange.RightColumn = 1
-                Next I
-                GridRelatorioDados(0, 17).Value = ""
-
-                For I = 0 To 1
                     GridRelatorioDados.Rows(18).Cells(I) = New HMergedCell
                     cellRange = GridRelatorioDados.Rows(18).Cells(I)
                     cellRange.LeftColumn = 0
                     cellRange.RightColumn = 1
                 Next I
+                GridRelatorioDados(0, 18).Value = ""
 
-                GridRelatorioDados(0, 18).Value = "Quantitativos de Projeto"
+                For I = 0 To 1
+                    GridRelatorioDados.Rows(19).Cells(I) = New HMergedCell
+                    cellRange = GridRelatorioDados.Rows(19).Cells(I)
+                    cellRange.LeftColumn = 0
+                    cellRange.RightColumn = 1
+                Next I
 
-                GridRelatorioDados(0, 19).Value = lblsr_BLivre.Text
-                GridRelatorioDados(0, 20).Value = lblsr_ProfFluxo.Text
-                GridRelatorioDados(0, 21).Value = lblsr_ASuperficial.Text
-                GridRelatorioDados(0, 22).Value = lblsr_ARevestimento.Text
-                GridRelatorioDados(0, 23).Value = lblsr_VCorte.Text
-                GridRelatorioDados(1, 19).Value = txtsr_bordalivre.Text
-                GridRelatorioDados(1, 20).Value = lblsr_profF_resultados.Text
-                GridRelatorioDados(1, 21).Value = lblsr_ASup_resultados.Text
-                GridRelatorioDados(1, 22).Value = lblsr_ARev_resultados.Text
-                GridRelatorioDados(1, 23).Value = lblsr_Vcorte_resultados.Text
+                GridRelatorioDados(0, 19).Value = "Quantitativos de Projeto"
+
+                GridRelatorioDados(0, 20).Value = lblsr_BLivre.Text
+                GridRelatorioDados(0, 21).Value = lblsr_ProfFluxo.Text
+                GridRelatorioDados(0, 22).Value = lblsr_ASuperficial.Text
+                GridRelatorioDados(0, 23).Value = lblsr_ARevestimento.Text
+                GridRelatorioDados(0, 24).Value = lblsr_VCorte.Text
+                GridRelatorioDados(1, 20).Value = txtsr_bordalivre.Text
+                GridRelatorioDados(1, 21).Value = lblsr_profF_resultados.Text
+                GridRelatorioDados(1, 22).Value = lblsr_ASup_resultados.Text
+                GridRelatorioDados(1, 23).Value = lblsr_ARev_resultados.Text
+                GridRelatorioDados(1, 24).Value = lblsr_Vcorte_resultados.Text
 
 
             Case 3, 4

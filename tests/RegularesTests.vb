@@ -26,4 +26,47 @@ Public Class RegularesTests
         f.Close()
     End Sub
 
+    <Fact>
+    Public Sub Uniforme_retangular_profundidade_calcula_relata_e_exporta()
+        Dim f = App.frmcn_sr
+        f.Show()
+        Ui.Answer()
+        f.optsr_retangular.Checked = True
+        f.optsr_Profundidade.Checked = True
+        f.txtsr_variável1.Text = "2"
+        f.txtsr_variável2.Text = "0,015"
+        f.txtsr_variável3.Text = "0,0004"
+        f.txtsr_variável4.Text = "2"
+        Ui.Click(f.cmdsr_calcular)
+        Assert.True(Ui.WaitFor(Function() f.cmdOk.Enabled))
+        Ui.Click(f.cmdOk)
+        Assert.Equal(1, f.SSTabcn_sr.SelectedIndex)
+        Assert.Equal(2.282, CDbl(f.lblsr_resultados11.Text), 3)
+        Assert.Equal(0.262, CDbl(f.lblsr_resultados55.Text), 3)
+        Assert.Equal(1.140993, CDbl(f.lblsr_resultados66.Text), 5)
+        Assert.Equal(0.876, CDbl(f.lblsr_resultados88.Text), 3)
+        Ui.Click(f.cmdsr_Relatório1)
+        Assert.Equal(3, f.SSTabcn_sr.SelectedIndex)
+        Assert.Equal("Resultados", f.GridRelatorioDados(0, 6).Value)
+        Ui.Click(f.cmdExcel)
+        Assert.Equal({"Deseja exportar o relatório para uma planilha do Excel?"}, Ui.Messages)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Uniforme_campo_vazio_avisa_entrada_incompleta()
+        Dim f = App.frmcn_sr
+        f.Show()
+        Ui.Answer()
+        f.optsr_retangular.Checked = True
+        f.optsr_Profundidade.Checked = True
+        f.txtsr_variável1.Text = "2"
+        f.txtsr_variável2.Text = "0,015"
+        f.txtsr_variável4.Text = "2"
+        Ui.Click(f.cmdsr_calcular)
+        Assert.Equal({"Entrada incompleta de dados!"}, Ui.Messages)
+        Assert.False(f.cmdOk.Enabled)
+        f.Close()
+    End Sub
+
 End Class
