@@ -1,4 +1,4 @@
-Partial Friend Class CopyOffrmBaciasDissipacao
+Partial Friend Class frmBaciasDissipacao
     Inherits System.Windows.Forms.Form
 
     Public Sub Impressao_de_resultados_bacias(ByRef resp1, ByRef resp2, ByRef resp3, ByRef resp4, ByRef resp5, ByRef resp6, ByRef resp7, ByRef resp8, ByRef resp9, ByRef resp10, ByRef resp11, _
