@@ -8,7 +8,7 @@ Partial Public Class frmCanaisTrechosDistintos
     ''' disabled and every input field is blank. This runs each time a new instance of the form
     ''' loads.
     ''' </summary>
-    Private Sub frmCanaisTrechosDistintos_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmCanaisTrechosDistintos_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Always opens on the first tab, whichever tab was selected in the designer.
         SSTabCanaisDistintos.SelectedIndex = 0
         ' Disabled buttons raise no Click from the user. None of these four actions can run until

@@ -1,0 +1,54 @@
+Public Class TrechosTests
+
+    Private Shared Function Num(ByVal l As Label) As Double
+        Return Double.Parse(l.Text.Replace(",", "."), Globalization.CultureInfo.InvariantCulture)
+    End Function
+
+    <Fact>
+    Public Sub DoisTrechos_CalculaEnergiasEProfundidadeFinal_EExporta()
+        Dim f = App.frmCanaisTrechosDistintos
+        f.Show()
+        Ui.Answer()
+        ' Sem número de trechos, Resultados volta com aviso.
+        f.SSTabCanaisDistintos.SelectedIndex = 1
+        Ui.WaitFor(Function() Ui.Messages.Count > 0, 3)
+        Assert.Contains("Entrada incompleta de dados!", Ui.Messages)
+        Assert.Equal(0, f.SSTabCanaisDistintos.SelectedIndex)
+
+        f.txtNumeroTrechos.Text = "2"
+        f.txtProfInicialCanal.Text = "0,5"
+        f.txtLarguraFinalCanal.Text = "5"
+        Ui.Click(f.cmdMontar)
+        Assert.Equal(2, f.cmboxTrecho.Items.Count)
+        Assert.False(f.lblVazaoTrecho03.Visible)
+        For Each t In {New String() {"10", "5", "10", "3,0", "0,3"}, New String() {"10", "5", "10", "3,75", "0,25"}}
+            f.cmboxTrecho.SelectedIndex = If(t(3) = "3,0", 0, 1)
+            f.txtVazaoEntrada.Text = t(0) : f.txtLarguraInicialEntrada.Text = t(1) : f.txtAlturaTrechoEntrada.Text = t(2)
+            f.txtEnergiaResidualEntrada.Text = t(3) : f.txtProfFinalEntrada.Text = t(4)
+            Ui.Click(f.cmdConfirmar)
+        Next
+        Ui.Click(f.cmdCalcular)
+        Assert.True(Ui.WaitFor(Function() f.cmdOk.Enabled, 10))
+        Ui.Click(f.cmdOk)
+        Assert.Equal(1, f.SSTabCanaisDistintos.SelectedIndex)
+
+        Assert.Equal(11.315, Num(f.lblResultadoEnergiaTotal01), 2)
+        Assert.Equal(8.315, Num(f.lblResultadoPerdaCarga01), 2)
+        Assert.Equal(13.0, Num(f.lblResultadoEnergiaTotal02), 2)
+        Assert.Equal(9.25, Num(f.lblResultadoPerdaCarga02), 2)
+        Assert.Equal(3.75, Num(f.lblEnergiaResidualCanalResp), 3)
+        Assert.Equal(0.241, Num(f.lblProfFinalTrechoResp), 3)
+        Assert.Equal(8.3, Num(f.lblVelocidadeFinalCanalResp), 1)
+        Assert.Equal(5.4, Num(f.lblNumeroFroudeResp), 1)
+
+        Ui.Click(f.cmdRelatorio)
+        Assert.Equal(2, f.SSTabCanaisDistintos.SelectedIndex)
+        Assert.Equal("Trecho 02", f.GridRelatorioTrechos.Item(0, 3).Value)
+        Assert.Equal(f.lblProfFinalTrechoResp.Text, f.GridRelatorioResult.Item(2, 3).Value)
+        Ui.Messages.Clear()
+        Ui.Click(f.cmdexportarExcel)
+        Assert.Contains("Deseja exportar o relatório para uma planilha do Excel?", Ui.Messages)
+        f.Close()
+    End Sub
+
+End Class
