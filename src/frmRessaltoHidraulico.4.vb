@@ -288,6 +288,8 @@ Partial Friend Class frmRessaltoHidraulico
         Fr2 = Fr(Y2)
         Lr = 6.9 * (Y2 - Y1)
         dh = (Y1 + U1 ^ 2 / (2 * g)) - (Y2 + U2 ^ 2 / (2 * g))
+        'Fundo inclinado: a seção de montante está Lr·I acima da de jusante
+        If opcao = 1 And cheque = 1 Then dh = dh + Lr * CDbl(txtRessalto4.Text)
 
         Select Case Fr1
             Case Is <= 1.7 : classe = "ondulado"
