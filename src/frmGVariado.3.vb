@@ -208,8 +208,8 @@ Partial Friend Class frmGVariado
     ''' </summary>
     Public Function Rotina_erros() As Boolean
 
-        ' Assigning Nothing makes the result False. The Exit Function paths after Erro 1, 2 or 3
-        ' skip the assignment at Fim, so they return False and the caller draws the profiles.
+        ' Assigning Nothing makes the result False. After Erro 1, 2 or 3 (a warning was shown)
+        ' it returns True at once, so the caller draws no profile.
         Rotina_erros = Nothing
         Dim confirmaEscolhaAgv As Boolean = True
 
@@ -266,7 +266,7 @@ Partial Friend Class frmGVariado
                                 ' After each cálculo the Erro codes route the flow. Codes 1 to 3
                                 ' leave at once, 4 goes to the BT messages, and 5 goes to Erro5.
                                 If Erro = 1 Or Erro = 2 Or Erro = 3 Then
-                                    Exit Function
+                                    Return True
                                 ElseIf Erro = 4 Then
                                     Exit Select
                                 ElseIf Erro = 5 Then
@@ -304,7 +304,7 @@ Partial Friend Class frmGVariado
                                 cálculo()
 
                                 If Erro = 1 Or Erro = 2 Or Erro = 3 Then
-                                    Exit Function
+                                    Return True
                                 ElseIf Erro = 4 Then
                                     Exit Select
                                 ElseIf Erro = 5 Then
@@ -319,7 +319,7 @@ Partial Friend Class frmGVariado
                                 cálculo()
 
                                 If Erro = 1 Or Erro = 2 Or Erro = 3 Then
-                                    Exit Function
+                                    Return True
                                 End If
 
                             End If

@@ -375,9 +375,9 @@ TrataErro:
             .AxisX.Title = "Distância (m)"
             .AxisY.Title = "Profundidade (m)"
         End With
-        ' Count − 2 leaves out the last grid row, which in a grid that allows adding rows is the
-        ' blank new-row line. The cells must hold numbers, since Value is converted to Double.
-        For i As Integer = 0 To GridPontosGV.Rows.Count - 2
+        ' The grid has no new-row line (AllowUserToAddRows is False), so every row to Count − 1 is
+        ' a profile point. The cells must hold numbers, since Value is converted to Double.
+        For i As Integer = 0 To GridPontosGV.Rows.Count - 1
             X = GridPontosGV.Item(0, i).Value
             Y = GridPontosGV.Item(1, i).Value
             SeGVa.Points.AddXY(X, Y)
@@ -458,7 +458,7 @@ TrataErro:
                     GridRelatorioDados.Rows(0).Cells(i) = New HMergedCell
                     Dim MergeCell = DirectCast(GridRelatorioDados.Rows(0).Cells(i), HMergedCell)
                     MergeCell.LeftColumn = 0
-                    MergeCell.RightColumn = 3
+                    MergeCell.RightColumn = 1
                 Next
                 GridRelatorioDados.Item(0, 0).Value = "Dados de Entrada"
                 GridRelatorioDados.Item(0, 1).Value = lblgv_variável1.Text
@@ -466,8 +466,8 @@ TrataErro:
                 GridRelatorioDados.Item(0, 3).Value = lblgv_variável3.Text
                 GridRelatorioDados.Item(0, 4).Value = lblgv_variável4.Text
                 GridRelatorioDados.Item(0, 5).Value = lblgv_variável5.Text
-                GridRelatorioDados.Item(0, 6).Value = lblgv_variável7.Text
-                GridRelatorioDados.Item(0, 7).Value = lblgv_variável6.Text
+                GridRelatorioDados.Item(0, 6).Value = lblgv_variável6.Text
+                GridRelatorioDados.Item(0, 7).Value = lblgv_variável7.Text
                 GridRelatorioDados.Item(1, 1).Value = txtgv_variável1.Text
                 GridRelatorioDados.Item(1, 2).Value = txtgv_variável2.Text
                 GridRelatorioDados.Item(1, 3).Value = txtgv_variável3.Text
@@ -476,9 +476,9 @@ TrataErro:
                 GridRelatorioDados.Item(1, 6).Value = txtgv_variável6.Text
                 GridRelatorioDados.Item(1, 7).Value = txtgv_intervalo.Text
         End Select
-        ' This uses the same Count − 2 bound as GV_Gráfico, skipping the source grid's last row.
+        ' This uses the same Count − 1 bound as GV_Gráfico, so every profile point is reported.
         ' GridRelatorioPontos needs at least four columns.
-        For i As Integer = 0 To GridPontosGV.Rows.Count - 2
+        For i As Integer = 0 To GridPontosGV.Rows.Count - 1
             GridRelatorioPontos.Rows.Add()
             GridRelatorioPontos.Item(0, i).Value = GridPontosGV.Item(0, i).Value
             GridRelatorioPontos.Item(1, i).Value = GridPontosGV.Item(1, i).Value

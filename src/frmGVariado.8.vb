@@ -179,8 +179,8 @@ Partial Class frmGVariado
             End Select
 
             ' Results always start at row 14, below the headers on row 13, whichever layout was
-            ' used. The loop stops at Rows.Count - 2, so the grid's last row is not exported.
-            For i = 0 To GridPontosGV.Rows.Count - 2
+            ' used. The loop runs to Rows.Count - 1, so every profile point is exported.
+            For i = 0 To GridPontosGV.Rows.Count - 1
 
                 ' Each result occupies two merged columns, matching the header pairs 1-2, 3-4, 5-6
                 ' and 7-8.
