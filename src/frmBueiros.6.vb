@@ -1246,7 +1246,7 @@ Partial Friend Class frmBueiros
                                     Msg_Apresent5 = ""
                                     Msg_Apresent6 = ""
                                     Apresentacao4(Variavel1, Msg_Apresent1, Msg_Apresent2, Msg_Apresent3, Msg_Apresent4, Msg_Apresent5, Msg_Apresent6)
-                                    Impressão_de_resultados_bueiros(Variavel, Funcionamento_bueiro, System.Math.Round(Ie, 4), System.Math.Round(Prof_montante, 4), System.Math.Round(Tan, 4), System.Math.Round(i, 4), System.Math.Round(Tu, 4), System.Math.Round(Pa, 4), 0, System.Math.Round(V2g, 4), 0)
+                                    Impressão_de_resultados_bueiros(Variavel, Funcionamento_bueiro, System.Math.Round(Ie, 4), System.Math.Round(Prof_montante, 4), System.Math.Round(Tan, 4), System.Math.Round(Alt, 4), System.Math.Round(Tu, 4), System.Math.Round(Pa, 4), 0, System.Math.Round(V2g, 4), 0)
                                     Figura_bueiros(Variavel, Funcionamento_bueiro, 0, 0, 0)
                                     Relatório_bueiros()
                                     Exit Sub
@@ -1518,7 +1518,7 @@ Partial Friend Class frmBueiros
                                     Msg_Apresent5 = "Velocidade Associada à Prof. Operacional em Esc. Uniforme (m/s)"
                                     Msg_Apresent6 = ""
                                     Apresentacao4(Variavel1, Msg_Apresent1, Msg_Apresent2, Msg_Apresent3, Msg_Apresent4, Msg_Apresent5, Msg_Apresent6)
-                                    Impressão_de_resultados_bueiros(Variavel, Funcionamento_bueiro, System.Math.Round(Hc, 4), System.Math.Round(Altura_total, 4), System.Math.Round(Yn, 4), System.Math.Round(V2g, 4), System.Math.Round(Pa, 4), System.Math.Round(Tu, 4), System.Math.Round(i, 4), System.Math.Round(Tu, 4), 0)
+                                    Impressão_de_resultados_bueiros(Variavel, Funcionamento_bueiro, System.Math.Round(Hc, 4), System.Math.Round(Altura_total, 4), System.Math.Round(Yn, 4), System.Math.Round(V2g, 4), System.Math.Round(Pa, 4), System.Math.Round(Tu, 4), System.Math.Round(Alt, 4), System.Math.Round(Tu, 4), 0)
                                     If Alt < Yn Then
                                         mens = "A profundidade operacional é superior à altura do bueiro."
                                         Style = CStr(vbInformation)
@@ -1588,7 +1588,7 @@ Partial Friend Class frmBueiros
                                     Msg_Apresent5 = ""
                                     Msg_Apresent6 = ""
                                     Apresentacao4(Variavel1, Msg_Apresent1, Msg_Apresent2, Msg_Apresent3, Msg_Apresent4, Msg_Apresent5, Msg_Apresent6)
-                                    Impressão_de_resultados_bueiros(Variavel, Funcionamento_bueiro, System.Math.Round(Ie, 4), System.Math.Round(Prof_montante, 4), System.Math.Round(Tan, 4), System.Math.Round(i, 4), System.Math.Round(Tu, 4), System.Math.Round(Pa, 4), 0, System.Math.Round(V2g, 4), 0)
+                                    Impressão_de_resultados_bueiros(Variavel, Funcionamento_bueiro, System.Math.Round(Ie, 4), System.Math.Round(Prof_montante, 4), System.Math.Round(Tan, 4), System.Math.Round(Alt, 4), System.Math.Round(Tu, 4), System.Math.Round(Pa, 4), 0, System.Math.Round(V2g, 4), 0)
                                     Figura_bueiros(Variavel, Funcionamento_bueiro, 0, 0, 0)
                                     Relatório_bueiros()
                                     Exit Sub
@@ -1654,8 +1654,8 @@ Partial Friend Class frmBueiros
                                     CH = LimSuperior(op, An, PH)
                                     DH = LimInferior(CH)
                                     Yn = Calculo_Profundidade(invBeta, VH, DH, 5)
-                                    A = Área(Larg_sup, Yn, 0, "Retangular")
-                                    Pm = Perímetro_Molhado(Larg_sup, Yn, 0, "Retangular")
+                                    A = Área(Larg, Yn, 0, "Retangular")
+                                    Pm = Perímetro_Molhado(Larg, Yn, 0, "Retangular")
                                     R = Raio_Hidráulico(A, Pm)
                                     Qm = Manning(B, A, R, Hm, "Vazão")
                                     Dif = System.Math.Abs(Qp - Qm)
@@ -1831,7 +1831,7 @@ Partial Friend Class frmBueiros
                                     Msg_Apresent5 = "Velocidade Associada à Prof. Operacional em Esc. Uniforme (m/s)"
                                     Msg_Apresent6 = ""
                                     Apresentacao4(Variavel1, Msg_Apresent1, Msg_Apresent2, Msg_Apresent3, Msg_Apresent4, Msg_Apresent5, Msg_Apresent6)
-                                    Impressão_de_resultados_bueiros(Variavel, Funcionamento_bueiro, System.Math.Round(Hc, 4), System.Math.Round(Altura_total, 4), System.Math.Round(Yn, 4), System.Math.Round(V2g, 4), System.Math.Round(Pa, 4), System.Math.Round(Tu, 4), System.Math.Round(i, 4), System.Math.Round(Tu, 4), 0)
+                                    Impressão_de_resultados_bueiros(Variavel, Funcionamento_bueiro, System.Math.Round(Hc, 4), System.Math.Round(Altura_total, 4), System.Math.Round(Yn, 4), System.Math.Round(V2g, 4), System.Math.Round(Pa, 4), System.Math.Round(Tu, 4), System.Math.Round(Alt, 4), System.Math.Round(Tu, 4), 0)
                                     If Alt < Yn Then
                                         mens = "A profundidade operacional é superior à altura do bueiro."
                                         Style = CStr(vbInformation)
@@ -1898,7 +1898,7 @@ Partial Friend Class frmBueiros
                                     Msg_Apresent5 = ""
                                     Msg_Apresent6 = ""
                                     Apresentacao4(Variavel1, Msg_Apresent1, Msg_Apresent2, Msg_Apresent3, Msg_Apresent4, Msg_Apresent5, Msg_Apresent6)
-                                    Impressão_de_resultados_bueiros(Variavel, Funcionamento_bueiro, System.Math.Round(Ie, 4), System.Math.Round(Prof_montante, 4), System.Math.Round(Tan, 4), System.Math.Round(i, 4), System.Math.Round(Tu, 4), System.Math.Round(Pa, 4), 0, System.Math.Round(V2g, 4), 0)
+                                    Impressão_de_resultados_bueiros(Variavel, Funcionamento_bueiro, System.Math.Round(Ie, 4), System.Math.Round(Prof_montante, 4), System.Math.Round(Tan, 4), System.Math.Round(Alt, 4), System.Math.Round(Tu, 4), System.Math.Round(Pa, 4), 0, System.Math.Round(V2g, 4), 0)
                                     Figura_bueiros(Variavel, Funcionamento_bueiro, 0, 0, 0)
                                     Relatório_bueiros()
                                     Exit Sub
@@ -1963,8 +1963,8 @@ Partial Friend Class frmBueiros
                                     CH = LimSuperior(op, An, PH)
                                     DH = LimInferior(CH)
                                     Yn = Calculo_Profundidade(invBeta, VH, DH, 5)
-                                    A = Área(Larg_sup, Yn, 0, "Retangular")
-                                    Pm = Perímetro_Molhado(Larg_sup, Yn, 0, "Retangular")
+                                    A = Área(Larg, Yn, 0, "Retangular")
+                                    Pm = Perímetro_Molhado(Larg, Yn, 0, "Retangular")
                                     R = Raio_Hidráulico(A, Pm)
                                     Qm = Manning(B, A, R, Hm, "Vazão")
                                     Dif = System.Math.Abs(Qp - Qm)
@@ -2132,7 +2132,7 @@ Partial Friend Class frmBueiros
                                     Msg_Apresent5 = "Velocidade Associada à Prof. Operacional em Esc. Uniforme (m/s)"
                                     Msg_Apresent6 = ""
                                     Apresentacao4(Variavel1, Msg_Apresent1, Msg_Apresent2, Msg_Apresent3, Msg_Apresent4, Msg_Apresent5, Msg_Apresent6)
-                                    Impressão_de_resultados_bueiros(Variavel, Funcionamento_bueiro, System.Math.Round(Hc, 4), System.Math.Round(Altura_total, 4), System.Math.Round(Yn, 4), System.Math.Round(V2g, 4), System.Math.Round(Pa, 4), System.Math.Round(Tu, 4), System.Math.Round(i, 4), System.Math.Round(Tu, 4), 0)
+                                    Impressão_de_resultados_bueiros(Variavel, Funcionamento_bueiro, System.Math.Round(Hc, 4), System.Math.Round(Altura_total, 4), System.Math.Round(Yn, 4), System.Math.Round(V2g, 4), System.Math.Round(Pa, 4), System.Math.Round(Tu, 4), System.Math.Round(Alt, 4), System.Math.Round(Tu, 4), 0)
                                     If Alt < Yn Then
                                         mens = "A profundidade operacional é superior à altura do bueiro."
                                         Style = CStr(vbInformation)

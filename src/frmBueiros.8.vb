@@ -271,14 +271,15 @@ Partial Friend Class frmBueiros
                     Case 2
                         Select Case Funcionamento_bueiro
                             Case "Canal"
-                                ' Same layout as "Canal" for types 1 to 3: six inputs, blank row
-                                ' 7, header row 8, results 1 to 7 in rows 9 to 15.
+                                ' Same layout as the orifice branch below: seven inputs, blank row
+                                ' 8, header row 9, results 1 to 7 in rows 10 to 16.
                                 GridRelatorioDados(0, 1).Value = lbbueiro1.Text
                                 GridRelatorioDados(0, 2).Value = lbbueiro2.Text
                                 GridRelatorioDados(0, 3).Value = lbbueiro3.Text
                                 GridRelatorioDados(0, 4).Value = lbbueiro4.Text
                                 GridRelatorioDados(0, 5).Value = lbbueiro5.Text
                                 GridRelatorioDados(0, 6).Value = lbbueiro6.Text
+                                GridRelatorioDados(0, 7).Value = lbbueiro7.Text
 
                                 GridRelatorioDados(1, 1).Value = txtbueiro1.Text
                                 GridRelatorioDados(1, 2).Value = txtbueiro2.Text
@@ -286,14 +287,7 @@ Partial Friend Class frmBueiros
                                 GridRelatorioDados(1, 4).Value = txtbueiro4.Text
                                 GridRelatorioDados(1, 5).Value = txtbueiro5.Text
                                 GridRelatorioDados(1, 6).Value = txtbueiro6.Text
-
-                                For n = 0 To 1
-                                    GridRelatorioDados.Rows(7).Cells(n) = New HMergedCell()
-                                    cellResultados = GridRelatorioDados.Rows(7).Cells(n)
-                                    cellResultados.LeftColumn = 0
-                                    cellResultados.RightColumn = 1
-                                Next
-                                GridRelatorioDados(0, 7).Value = ""
+                                GridRelatorioDados(1, 7).Value = txtbueiro7.Text
 
                                 For n = 0 To 1
                                     GridRelatorioDados.Rows(8).Cells(n) = New HMergedCell()
@@ -301,23 +295,31 @@ Partial Friend Class frmBueiros
                                     cellResultados.LeftColumn = 0
                                     cellResultados.RightColumn = 1
                                 Next
-                                GridRelatorioDados(0, 8).Value = "Resultados"
+                                GridRelatorioDados(0, 8).Value = ""
 
-                                GridRelatorioDados(0, 9).Value = lblResultado1_bueiro.Text
-                                GridRelatorioDados(0, 10).Value = lblResultado2_bueiro.Text
-                                GridRelatorioDados(0, 11).Value = lblResultado3_bueiro.Text
-                                GridRelatorioDados(0, 12).Value = lblResultado4_bueiro.Text
-                                GridRelatorioDados(0, 13).Value = lblResultado5_bueiro.Text
-                                GridRelatorioDados(0, 14).Value = lblResultado6_bueiro.Text
-                                GridRelatorioDados(0, 15).Value = lblResultado7_bueiro.Text
+                                For n = 0 To 1
+                                    GridRelatorioDados.Rows(9).Cells(n) = New HMergedCell()
+                                    cellResultados = GridRelatorioDados.Rows(9).Cells(n)
+                                    cellResultados.LeftColumn = 0
+                                    cellResultados.RightColumn = 1
+                                Next
+                                GridRelatorioDados(0, 9).Value = "Resultados"
 
-                                GridRelatorioDados(1, 9).Value = lblResposta1_bueiro.Text
-                                GridRelatorioDados(1, 10).Value = lblResposta2_bueiro.Text
-                                GridRelatorioDados(1, 11).Value = lblResposta3_bueiro.Text
-                                GridRelatorioDados(1, 12).Value = lblResposta4_bueiro.Text
-                                GridRelatorioDados(1, 13).Value = lblResposta5_bueiro.Text
-                                GridRelatorioDados(1, 14).Value = lblResposta6_bueiro.Text
-                                GridRelatorioDados(1, 15).Value = lblResposta7_bueiro.Text
+                                GridRelatorioDados(0, 10).Value = lblResultado1_bueiro.Text
+                                GridRelatorioDados(0, 11).Value = lblResultado2_bueiro.Text
+                                GridRelatorioDados(0, 12).Value = lblResultado3_bueiro.Text
+                                GridRelatorioDados(0, 13).Value = lblResultado4_bueiro.Text
+                                GridRelatorioDados(0, 14).Value = lblResultado5_bueiro.Text
+                                GridRelatorioDados(0, 15).Value = lblResultado6_bueiro.Text
+                                GridRelatorioDados(0, 16).Value = lblResultado7_bueiro.Text
+
+                                GridRelatorioDados(1, 10).Value = lblResposta1_bueiro.Text
+                                GridRelatorioDados(1, 11).Value = lblResposta2_bueiro.Text
+                                GridRelatorioDados(1, 12).Value = lblResposta3_bueiro.Text
+                                GridRelatorioDados(1, 13).Value = lblResposta4_bueiro.Text
+                                GridRelatorioDados(1, 14).Value = lblResposta5_bueiro.Text
+                                GridRelatorioDados(1, 15).Value = lblResposta6_bueiro.Text
+                                GridRelatorioDados(1, 16).Value = lblResposta7_bueiro.Text
 
                             Case "Orifício"
                                 ' Unlike the orifice layout for types 1 to 3, this one reports a

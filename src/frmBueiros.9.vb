@@ -78,7 +78,7 @@ clique_ok:
 
     End Sub
 
-	Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
 
 		' Maximum must be reachable in steps of 5 from the start value, or the equality test below
 		' never matches. For example, 0 to 100 takes 20 ticks.
