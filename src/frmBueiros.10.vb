@@ -6,6 +6,8 @@ Partial Friend Class frmBueiros
         SSTabBueiros.SelectedIndex = 0
         cmdOk.Enabled = False
         ProgressBar1.Value = 0
+        ' The designer leaves the Manning table button off and nothing else turns it on.
+        cmdManning_bueiro.Enabled = True
 
     End Sub
 
