@@ -48,7 +48,7 @@ Public Class BueirosTests
         Assert.Equal("Canal Supercrítico", f.lblResposta2_bueiro.Text)
         Assert.Equal(0.467, Num(f.lblResposta4_bueiro), 3)
         Assert.Equal(0.363, Num(f.lblResposta6_bueiro), 3)
-        Assert.Equal(2.758, Num(f.lblResposta7_bueiro), 2)
+        Assert.Equal(2.758, Num(f.lblResposta7_bueiro), 3)
         ' The report lists the fill height among the inputs.
         Assert.Equal(f.lbbueiro7.Text, f.GridRelatorioDados(0, 7).Value)
         f.Close()
