@@ -74,10 +74,9 @@ Partial Public Class frmCurvas
                             Exit Sub
                         End If
                     Case 2 'até aqui é tratamento de erro
-                        ' Here the inclination field is required too. The bottom width field is
-                        ' not checked.
+                        ' Here the inclination and bottom width fields are required too.
                         If txtVelocidade.Text = "" Or txtLarguraCanal.Text = "" Or txtRaioEixo.Text = "" _
-                             Or txtNumeroFroude.Text = "" Or txtInclinacao.Text = "" Or cmdOk.Enabled = False Then
+                             Or txtNumeroFroude.Text = "" Or txtInclinacao.Text = "" Or txtBaseMenor.Text = "" Or cmdOk.Enabled = False Then
                             If SSTabCurvas.SelectedIndex <> 0 Then
                                 SSTabCurvas.SelectedIndex = 0
                                 MessageBox.Show("Entrada incompleta de dados!", "Aviso!", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -314,7 +313,7 @@ Cancela_Alteração:
                         End If
                     Case 2 'até aqui é tratamento de erro
                         If txtVelocidade.Text = "" Or txtLarguraCanal.Text = "" Or txtRaioEixo.Text = "" _
-                             Or txtNumeroFroude.Text = "" Or txtInclinacao.Text = "" Or txtYnormal.Text = "" Then
+                             Or txtNumeroFroude.Text = "" Or txtInclinacao.Text = "" Or txtYnormal.Text = "" Or txtBaseMenor.Text = "" Then
                             SSTabCurvas.SelectedIndex = 0
                             MessageBox.Show("Entrada incompleta de dados!", "Aviso!", MessageBoxButtons.OK, MessageBoxIcon.Information)
                             controleErro = 1
@@ -450,6 +449,15 @@ Cancela_Alteração:
     Private Sub cmdComprimentoSobrelevacao_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdComprimentoSobrelevacao.Click
         ' Tab 3 opens only when Fr >= 1; otherwise the tab handler returns to tab 1.
         Me.SSTabCurvas.SelectedIndex = 3
+    End Sub
+
+    Private Sub cmdComprimentoSobrelevacao2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdComprimentoSobrelevacao2.Click
+        Me.SSTabCurvas.SelectedIndex = 3
+    End Sub
+
+    Private Sub cmdInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdInfo.Click
+        MessageBox.Show("CHOW, V. T. Open-channel hydraulics. New York: McGraw-Hill, 1959." & vbCrLf & vbCrLf & _
+                        "Design Manual Hydraulic, 1982.", "Informação!", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
     Private Sub cmdRelatorio1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRelatorio1.Click

@@ -1191,8 +1191,8 @@ Partial Class frmCurvas
         Me.lblEntradaDados.Name = "lblEntradaDados"
         Me.lblEntradaDados.Size = New System.Drawing.Size(585, 60)
         Me.lblEntradaDados.TabIndex = 5
-        Me.lblEntradaDados.Text = "SisCCoH - Sistema para Cálculos de Componentes Hidráulicos" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Escoamento em De" &
-    "graus - Regime de Escoamento"
+        Me.lblEntradaDados.Text = "SisCCoH - Sistema para Cálculos de Componentes Hidráulicos" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Singularidades - " &
+    "Curvas em Canais"
         Me.lblEntradaDados.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'GridRelatorioDados

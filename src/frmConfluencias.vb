@@ -1,0 +1,209 @@
+Imports Excel = Microsoft.Office.Interop.Excel
+
+''' <summary>
+''' Confluence of two rectangular channels of equal width: the downstream depth is the normal
+''' depth of Q3 = Q1 + Q2, and the upstream depth comes from the momentum balance of the junction
+''' (Taylor, 1944): Y³ − (1 + 2F3²)·Y + 2F3²·[(1 − q)² + q²·cos δ] = 0, Y = y1/y3, q = Q2/Q3.
+''' </summary>
+Friend Class frmConfluencias
+    Inherits System.Windows.Forms.Form
+
+    Dim controleConfluencias As Integer
+
+    Private Sub frmConfluencias_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        cmdOk.Enabled = False
+        Me.SSTabConfluencias.SelectedIndex = 0
+        Me.txtVazaoPrincipal.Focus()
+    End Sub
+
+    Private Sub cmdCalcular_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCalcular.Click
+        cmdOk.Enabled = False
+        ProgressBar1.Value = 0
+        controleConfluencias = 0
+        Rotina_erros_confluencias()
+    End Sub
+
+    Sub Rotina_erros_confluencias()
+        Dim Q1, Q2, b, S0, n, delta As Double
+
+        If txtVazaoPrincipal.Text = vbNullString Or txtVazaoLateral.Text = vbNullString Or txtLargura.Text = vbNullString Or _
+                txtDeclividade.Text = vbNullString Or txtCoefRugosidade.Text = vbNullString Or txtAnguloJuncao.Text = vbNullString Then
+            Me.SSTabConfluencias.SelectedIndex = 0
+            MessageBox.Show("Entrada incompleta de dados!", "Aviso!", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            controleConfluencias = 1
+            Exit Sub
+        End If
+
+        Q1 = CDbl(Esc_Livres.Configuração_PV(txtVazaoPrincipal.Text))
+        Q2 = CDbl(Esc_Livres.Configuração_PV(txtVazaoLateral.Text))
+        b = CDbl(Esc_Livres.Configuração_PV(txtLargura.Text))
+        S0 = CDbl(Esc_Livres.Configuração_PV(txtDeclividade.Text))
+        n = CDbl(Esc_Livres.Configuração_PV(txtCoefRugosidade.Text))
+        delta = CDbl(Esc_Livres.Configuração_PV(txtAnguloJuncao.Text))
+        If Q1 > 0 And Q2 > 0 And b > 0 And S0 > 0 And n > 0 Then
+            Calculo_confluencias(Q1, Q2, b, S0, n, delta)
+        Else
+            Me.SSTabConfluencias.SelectedIndex = 0
+            MessageBox.Show("Dados incompatíveis para a resolução do problema!", "Aviso!", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            controleConfluencias = 1
+            Exit Sub
+        End If
+
+        Relatorio_confluencias()
+        ProgressBar1.Minimum = 0
+        ProgressBar1.Maximum = 100
+        ProgressBar1.Value = 0
+        ProgressBar1.Style = ProgressBarStyle.Continuous
+        Timer1.Enabled = True
+    End Sub
+
+    Sub Calculo_confluencias(ByVal Q1 As Double, ByVal Q2 As Double, ByVal b As Double, ByVal S0 As Double, ByVal n As Double, ByVal delta As Double)
+        Dim Q3, y3, V3, Fr3, yc, q, K, Ymin, Ymax, Y, f As Double
+
+        Q3 = Q1 + Q2
+        y3 = CalcProfNormal(Q3, S0, b, n)
+        V3 = CalcVelocidade(Q3, CalcArea(b, y3))
+        Fr3 = CalcNumeroFroude(V3, y3)
+        yc = CalcProfCritica(Q3, b)
+
+        ' The cubic is negative at Y = 1 and positive at Y = 1 + √(1 + 2F3²); bisection finds the
+        ' root between them.
+        q = Q2 / Q3
+        K = (1 - q) ^ 2 + q ^ 2 * Math.Cos(delta * Math.PI / 180)
+        Ymin = 1
+        Ymax = 1 + Math.Sqrt(1 + 2 * Fr3 ^ 2)
+        For i As Integer = 1 To 60
+            Y = (Ymin + Ymax) / 2
+            f = Y ^ 3 - (1 + 2 * Fr3 ^ 2) * Y + 2 * Fr3 ^ 2 * K
+            If f > 0 Then Ymax = Y Else Ymin = Y
+        Next
+
+        lblProfJusanteResp.Text = Math.Round(y3, 3)
+        lblVelocidadeResp.Text = Math.Round(V3, 3)
+        lblFroudeResp.Text = Math.Round(Fr3, 3)
+        lblProfCriticaResp.Text = Math.Round(yc, 3)
+        lblRelacaoResp.Text = Math.Round(Y, 3)
+        lblProfMontanteResp.Text = Math.Round(Y * y3, 3)
+    End Sub
+
+    Sub Relatorio_confluencias()
+        Dim titulos() As Integer = {0, 7, 8}
+        Dim entradas() As Label = {lblVazaoPrincipal, lblVazaoLateral, lblLargura, lblDeclividade, lblCoefRugosidade, lblAnguloJuncao}
+        Dim valores() As TextBox = {txtVazaoPrincipal, txtVazaoLateral, txtLargura, txtDeclividade, txtCoefRugosidade, txtAnguloJuncao}
+        Dim resultados() As Label = {lblProfJusante, lblVelocidade, lblFroude, lblProfCritica, lblRelacao, lblProfMontante}
+        Dim respostas() As Label = {lblProfJusanteResp, lblVelocidadeResp, lblFroudeResp, lblProfCriticaResp, lblRelacaoResp, lblProfMontanteResp}
+
+        With GridRelatorioDados.DefaultCellStyle
+            .Font = New Font("Calibri", 11, FontStyle.Regular)
+            .SelectionBackColor = Color.White
+            .SelectionForeColor = Color.Black
+        End With
+        GridRelatorioDados.Rows.Clear()
+        GridRelatorioDados.Rows.Add(15)
+        For Each r As Integer In titulos
+            For i As Integer = 0 To 1
+                GridRelatorioDados.Rows(r).Cells(i) = New HMergedCell
+                With CType(GridRelatorioDados.Rows(r).Cells(i), HMergedCell)
+                    .LeftColumn = 0
+                    .RightColumn = 1
+                End With
+            Next
+        Next
+        GridRelatorioDados(0, 0).Value = "Dados de Entrada"
+        GridRelatorioDados(0, 7).Value = "   "
+        GridRelatorioDados(0, 8).Value = "Resultados"
+        For i As Integer = 0 To 5
+            GridRelatorioDados(0, i + 1).Value = entradas(i).Text
+            GridRelatorioDados(1, i + 1).Value = valores(i).Text
+            GridRelatorioDados(0, i + 9).Value = resultados(i).Text
+            GridRelatorioDados(1, i + 9).Value = respostas(i).Text
+        Next
+    End Sub
+
+    Private Sub exportarExcel()
+        Dim msgResult As DialogResult
+        msgResult = MessageBox.Show("Deseja exportar o relatório para uma planilha do Excel?", "Aviso!", MessageBoxButtons.YesNo, MessageBoxIcon.Information)
+        If msgResult = Windows.Forms.DialogResult.Yes Then
+            Dim appExcel As New Excel.Application
+            appExcel.Application.Visible = True
+            Dim wb As Excel.Workbook = appExcel.Workbooks.Add
+            Dim plan As Excel.Worksheet = wb.Sheets(1)
+
+            plan.Cells(1, 1) = "     SisCCoH - Sistema para Cálculos de Componentes Hidráulicos"
+            plan.Cells(2, 1) = "                                              Singularidades - Confluência de Canais                                              "
+            plan.Range(plan.Cells(3, 1), plan.Cells(3, 7)).Merge()
+            ' The report grid's rows follow from row 4: captions in columns 1 to 6, values in 7.
+            For i As Integer = 0 To GridRelatorioDados.Rows.Count - 1
+                plan.Cells(i + 4, 1) = GridRelatorioDados(0, i).Value
+                plan.Range(plan.Cells(i + 4, 1), plan.Cells(i + 4, 6)).Merge()
+                plan.Cells(i + 4, 7) = GridRelatorioDados(1, i).Value
+            Next
+        End If
+    End Sub
+
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        ProgressBar1.Value += 5
+        If ProgressBar1.Value = ProgressBar1.Maximum Then
+            Timer1.Enabled = False
+            Me.cmdOk.Enabled = True
+        End If
+    End Sub
+
+    Private Sub cmdOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOk.Click
+        Me.SSTabConfluencias.SelectedIndex = 1
+    End Sub
+
+    Private Sub SSTabConfluencias_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SSTabConfluencias.SelectedIndexChanged
+        If txtVazaoPrincipal.Text = "" Or txtVazaoLateral.Text = "" Or txtLargura.Text = "" Or txtDeclividade.Text = "" Or _
+                txtCoefRugosidade.Text = "" Or txtAnguloJuncao.Text = "" Then
+            If Me.SSTabConfluencias.SelectedIndex <> 0 Then
+                Me.SSTabConfluencias.SelectedIndex = 0
+                MessageBox.Show("Entrada incompleta de dados!", "Aviso!", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            End If
+        ElseIf cmdOk.Enabled = False Then
+            If Me.SSTabConfluencias.SelectedIndex <> 0 Then
+                Me.SSTabConfluencias.SelectedIndex = 0
+                MessageBox.Show("Clique em Calcular para efetivar os cálculos.", "Aviso!", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            End If
+        End If
+    End Sub
+
+    Private Sub txtDados_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtVazaoPrincipal.KeyPress, _
+            txtVazaoLateral.KeyPress, txtLargura.KeyPress, txtDeclividade.KeyPress, txtCoefRugosidade.KeyPress, txtAnguloJuncao.KeyPress
+        'Entrada de dados apenas numéricos
+        If eventArgs.KeyChar = "."c Then eventArgs.KeyChar = ","c
+        If eventArgs.KeyChar = ","c And InStr(eventSender.Text, ",") <> 0 Then
+            eventArgs.KeyChar = Chr(0)
+        Else
+            If (eventArgs.KeyChar < "0"c Or eventArgs.KeyChar > "9"c) And eventArgs.KeyChar <> Chr(8) And eventArgs.KeyChar <> ","c Then eventArgs.KeyChar = Chr(0)
+            ProgressBar1.Value = 0
+            cmdOk.Enabled = False
+        End If
+    End Sub
+
+    Private Sub cmdManning_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdManning.Click
+        frmConfluenciasManning.Show()
+    End Sub
+
+    Private Sub cmdImagem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdImagem.Click
+        frmConfluenciasImagem.Show()
+    End Sub
+
+    Private Sub cmdInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdInfo.Click
+        MessageBox.Show("TAYLOR, E. H. Flow characteristics at rectangular open-channel junctions. Transactions of the American Society of Civil Engineers, v. 109, p. 893-912, 1944." & vbCrLf & vbCrLf & _
+                        "CHOW, V. T. Open-channel hydraulics. New York: McGraw-Hill, 1959.", "Informação!", MessageBoxButtons.OK, MessageBoxIcon.Information)
+    End Sub
+
+    Private Sub cmdRelatorio1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRelatorio1.Click
+        Me.SSTabConfluencias.SelectedIndex = 2
+    End Sub
+
+    Private Sub cmdExcel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdExcel.Click
+        exportarExcel()
+    End Sub
+
+    Private Sub cmdCancelar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancelar.Click, cmdTerminar1.Click, cmdTerminar3.Click
+        Me.Close()
+    End Sub
+
+End Class
