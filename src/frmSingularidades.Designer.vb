@@ -40,7 +40,7 @@ Partial Class frmSingularidades
         Me.frameSing.Location = New System.Drawing.Point(12, 12)
         Me.frameSing.Name = "frameSing"
         Me.frameSing.Size = New System.Drawing.Size(507, 114)
-        Me.frameSing.TabIndex = 0
+        Me.frameSing.TabIndex = 1
         Me.frameSing.TabStop = False
         Me.frameSing.Text = "Singularidades"
         '
@@ -92,7 +92,7 @@ Partial Class frmSingularidades
         Me.frameFinal.Location = New System.Drawing.Point(12, 132)
         Me.frameFinal.Name = "frameFinal"
         Me.frameFinal.Size = New System.Drawing.Size(507, 67)
-        Me.frameFinal.TabIndex = 1
+        Me.frameFinal.TabIndex = 0
         Me.frameFinal.TabStop = False
         Me.frameFinal.Text = "Comando"
         '

@@ -2,7 +2,8 @@ Public Class frmSingularidades
 
     ''' <summary>
     ''' Ok stays disabled until a singularity is chosen. Transitions can't be picked, as their menu
-    ''' item is disabled.
+    ''' item is disabled. The Comando group comes first in the tab order, so showing the form
+    ''' focuses Sair and does not pick an option by focusing it.
     ''' </summary>
     Private Sub frmSingularidades_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         optTransicoes.Enabled = False
