@@ -120,6 +120,8 @@ Friend Class frmNappeFlow
         With GridRelatorioDados.DefaultCellStyle
             .Font = New System.Drawing.Font("Calibri", 11, Drawing.FontStyle.Regular)
             .ForeColor = Color.Black
+            .SelectionBackColor = Color.White
+            .SelectionForeColor = Color.Black
         End With
         GridRelatorioDados.Rows.Clear()
 

@@ -119,6 +119,8 @@ Friend Class frmRegimeEscoamento
         With GridRelatorioDados.DefaultCellStyle
             .Font = New System.Drawing.Font("Calibri", 11, Drawing.FontStyle.Regular)
             .ForeColor = Color.Black
+            .SelectionBackColor = Color.White
+            .SelectionForeColor = Color.Black
         End With
         GridRelatorioDados.Rows.Clear()
 
