@@ -51,7 +51,7 @@ Partial Public Class frmSecoesIrregularesGV
     ''' <summary>
     ''' Same filter as txtVariavel03, applied to txtVariavel05.
     ''' </summary>
-    Private Sub txtVariavel05_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtVariavel05_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtVariavel05.KeyPress
         If eventArgs.KeyChar = Chr(46) Then eventArgs.KeyChar = ","
         If eventArgs.KeyChar = Chr(44) And InStr(txtVariavel05.Text, ",") <> 0 Then
             eventArgs.KeyChar = Chr(0)
@@ -64,7 +64,7 @@ Partial Public Class frmSecoesIrregularesGV
     ''' <summary>
     ''' Same filter as txtVariavel03, applied to txtVariavel06.
     ''' </summary>
-    Private Sub txtVariavel06_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtVariavel06_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtVariavel06.KeyPress
         If eventArgs.KeyChar = Chr(46) Then eventArgs.KeyChar = ","
         If eventArgs.KeyChar = Chr(44) And InStr(txtVariavel06.Text, ",") <> 0 Then
             eventArgs.KeyChar = Chr(0)
@@ -77,7 +77,7 @@ Partial Public Class frmSecoesIrregularesGV
     ''' <summary>
     ''' Same filter as txtVariavel03, applied to coefplan.
     ''' </summary>
-    Private Sub coefplan_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub coefplan_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles coefplan.KeyPress
         If eventArgs.KeyChar = Chr(46) Then eventArgs.KeyChar = ","
         If eventArgs.KeyChar = Chr(44) And InStr(coefplan.Text, ",") <> 0 Then
             eventArgs.KeyChar = Chr(0)
@@ -190,7 +190,7 @@ Partial Public Class frmSecoesIrregularesGV
         TabControl.SelectedIndex = 2
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         Me.Dispose()
         Dim p As Process
         ' Every EXCEL process whose main window title is blank is killed, whoever started it.
@@ -240,7 +240,7 @@ Partial Public Class frmSecoesIrregularesGV
 
     End Sub
 
-    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
         frmSecoesGVTabMP.Show()
     End Sub
 
@@ -276,7 +276,7 @@ Partial Public Class frmSecoesIrregularesGV
 
     End Sub
 
-    Private Sub Button10_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button10_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
         frmSecoesGVTabMPP.Show()
     End Sub
 
@@ -308,11 +308,11 @@ Partial Public Class frmSecoesIrregularesGV
 
     End Sub
 
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         frmReferenciasLDLE.Show()
     End Sub
 
-    Private Sub Button2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         frmImagensGV.Show()
     End Sub
 
@@ -327,7 +327,7 @@ Partial Public Class frmSecoesIrregularesGV
     ''' <summary>
     ''' Choosing either elevation option enables the elevation field and Button2 together.
     ''' </summary>
-    Private Sub Elmontante_CheckedChanged_(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Elmontante_CheckedChanged_(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Elmontante.CheckedChanged
 
         elevacaodados.Enabled = True
         Button2.Enabled = True
@@ -339,7 +339,7 @@ Partial Public Class frmSecoesIrregularesGV
     ''' Same effect as Elmontante_CheckedChanged_, so both elevation options leave the form in the
     ''' same state.
     ''' </summary>
-    Private Sub Eljusante_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Eljusante_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Eljusante.CheckedChanged
 
         elevacaodados.Enabled = True
         Button2.Enabled = True
@@ -349,7 +349,7 @@ Partial Public Class frmSecoesIrregularesGV
     ''' With no boundary condition, the elevation text is cleared as well as disabled, so a value
     ''' typed earlier does not stay behind in the locked field.
     ''' </summary>
-    Private Sub semCC_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub semCC_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles semCC.CheckedChanged
         elevacaodados.Enabled = False
         elevacaodados.Text = Nothing
         Button2.Enabled = False
@@ -357,5 +357,17 @@ Partial Public Class frmSecoesIrregularesGV
 
     Private Sub GroupBox6_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
+    End Sub
+
+    Private Sub frmSecoesIrregularesGV_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.Text = "Escoamentos Livres - Seções Irregulares - Gradualmente Variado"
+        btnOk.Enabled = False
+        elevacaodados.Enabled = False
+    End Sub
+
+    Private Sub frmSecoesIrregularesGV_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        For Each p As Process In Process.GetProcessesByName("EXCEL")
+            If p.MainWindowTitle.Trim = "" Then p.Kill()
+        Next
     End Sub
 End Class

@@ -143,7 +143,7 @@ Friend Class frmSecoesIrregularesTabM
                     lblsr_TM_22.Text = 0.035
                     lblsr_TM_33.Text = 0.07
 
-                Case 6
+                Case 10
                     lblsr_TM_11.Text = 0.01
                     lblsr_TM_22.Text = 0.012
                     lblsr_TM_33.Text = 0.014
@@ -166,7 +166,7 @@ Friend Class frmSecoesIrregularesTabM
                     lblsr_TM_22.Text = 0.023
                     lblsr_TM_33.Text = 0.028
 
-                Case 10
+                Case 6
                     lblsr_TM_11.Text = 0.025
                     lblsr_TM_22.Text = 0.035
                     lblsr_TM_33.Text = 0.04

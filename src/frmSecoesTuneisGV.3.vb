@@ -486,7 +486,7 @@ Partial Public Class frmSecoesTuneisGV
         frmReferenciasLDLE.Show()
     End Sub
 
-    Private Sub Button2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         frmImagensGV.Show()
     End Sub
 
@@ -502,12 +502,12 @@ Partial Public Class frmSecoesTuneisGV
     ''' A montante or jusante boundary condition needs an elevation, so the elevation field and
     ''' Button2 become usable.
     ''' </summary>
-    Private Sub Elmontante_CheckedChanged_(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Elmontante_CheckedChanged_(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Elmontante.CheckedChanged
         elevacaodados.Enabled = True
         Button2.Enabled = True
     End Sub
 
-    Private Sub Eljusante_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Eljusante_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Eljusante.CheckedChanged
         elevacaodados.Enabled = True
         Button2.Enabled = True
     End Sub
@@ -516,7 +516,7 @@ Partial Public Class frmSecoesTuneisGV
     ''' With no boundary condition, the elevation is cleared as well as disabled, so no leftover
     ''' value remains in the field.
     ''' </summary>
-    Private Sub semCC_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub semCC_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles semCC.CheckedChanged
         elevacaodados.Enabled = False
         elevacaodados.Text = Nothing
         Button2.Enabled = False
@@ -529,5 +529,18 @@ Partial Public Class frmSecoesTuneisGV
 
     Private Sub Label43_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
+    End Sub
+
+    Private Sub frmSecoesTuneisGV_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        frameDados.Enabled = False
+        frameCond.Enabled = False
+        btnOk.Enabled = False
+        elevacaodados.Enabled = False
+    End Sub
+
+    Private Sub frmSecoesTuneisGV_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        For Each p As Process In Process.GetProcessesByName("EXCEL")
+            If p.MainWindowTitle.Trim = "" Then p.Kill()
+        Next
     End Sub
 End Class

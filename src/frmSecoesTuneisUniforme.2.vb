@@ -1,7 +1,7 @@
 Partial Public Class frmSecoesTuneisUniforme
     Inherits System.Windows.Forms.Form
 
-    Private Sub cmdsir_TabManning_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdsir_TabManning_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdsir_TabManning.Click
         ' Show is modeless and uses the default form instance, so this screen stays open and
         ' repeat clicks reuse one window.
         frmTuneisUn.Show()
@@ -19,13 +19,13 @@ Partial Public Class frmSecoesTuneisUniforme
 
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         ' SelectedIndex is zero-based, so 2 selects the third tab; it throws if TabControl has
         ' fewer than three pages.
         TabControl.SelectedIndex = 2
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         Me.Dispose()
         Dim p As Process
         Dim ListaProcessos() As Process
@@ -140,5 +140,11 @@ Partial Public Class frmSecoesTuneisUniforme
 
     Private Sub frameComandos_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles frameComandos.Enter
 
+    End Sub
+
+    Private Sub frmSecoesTuneisUniforme_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        For Each p As Process In Process.GetProcessesByName("EXCEL")
+            If p.MainWindowTitle.Trim = "" Then p.Kill()
+        Next
     End Sub
 End Class

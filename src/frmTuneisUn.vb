@@ -130,7 +130,7 @@ Friend Class frmTuneisUn
                         lblsr_TM_11.Text = CStr(0.025)
                         lblsr_TM_22.Text = CStr(0.035)
                         lblsr_TM_33.Text = CStr(0.07)
-                    Case 6
+                    Case 10
                         lblsr_TM_11.Text = CStr(0.01)
                         lblsr_TM_22.Text = CStr(0.012)
                         lblsr_TM_33.Text = CStr(0.014)
@@ -146,7 +146,7 @@ Friend Class frmTuneisUn
                         lblsr_TM_11.Text = CStr(0.016)
                         lblsr_TM_22.Text = CStr(0.023)
                         lblsr_TM_33.Text = CStr(0.028)
-                    Case 10
+                    Case 6
                         lblsr_TM_11.Text = CStr(0.025)
                         lblsr_TM_22.Text = CStr(0.035)
                         lblsr_TM_33.Text = CStr(0.04)
