@@ -5,7 +5,7 @@ Public Class TuneisIrregularesTests
     Public Sub Picker_insere_valores_de_rocha_sem_revestimento()
         Dim f = App.frmSecoesTuneisUniforme
         f.Show()
-        ' Building the section enables the Manning button (frmSecoesTuneisGV.formataDadosEntrada does so).
+        ' Building the section enables the Manning button (as frmSecoesTuneisGV.formataDadosEntrada does); that code is lost here.
         f.cmdsir_TabManning.Enabled = True
         Ui.Click(f.cmdsir_TabManning)
         Dim t = App.frmTuneisUn
