@@ -175,51 +175,19 @@ Public Class frmBaciasEmEnrocamento
         GridRelatorioDados.DefaultCellStyle.ForeColor = Color.Black
         GridRelatorioDados.Rows.Clear()
         For j As Integer = 0 To linhas.GetUpperBound(0)
-            GridRelatorioDados.Rows.Add()
             If j = 0 Or j = 7 Or j = 8 Then
                 'Títulos e linha em branco ocupam as duas colunas
-                For i As Integer = 0 To 1
-                    GridRelatorioDados.Rows(j).Cells(i) = New HMergedCell()
-                    Dim cell As HMergedCell = CType(GridRelatorioDados.Rows(j).Cells(i), HMergedCell)
-                    cell.LeftColumn = 0
-                    cell.RightColumn = 1
-                Next i
+                Linha_titulo(GridRelatorioDados, linhas(j, 0))
+            Else
+                GridRelatorioDados.Rows.Add(linhas(j, 0))
+                If linhas(j, 1) <> "" Then GridRelatorioDados(1, j).Value = linhas(j, 1)
             End If
-            GridRelatorioDados(0, j).Value = linhas(j, 0)
-            If linhas(j, 1) <> "" Then GridRelatorioDados(1, j).Value = linhas(j, 1)
         Next j
         GridRelatorioDados.Columns(1).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
     End Sub
 
-    ''' <summary>
-    ''' Writes the report rows to a new workbook: captions in columns 1 to 6 (merged), values in
-    ''' column 7.
-    ''' </summary>
     Private Sub exportarExcel()
-        Dim resposta As DialogResult
-        resposta = MessageBox.Show("Deseja exportar o relatório para uma planilha do Excel?", "Aviso!", MessageBoxButtons.YesNo, MessageBoxIcon.Asterisk)
-        If resposta = Windows.Forms.DialogResult.Yes Then
-            Dim oXLApp As New Microsoft.Office.Interop.Excel.Application
-            Dim oXLWrkBk As Microsoft.Office.Interop.Excel.Workbook
-            Dim oXLSht As Microsoft.Office.Interop.Excel.Worksheet
-
-            oXLApp.Application.Visible = True
-            oXLWrkBk = oXLApp.Workbooks.Add
-            oXLSht = oXLWrkBk.Sheets(1)
-
-            oXLSht.Cells(1, 1) = "     SisCCoH - Sistema para Cálculos de Componentes Hidráulicos"
-            oXLSht.Cells(2, 1) = "Estruturas Hidráulicas - Bacias de Dissipação em Enrocamento"
-            oXLSht.Range(oXLSht.Cells(3, 1), oXLSht.Cells(3, 7)).Merge()
-            For j As Integer = 0 To GridRelatorioDados.Rows.Count - 1
-                oXLSht.Cells(j + 4, 1) = GridRelatorioDados(0, j).Value
-                oXLSht.Range(oXLSht.Cells(j + 4, 1), oXLSht.Cells(j + 4, 6)).Merge()
-                oXLSht.Cells(j + 4, 7) = GridRelatorioDados(1, j).Value
-            Next j
-
-            oXLSht = Nothing
-            oXLWrkBk = Nothing
-            oXLApp = Nothing
-        End If
+        Exportar_relatorio(GridRelatorioDados, "Estruturas Hidráulicas - Bacias de Dissipação em Enrocamento")
     End Sub
 
     Private Sub cmdExportarExcel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdExportarExcel.Click

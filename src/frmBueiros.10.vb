@@ -162,36 +162,7 @@ Partial Friend Class frmBueiros
     End Sub
 
     Private Sub exportarExcel()
-
-        Dim resExportar As DialogResult
-        resExportar = MessageBox.Show("Deseja exportar o relatório para uma planilha do Excel?", "Aviso!", MessageBoxButtons.YesNo, MessageBoxIcon.Information)
-        If resExportar = Windows.Forms.DialogResult.Yes Then
-            Dim oExcel As New Microsoft.Office.Interop.Excel.Application
-            oExcel.Application.Visible = True
-            Dim oBooks As Microsoft.Office.Interop.Excel.Workbook = oExcel.Workbooks.Add
-            Dim oSheet As Microsoft.Office.Interop.Excel.Worksheet = CType(oBooks.Sheets(1), Microsoft.Office.Interop.Excel.Worksheet)
-            oSheet.Cells(1, 1) = "     SisCCoH - Sistema para Cálculos de Componentes Hidráulicos"
-            oSheet.Range(oSheet.Cells(1, 1), oSheet.Cells(1, 7)).Merge()
-            oSheet.Cells(2, 1) = "Estruturas Hidráulicas - Bueiros"
-            oSheet.Range(oSheet.Cells(2, 1), oSheet.Cells(2, 7)).Merge()
-            ' Grid row k goes to sheet row k + 3: merged title rows across columns 1 to 7,
-            ' captions in column 1 (merged through column 6) and values in column 7.
-            Dim k As Integer
-            For k = 0 To GridRelatorioDados.Rows.Count - 1
-                If TypeOf GridRelatorioDados.Rows(k).Cells(0) Is HMergedCell Then
-                    oSheet.Cells(k + 3, 1) = GridRelatorioDados(0, k).Value
-                    oSheet.Range(oSheet.Cells(k + 3, 1), oSheet.Cells(k + 3, 7)).Merge()
-                Else
-                    oSheet.Cells(k + 3, 1) = GridRelatorioDados(0, k).Value
-                    oSheet.Range(oSheet.Cells(k + 3, 1), oSheet.Cells(k + 3, 6)).Merge()
-                    oSheet.Cells(k + 3, 7) = GridRelatorioDados(1, k).Value
-                End If
-            Next
-            oSheet = Nothing
-            oBooks = Nothing
-            oExcel = Nothing
-        End If
-
+        Exportar_relatorio(GridRelatorioDados, "Estruturas Hidráulicas - Bueiros")
     End Sub
 
 End Class

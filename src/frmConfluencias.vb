@@ -87,7 +87,6 @@ Friend Class frmConfluencias
     End Sub
 
     Sub Relatorio_confluencias()
-        Dim titulos() As Integer = {0, 7, 8}
         Dim entradas() As Label = {lblVazaoPrincipal, lblVazaoLateral, lblLargura, lblDeclividade, lblCoefRugosidade, lblAnguloJuncao}
         Dim valores() As TextBox = {txtVazaoPrincipal, txtVazaoLateral, txtLargura, txtDeclividade, txtCoefRugosidade, txtAnguloJuncao}
         Dim resultados() As Label = {lblProfJusante, lblVelocidade, lblFroude, lblProfCritica, lblRelacao, lblProfMontante}
@@ -99,46 +98,19 @@ Friend Class frmConfluencias
             .SelectionForeColor = Color.Black
         End With
         GridRelatorioDados.Rows.Clear()
-        GridRelatorioDados.Rows.Add(15)
-        For Each r As Integer In titulos
-            For i As Integer = 0 To 1
-                GridRelatorioDados.Rows(r).Cells(i) = New HMergedCell
-                With CType(GridRelatorioDados.Rows(r).Cells(i), HMergedCell)
-                    .LeftColumn = 0
-                    .RightColumn = 1
-                End With
-            Next
-        Next
-        GridRelatorioDados(0, 0).Value = "Dados de Entrada"
-        GridRelatorioDados(0, 7).Value = "   "
-        GridRelatorioDados(0, 8).Value = "Resultados"
+        Linha_titulo(GridRelatorioDados, "Dados de Entrada")
         For i As Integer = 0 To 5
-            GridRelatorioDados(0, i + 1).Value = entradas(i).Text
-            GridRelatorioDados(1, i + 1).Value = valores(i).Text
-            GridRelatorioDados(0, i + 9).Value = resultados(i).Text
-            GridRelatorioDados(1, i + 9).Value = respostas(i).Text
+            GridRelatorioDados.Rows.Add(entradas(i).Text, valores(i).Text)
+        Next
+        Linha_titulo(GridRelatorioDados, "   ")
+        Linha_titulo(GridRelatorioDados, "Resultados")
+        For i As Integer = 0 To 5
+            GridRelatorioDados.Rows.Add(resultados(i).Text, respostas(i).Text)
         Next
     End Sub
 
     Private Sub exportarExcel()
-        Dim msgResult As DialogResult
-        msgResult = MessageBox.Show("Deseja exportar o relatório para uma planilha do Excel?", "Aviso!", MessageBoxButtons.YesNo, MessageBoxIcon.Information)
-        If msgResult = Windows.Forms.DialogResult.Yes Then
-            Dim appExcel As New Excel.Application
-            appExcel.Application.Visible = True
-            Dim wb As Excel.Workbook = appExcel.Workbooks.Add
-            Dim plan As Excel.Worksheet = wb.Sheets(1)
-
-            plan.Cells(1, 1) = "     SisCCoH - Sistema para Cálculos de Componentes Hidráulicos"
-            plan.Cells(2, 1) = "                                              Singularidades - Confluência de Canais                                              "
-            plan.Range(plan.Cells(3, 1), plan.Cells(3, 7)).Merge()
-            ' The report grid's rows follow from row 4: captions in columns 1 to 6, values in 7.
-            For i As Integer = 0 To GridRelatorioDados.Rows.Count - 1
-                plan.Cells(i + 4, 1) = GridRelatorioDados(0, i).Value
-                plan.Range(plan.Cells(i + 4, 1), plan.Cells(i + 4, 6)).Merge()
-                plan.Cells(i + 4, 7) = GridRelatorioDados(1, i).Value
-            Next
-        End If
+        Exportar_relatorio(GridRelatorioDados, "Singularidades - Confluência de Canais")
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick

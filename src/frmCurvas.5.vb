@@ -344,23 +344,6 @@ Partial Public Class frmCurvas
     End Sub
 
     Private Sub exportarExcel()
-        Dim resp As DialogResult
-        resp = MessageBox.Show("Deseja exportar o relatório para uma planilha do Excel?", "Aviso!", MessageBoxButtons.YesNo, MessageBoxIcon.Information)
-        If resp = Windows.Forms.DialogResult.Yes Then
-            Dim oExcel As New Excel.Application
-            oExcel.Application.Visible = True
-            Dim oBooks As Excel.Workbook = oExcel.Workbooks.Add
-            Dim oSheet As Excel.Worksheet = oBooks.Sheets(1)
-
-            oSheet.Cells(1, 1) = "     SisCCoH - Sistema para Cálculos de Componentes Hidráulicos"
-            oSheet.Cells(2, 1) = "                                                  Singularidades - Curvas em Canais                                                  "
-            oSheet.Range(oSheet.Cells(3, 1), oSheet.Cells(3, 7)).Merge()
-            ' The report grid's rows follow from row 4: captions in columns 1 to 6, values in 7.
-            For i As Integer = 0 To GridRelatorioDados.Rows.Count - 1
-                oSheet.Cells(i + 4, 1) = GridRelatorioDados.Item(0, i).Value
-                oSheet.Range(oSheet.Cells(i + 4, 1), oSheet.Cells(i + 4, 6)).Merge()
-                oSheet.Cells(i + 4, 7) = GridRelatorioDados.Item(1, i).Value
-            Next
-        End If
+        Exportar_relatorio(GridRelatorioDados, "Singularidades - Curvas em Canais")
     End Sub
 End Class

@@ -106,44 +106,19 @@ Partial Friend Class frmMaxEf
     Sub Relatório()
         Dim entradas() As Control = {lblme_variável1, txtme_variável1, lblme_variável2, txtme_variável2, lblme_variável3, txtme_variável3, lblme_variável4, txtme_variável4}
         GridRelatorioDados.Rows.Clear()
-        TítuloRelatório("Dados de Entrada")
+        Linha_titulo(GridRelatorioDados, "Dados de Entrada")
         For I As Integer = 0 To IIf(K = 2, 3, 2)
             GridRelatorioDados.Rows.Add(entradas(2 * I).Text, entradas(2 * I + 1).Text)
         Next
-        TítuloRelatório("")
-        TítuloRelatório("Resultados")
+        Linha_titulo(GridRelatorioDados, "")
+        Linha_titulo(GridRelatorioDados, "Resultados")
         For I As Integer = 0 To 7
             GridRelatorioDados.Rows.Add(lblme_resultados(I).Text, lblme_valores(I).Text)
         Next
     End Sub
 
-    Private Sub TítuloRelatório(ByVal Texto As String)
-        Dim linha As Integer = GridRelatorioDados.Rows.Add()
-        For I As Integer = 0 To 1
-            GridRelatorioDados.Rows(linha).Cells(I) = New HMergedCell With {.LeftColumn = 0, .RightColumn = 1}
-        Next
-        GridRelatorioDados(0, linha).Value = Texto
-    End Sub
-
     Private Sub exportarExcel()
-        If MessageBox.Show("Deseja exportar o relatório para uma planilha do Excel?", "Aviso!", MessageBoxButtons.YesNo, MessageBoxIcon.Information) = System.Windows.Forms.DialogResult.Yes Then
-            Dim oExcel As New Excel.Application
-            oExcel.Application.Visible = True
-            Dim oBooks As Excel.Workbook = oExcel.Workbooks.Add
-            Dim oSheet As Excel.Worksheet = oBooks.Sheets.Item(1)
-            oSheet.Cells(1, 1) = "SisCCoH - Sistema para Cálculos de Componentes Hidráulicos"
-            oSheet.Cells(2, 1) = "Escoamento Livre - Máxima Eficiência"
-            For I As Integer = 0 To GridRelatorioDados.Rows.Count - 1
-                oSheet.Cells(I + 4, 1) = GridRelatorioDados(0, I).Value
-                If TypeOf GridRelatorioDados(1, I) Is HMergedCell Then
-                    oSheet.Range(oSheet.Cells(I + 4, 1), oSheet.Cells(I + 4, 8)).Merge()
-                Else
-                    oSheet.Range(oSheet.Cells(I + 4, 1), oSheet.Cells(I + 4, 6)).Merge()
-                    oSheet.Cells(I + 4, 7) = GridRelatorioDados(1, I).Value
-                    oSheet.Range(oSheet.Cells(I + 4, 7), oSheet.Cells(I + 4, 8)).Merge()
-                End If
-            Next
-        End If
+        Exportar_relatorio(GridRelatorioDados, "Escoamento Livre - Máxima Eficiência")
     End Sub
 
     Private Sub cmdExcel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdExcel.Click

@@ -125,14 +125,14 @@ Friend Class frmNappeFlow
         End With
         GridRelatorioDados.Rows.Clear()
 
-        Linha_titulo("Dados de Entrada")
+        Linha_titulo(GridRelatorioDados, "Dados de Entrada")
         GridRelatorioDados.Rows.Add(lblVazao_nappe.Text, txtVazao_nappe.Text)
         GridRelatorioDados.Rows.Add(lblLargura_nappe.Text, txtLargura_nappe.Text)
         GridRelatorioDados.Rows.Add(lblAltura_nappe.Text, txtAltura_nappe.Text)
         GridRelatorioDados.Rows.Add(lblComprimento_nappe.Text, txtComprimento_nappe.Text)
         GridRelatorioDados.Rows.Add(lblAltura_total_nappe.Text, txtAltura_total_nappe.Text)
-        Linha_titulo("   ")
-        Linha_titulo("Resultados")
+        Linha_titulo(GridRelatorioDados, "   ")
+        Linha_titulo(GridRelatorioDados, "Resultados")
         GridRelatorioDados.Rows.Add(lblNumero_degraus.Text, lblNumero_degraus_resp.Text)
         GridRelatorioDados.Rows.Add(lblNumero_quedas.Text, lblNumero_de_quedas_resp.Text)
         GridRelatorioDados.Rows.Add(lblComprimento_de_queda.Text, lblComprimento_de_queda_resp.Text)
@@ -145,30 +145,8 @@ Friend Class frmNappeFlow
 
     End Sub
 
-    Sub Linha_titulo(ByVal titulo As String)
-        'Linha de título ocupando as duas colunas
-        Dim linha As Integer = GridRelatorioDados.Rows.Add()
-        For i As Integer = 0 To 1
-            GridRelatorioDados.Rows(linha).Cells(i) = New HMergedCell With {.LeftColumn = 0, .RightColumn = 1}
-        Next i
-        GridRelatorioDados(0, linha).Value = titulo
-    End Sub
-
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        'Exportação do relatório para o Excel
-        If MessageBox.Show("Deseja exportar o relatório para uma planilha do Excel?", "Aviso!", MessageBoxButtons.YesNo, MessageBoxIcon.Asterisk) = Windows.Forms.DialogResult.Yes Then
-            Dim appExcel As New Excel.Application
-            appExcel.Application.Visible = True
-            Dim plan As Excel.Worksheet = appExcel.Workbooks.Add.Sheets(1)
-            plan.Cells(1, 1) = "     SisCCoH - Sistema para Cálculos de Componentes Hidráulicos"
-            plan.Cells(2, 1) = "Escoamento em Degraus - Regime Nappe Flow"
-            For Each linha As DataGridViewRow In GridRelatorioDados.Rows
-                plan.Cells(linha.Index + 4, 1) = linha.Cells(0).Value
-                plan.Range(plan.Cells(linha.Index + 4, 1), plan.Cells(linha.Index + 4, 6)).Merge()
-                plan.Cells(linha.Index + 4, 7) = linha.Cells(1).Value
-            Next
-            GC.Collect()
-        End If
+        Exportar_relatorio(GridRelatorioDados, "Escoamento em Degraus - Regime Nappe Flow")
     End Sub
 
     Private Sub SSTabNappe_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SSTabNappe.SelectedIndexChanged

@@ -124,13 +124,13 @@ Friend Class frmRegimeEscoamento
         End With
         GridRelatorioDados.Rows.Clear()
 
-        Linha_titulo("Dados de Entrada")
+        Linha_titulo(GridRelatorioDados, "Dados de Entrada")
         GridRelatorioDados.Rows.Add(lblVazao_regime.Text, txtVazao_regime.Text)
         GridRelatorioDados.Rows.Add(lblLargura_regime.Text, txtLargura_regime.Text)
         GridRelatorioDados.Rows.Add(lblAltura_regime.Text, txtAltura_regime.Text)
         GridRelatorioDados.Rows.Add(lblComprimento_regime.Text, txtComprimento_regime.Text)
-        Linha_titulo("   ")
-        Linha_titulo("Resultados")
+        Linha_titulo(GridRelatorioDados, "   ")
+        Linha_titulo(GridRelatorioDados, "Resultados")
         GridRelatorioDados.Rows.Add(lblAngulo.Text, lblAngulo_resp.Text)
         GridRelatorioDados.Rows.Add(lblProfundidade_critica.Text, lblProfundidade_critica_resp.Text)
         GridRelatorioDados.Rows.Add(lblAltura_relativa.Text, lblAltura_relativa_resp.Text)
@@ -141,30 +141,8 @@ Friend Class frmRegimeEscoamento
 
     End Sub
 
-    Sub Linha_titulo(ByVal titulo As String)
-        'Linha de título ocupando as duas colunas
-        Dim linha As Integer = GridRelatorioDados.Rows.Add()
-        For i As Integer = 0 To 1
-            GridRelatorioDados.Rows(linha).Cells(i) = New HMergedCell With {.LeftColumn = 0, .RightColumn = 1}
-        Next i
-        GridRelatorioDados(0, linha).Value = titulo
-    End Sub
-
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        'Exportação do relatório para o Excel
-        If MessageBox.Show("Deseja exportar o relatório para uma planilha do Excel?", "Aviso!", MessageBoxButtons.YesNo, MessageBoxIcon.Asterisk) = Windows.Forms.DialogResult.Yes Then
-            Dim appExcel As New Excel.Application
-            appExcel.Application.Visible = True
-            Dim plan As Excel.Worksheet = appExcel.Workbooks.Add.Sheets(1)
-            plan.Cells(1, 1) = "     SisCCoH - Sistema para Cálculos de Componentes Hidráulicos"
-            plan.Cells(2, 1) = "Escoamento em Degraus - Regime de Escoamento"
-            For Each linha As DataGridViewRow In GridRelatorioDados.Rows
-                plan.Cells(linha.Index + 4, 1) = linha.Cells(0).Value
-                plan.Range(plan.Cells(linha.Index + 4, 1), plan.Cells(linha.Index + 4, 6)).Merge()
-                plan.Cells(linha.Index + 4, 7) = linha.Cells(1).Value
-            Next
-            GC.Collect()
-        End If
+        Exportar_relatorio(GridRelatorioDados, "Escoamento em Degraus - Regime de Escoamento")
     End Sub
 
     Private Sub SSTabRegime_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SSTabRegime.SelectedIndexChanged

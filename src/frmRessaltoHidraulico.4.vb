@@ -341,41 +341,15 @@ Partial Friend Class frmRessaltoHidraulico
 
     'Uma linha do relatório; sem valor, é um título que ocupa as duas colunas
     Private Sub LinhaRelatorio(ByVal texto As String, Optional ByVal valor As String = Nothing)
-        Dim i As Integer = GridRelatorioDados.Rows.Add(texto, valor)
         If valor Is Nothing Then
-            For c As Integer = 0 To 1
-                GridRelatorioDados.Rows(i).Cells(c) = New HMergedCell With {.LeftColumn = 0, .RightColumn = 1}
-            Next
-            GridRelatorioDados.Item(0, i).Value = texto
+            Linha_titulo(GridRelatorioDados, texto)
+        Else
+            GridRelatorioDados.Rows.Add(texto, valor)
         End If
     End Sub
 
     Private Sub exportarExcel()
-        Dim msgResult As DialogResult
-        msgResult = MessageBox.Show("Deseja exportar o relatório para uma planilha do Excel?", "Aviso!", MessageBoxButtons.YesNo, MessageBoxIcon.Asterisk)
-        If msgResult = Windows.Forms.DialogResult.Yes Then
-            Dim appExcel As New Excel.Application
-            appExcel.Application.Visible = True
-            Dim wb As Excel.Workbook = appExcel.Workbooks.Add
-            Dim plan As Excel.Worksheet = wb.Sheets(1)
-            Dim linha As Integer = 3
-
-            plan.Cells(1, 1) = "     SisCCoH - Sistema para Cálculos de Componentes Hidráulicos"
-            plan.Cells(2, 1) = "     Ressalto Hidráulico - Caracterização"
-            For Each row As DataGridViewRow In GridRelatorioDados.Rows
-                linha = linha + 1
-                For Each cell As DataGridViewCell In row.Cells
-                    If cell.Value IsNot Nothing Then plan.Cells(linha, cell.ColumnIndex + 1) = CStr(cell.Value)
-                Next
-            Next
-
-            plan = Nothing
-            wb = Nothing
-            appExcel = Nothing
-        Else
-            Exit Sub
-        End If
-        GC.Collect()
+        Exportar_relatorio(GridRelatorioDados, "Ressalto Hidráulico - Caracterização")
     End Sub
 
 #End Region

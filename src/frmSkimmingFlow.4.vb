@@ -155,12 +155,12 @@ Partial Friend Class frmSkimmingFlow
                                     lblkResp, lblLaResp, lblYaResp, lblVelocidadeInicioAeracaoResp}
         Dim i As Integer
 
-        TituloRelatorio("Dados de Entrada")
+        Linha_titulo(GridRelatorioDados, "Dados de Entrada")
         For i = 0 To 4
             GridRelatorioDados.Rows.Add(titulos(i).Text, entradas(i).Text)
         Next i
-        TituloRelatorio("   ")
-        TituloRelatorio("Resultados")
+        Linha_titulo(GridRelatorioDados, "   ")
+        Linha_titulo(GridRelatorioDados, "Resultados")
         GridRelatorioDados.Rows.Add("Classificação", Classificação)
         For i = 0 To rotulos.Length - 1
             GridRelatorioDados.Rows.Add(rotulos(i).Text, respostas(i).Text)
@@ -168,18 +168,6 @@ Partial Friend Class frmSkimmingFlow
         GridRelatorioDados.Rows.Add(lblcondicaoProjeto.Text, "")
         GridRelatorioDados.Columns(1).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
 
-    End Sub
-
-    Private Sub TituloRelatorio(ByVal titulo As String)
-        Dim linha As Integer = GridRelatorioDados.Rows.Add()
-        Dim newCell As HMergedCell
-        For i As Integer = 0 To 1
-            GridRelatorioDados.Rows(linha).Cells(i) = New HMergedCell
-            newCell = CType(GridRelatorioDados.Rows(linha).Cells(i), HMergedCell)
-            newCell.LeftColumn = 0
-            newCell.RightColumn = 1
-        Next i
-        GridRelatorioDados(0, linha).Value = titulo
     End Sub
 
 #Region "Salvar Como..."
@@ -192,42 +180,7 @@ Partial Friend Class frmSkimmingFlow
 #End Region
 
     Private Sub exportarExcel()
-
-        Dim msgResult As DialogResult
-        msgResult = MessageBox.Show("Deseja exportar o relatório para uma planilha do Excel?", "Aviso!", MessageBoxButtons.YesNo, MessageBoxIcon.Asterisk)
-        If msgResult = Windows.Forms.DialogResult.Yes Then
-
-            Dim appExcel As New Excel.Application
-            appExcel.Application.Visible = True
-            Dim wb As Excel.Workbook
-            wb = appExcel.Workbooks.Add
-            Dim plan As Excel.Worksheet
-            plan = wb.Sheets(1)
-
-            plan.Cells(1, 1) = "     SisCCoH - Sistema para Cálculos de Componentes Hidráulicos"
-            plan.Cells(2, 1) = "                                    Escoamentos em Degraus - Regime Skimming Flow                                    "
-            plan.Range(plan.Cells(3, 1), plan.Cells(3, 7)).Merge()
-
-            'Cópia das linhas do relatório
-            Dim i As Integer
-            For i = 0 To GridRelatorioDados.Rows.Count - 1
-                plan.Cells(i + 4, 1) = GridRelatorioDados(0, i).Value
-                plan.Range(plan.Cells(i + 4, 1), plan.Cells(i + 4, 6)).Merge()
-                plan.Cells(i + 4, 7) = GridRelatorioDados(1, i).Value
-            Next i
-
-            plan = Nothing
-            wb = Nothing
-            appExcel = Nothing
-
-        Else
-
-            Exit Sub
-
-        End If
-
-        GC.Collect()
-
+        Exportar_relatorio(GridRelatorioDados, "Escoamentos em Degraus - Regime Skimming Flow")
     End Sub
 
     Private Sub cmdExcel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdExcel.Click

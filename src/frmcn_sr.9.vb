@@ -9,43 +9,7 @@ Partial Friend Class frmcn_sr
     'Esta rotina exporta o relatório (dados de entrada, resultados e quantitativos) para o Excel
 
     Private Sub exportarExcel()
-
-        Dim resp As DialogResult
-        Dim i, linha As Integer
-
-        resp = MessageBox.Show("Deseja exportar o relatório para uma planilha do Excel?", "Aviso!", MessageBoxButtons.YesNo, MessageBoxIcon.Information)
-
-        If resp = Windows.Forms.DialogResult.Yes Then
-
-            Dim xlobjeto As New Microsoft.Office.Interop.Excel.Application()
-            xlobjeto.Application.Visible = True
-            Dim xllivro As Microsoft.Office.Interop.Excel.Workbook = xlobjeto.Workbooks.Add
-            Dim xlplanilha As Microsoft.Office.Interop.Excel.Worksheet = xllivro.Sheets(1)
-
-            xlplanilha.Cells(1, 1) = "     SisCCoH - Sistema para Cálculos de Componentes Hidráulicos"
-            xlplanilha.Cells(2, 1) = "                         Escoamento Livre - Seções Regulares - Uniforme"
-            xlplanilha.Range(xlplanilha.Cells(3, 1), xlplanilha.Cells(3, 7)).Merge()
-
-            ' The rows follow the report grid: its merged rows (titles and blanks) span A:G, the
-            ' others hold the caption in A:F and the value in G.
-            For i = 0 To GridRelatorioDados.Rows.Count - 1
-                linha = i + 4
-                If TypeOf GridRelatorioDados.Rows(i).Cells(0) Is HMergedCell Then
-                    xlplanilha.Cells(linha, 1) = GridRelatorioDados(0, i).Value
-                    xlplanilha.Range(xlplanilha.Cells(linha, 1), xlplanilha.Cells(linha, 7)).Merge()
-                Else
-                    xlplanilha.Cells(linha, 1) = GridRelatorioDados(0, i).Value
-                    xlplanilha.Range(xlplanilha.Cells(linha, 1), xlplanilha.Cells(linha, 6)).Merge()
-                    xlplanilha.Cells(linha, 7) = GridRelatorioDados(1, i).Value
-                End If
-            Next i
-
-            xlplanilha = Nothing
-            xllivro = Nothing
-            xlobjeto = Nothing
-
-        End If
-
+        Exportar_relatorio(GridRelatorioDados, "Escoamento Livre - Seções Regulares - Uniforme")
     End Sub
 
 #End Region
