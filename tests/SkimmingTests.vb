@@ -9,7 +9,7 @@ Public Class SkimmingTests
     End Sub
 
     <Fact>
-    Public Sub IssueExample_CalcularOk_ShowsResultsReportAndExports()
+    Public Sub CalcularOk_ShowsResultsReportAndExports()
         Dim f = App.frmSkimmingFlow
         f.Show()
         Ui.Answer()
