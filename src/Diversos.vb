@@ -90,6 +90,18 @@ Module Diversos
         End If
     End Sub
 
+    'Abre um documento ou endereço com o programa associado. No Mono/Linux Process.Start(Endereço) falha,
+    'e o xdg-open da área de trabalho faz esse papel; um arquivo que não existe dá erro, como no Windows.
+    Sub AbreDocumento(ByVal Endereço As String)
+        If Environment.OSVersion.Platform <> PlatformID.Unix Then
+            System.Diagnostics.Process.Start(Endereço)
+        ElseIf Endereço.Contains("://") OrElse IO.File.Exists(Endereço) Then
+            System.Diagnostics.Process.Start("xdg-open", """" & Endereço.Replace("\", "/") & """")
+        Else
+            Throw New IO.FileNotFoundException("Arquivo não encontrado.", Endereço)
+        End If
+    End Sub
+
     Sub Imprime(ByRef P As Object, ByVal Texto As String, ByVal Coluna As Short, ByVal Justificação As String, ByVal TotColunas As Short, ByVal X As Single, ByVal Y As Single)
 
         Dim Resposta As Short

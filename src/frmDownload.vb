@@ -3,11 +3,11 @@ Public Class frmDownload
     Private Sub lblpimenta_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblpimenta.Click
         ' Opens in the default browser. The address is separate from the label text, so change
         ' both together.
-        System.Diagnostics.Process.Start("http://www.engineering-firm.example/")
+        AbreDocumento("http://www.engineering-firm.example/")
     End Sub
 
     Private Sub lblehr_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblehr.Click
-        System.Diagnostics.Process.Start("http://www.hydraulics-lab.example/")
+        AbreDocumento("http://www.hydraulics-lab.example/")
     End Sub
 
     Private Sub cmdSair_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSair.Click

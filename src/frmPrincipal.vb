@@ -216,12 +216,12 @@ Friend Class frmPrincipal
         strFullFilePath = strPathLocation & "\" & strFileAndLocation
 
         Try
-            ' Process.Start opens the PDF with the viewer associated with its extension; any
-            ' failure, including a missing file or no viewer, lands in the Catch.
-            System.Diagnostics.Process.Start(strFullFilePath)
+            ' AbreDocumento opens the PDF with the viewer associated with its extension; a missing
+            ' file, and on Windows any other failure such as no viewer, lands in the Catch.
+            AbreDocumento(strFullFilePath)
         Catch ex As Exception
             MessageBox.Show("Manual não encontrado. Acesse http://www.consultoria.example/ ou http://www.universidade.example/downloads/ para baixar.", "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            System.Diagnostics.Process.Start("http://www.consultoria.example/")
+            AbreDocumento("http://www.consultoria.example/")
             ' Closing the main window here runs frmPrincipal_FormClosing, which calls End, so a
             ' missing manual also ends the program.
             Me.Close()

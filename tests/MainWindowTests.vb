@@ -47,6 +47,25 @@ Public Class MainWindowTests
         Assert.True(principal.Visible)
     End Sub
 
+    <Fact>
+    Public Sub DownloadLinksOpenThroughTheDesktopOpener()
+        Dim pasta = IO.Path.Combine(IO.Path.GetTempPath(), "SisCCoH-xdg")
+        Dim registro = IO.Path.Combine(pasta, "abertos.txt")
+        IO.Directory.CreateDirectory(pasta)
+        IO.File.Delete(registro)
+        IO.File.WriteAllText(IO.Path.Combine(pasta, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$1"" >> """ & registro & """" & vbLf)
+        Process.Start("chmod", "+x " & IO.Path.Combine(pasta, "xdg-open")).WaitForExit()
+        Environment.SetEnvironmentVariable("PATH", pasta & ":" & Environment.GetEnvironmentVariable("PATH"))
+        Dim janela = App.frmDownload
+        janela.Show()
+        Dim clique = GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance)
+        clique.Invoke(janela.lblpimenta, {EventArgs.Empty})
+        clique.Invoke(janela.lblehr, {EventArgs.Empty})
+        Assert.True(Ui.WaitFor(Function() IO.File.Exists(registro) AndAlso IO.File.ReadAllLines(registro).Length = 2))
+        Assert.Equal({"http://www.engineering-firm.example/", "http://www.hydraulics-lab.example/"}, IO.File.ReadAllLines(registro))
+        janela.Close()
+    End Sub
+
     ''' <summary>Checks the options in turn, presses Ok, and gives the window that opened.</summary>
     Private Shared Function Choose(ByVal chooser As Form, ByVal ok As Button, ByVal ParamArray options() As RadioButton) As String
         chooser.Show()

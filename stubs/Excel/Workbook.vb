@@ -56,7 +56,11 @@ Public Class Workbook
         Try
             Dim temp As String = Path.Combine(Path.GetTempPath(), "SisCCoH-" & Guid.NewGuid().ToString("N") & ".xlsx")
             _book.SaveAs(temp)
-            Process.Start(temp)
+            If Environment.OSVersion.Platform = PlatformID.Unix Then
+                Process.Start("xdg-open", """" & temp & """")
+            Else
+                Process.Start(temp)
+            End If
         Catch
         End Try
     End Sub
