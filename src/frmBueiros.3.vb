@@ -8,7 +8,8 @@ Partial Friend Class frmBueiros
     ''' Rebuilds the input grid for the current opcao_tipo, opcao_material and opcao_condição. The
     ''' fill height and downstream depth the user typed survive the switch. They are read from their
     ''' old boxes before the labels change and written into their new boxes afterwards. Call it
-    ''' again whenever any of the three selections changes.
+    ''' again whenever any of the three selections changes. Apresentacao3 then sets up the loss
+    ''' coefficient controls.
     ''' </summary>
     Sub Apresentacao33()
         txtbueiro1.Focus()
@@ -35,8 +36,7 @@ Partial Friend Class frmBueiros
                         ' carry over as a diameter.
                         txtbueiro5.Text = ""
                     End If
-                    ' This branch never touches the loss coefficient controls, so their enabled
-                    ' state and text stay as the previous call left them.
+                    ' The loss coefficient controls are left to Apresentacao3, called at the end.
                     lbbueiro1.Text = "Vazão afluente (m³/s)"
                     lbbueiro2.Text = "Coeficiente de Manning"
                     lbbueiro3.Text = "Declividade (m/m)"
@@ -294,7 +294,7 @@ Partial Friend Class frmBueiros
                 lbbueiro7.Text = "Altura do aterro (Relação ao emboque) (m)"
                 lbbueiro8.Text = "Profundidade jusante (m)"
                 ' Box shapes take typed coefficients. The list is emptied and disabled, and both
-                ' buttons are enabled. The coefficient text is not cleared.
+                ' buttons are enabled. Apresentacao3, called at the end, clears the coefficients.
                 FraBueiro4.Enabled = True
                 lbltipo1.Enabled = False
                 cbocs_TabCoefCe.Items.Clear()
@@ -405,6 +405,7 @@ Partial Friend Class frmBueiros
             End If              'fim da seçao Manning conhecida (primeiro ou segundo IF)
 
         End If 'fim do material úmido e seco juntamente
+        Apresentacao3(lbbueiro1.Text, lbbueiro2.Text, lbbueiro3.Text, lbbueiro4.Text, lbbueiro5.Text, lbbueiro6.Text, lbbueiro7.Text, lbbueiro8.Text)
     End Sub
 
 End Class

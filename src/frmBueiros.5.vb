@@ -210,7 +210,8 @@ Partial Class frmBueiros
         ' opcao_tipo or opcao_condição outside the handled cases, and any blank required field.
         SSTabBueiros.SelectedIndex = 0
         MessageBox.Show("Entrada incompleta de dados!", "Aviso!", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
-        ' The retry button is disabled whenever validation fails, on both warning paths.
+        ' The retry button is disabled whenever validation fails, on both warning paths, and
+        ' enabled again by a successful run.
         cmdNova_Tentativa_bueiros.Enabled = False
         controleBueiros = 1
         GoTo Fim
@@ -228,7 +229,7 @@ Fim:
         If controleBueiros = 1 Then
             Exit Sub
         ElseIf controleBueiros = 0 Then
-
+            cmdNova_Tentativa_bueiros.Enabled = True
         End If
         ' Bounds and Value are set on every successful run, so a bar left full by an earlier run
         ' starts again from 0.

@@ -20,16 +20,17 @@ Public Class BueirosTests
         f.optTubular_Simples.Checked = True
         f.optConcreto.Checked = True
         f.optSim.Checked = True
-        f.txtCoef_entrada.Text = "0,5"
+        f.cbocs_TabCoefCe.SelectedItem = "'Bolsa' saliente, com ou sem muro e alas"
+        Assert.Equal("0,2", f.txtCoef_entrada.Text)
         f.txtCoef_saida.Text = "1"
-        Calcular(f, "2", "0,015", "0,01", "30", "1", "3", "1,2")
+        Calcular(f, "2,5", "0,013", "0,005", "40", "1,2", "4", "1,5")
         Assert.True(Ui.WaitFor(Function() f.cmdOk.Enabled))
         Ui.Click(f.cmdOk)
         Assert.Equal(1, f.SSTabBueiros.SelectedIndex)
         Assert.Equal("Conduto Forçado", f.lblResposta2_bueiro.Text)
-        Assert.Equal(0.774, Num(f.lblResposta3_bueiro), 3)
-        Assert.Equal(1.674, Num(f.lblResposta4_bueiro), 3)
-        Assert.Equal(2.546, Num(f.lblResposta5_bueiro), 3)
+        Assert.Equal(0.463, Num(f.lblResposta3_bueiro), 3)
+        Assert.Equal(1.763, Num(f.lblResposta4_bueiro), 3)
+        Assert.Equal(2.21, Num(f.lblResposta5_bueiro), 3)
         Ui.Click(f.cmdRelatorio1_bueiro)
         Ui.Click(f.cmdExcel)
         Assert.Equal({"Deseja exportar o relatório para uma planilha do Excel?"}, Ui.Messages)
