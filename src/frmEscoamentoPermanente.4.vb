@@ -75,9 +75,8 @@ Partial Friend Class frmEscoamentoPermanente
                     'Relatório
                     lblcs_resultados22.Text = Q
                     lblcs_resultados33.Text = D
-                    ' Ks is shown in metres after the mm conversion, not as typed. For example,
-                    ' 0.05 mm shows as 5E-05.
-                    lblcs_resultados44.Text = Ks
+                    ' Ks is shown back in mm, as its caption says.
+                    lblcs_resultados44.Text = Ks * 1000
                     lblcs_resultados55.Text = Ni
                     lblcs_resultados66.Text = v
                     lblcs_resultados77.Text = J
@@ -116,7 +115,7 @@ Partial Friend Class frmEscoamentoPermanente
                     'Relatório
                     lblcs_resultados22.Text = Q
                     lblcs_resultados33.Text = v
-                    lblcs_resultados44.Text = Ks
+                    lblcs_resultados44.Text = Ks * 1000
                     lblcs_resultados55.Text = Ni
                     lblcs_resultados66.Text = D
                     lblcs_resultados77.Text = J
@@ -154,7 +153,7 @@ Partial Friend Class frmEscoamentoPermanente
                     'Relatório
                     lblcs_resultados22.Text = D
                     lblcs_resultados33.Text = v
-                    lblcs_resultados44.Text = Ks
+                    lblcs_resultados44.Text = Ks * 1000
                     lblcs_resultados55.Text = Ni
                     lblcs_resultados66.Text = Q
                     lblcs_resultados77.Text = J
@@ -189,7 +188,7 @@ Partial Friend Class frmEscoamentoPermanente
                     'Relatório
                     lblcs_resultados22.Text = D
                     lblcs_resultados33.Text = J
-                    lblcs_resultados44.Text = Ks
+                    lblcs_resultados44.Text = Ks * 1000
                     lblcs_resultados55.Text = Ni
                     lblcs_resultados66.Text = Q
                     lblcs_resultados77.Text = v
@@ -234,7 +233,7 @@ Partial Friend Class frmEscoamentoPermanente
                     'Relatório
                     lblcs_resultados22.Text = Q
                     lblcs_resultados33.Text = J
-                    lblcs_resultados44.Text = Ks
+                    lblcs_resultados44.Text = Ks * 1000
                     lblcs_resultados55.Text = Ni
                     lblcs_resultados66.Text = D
                     lblcs_resultados77.Text = v
@@ -275,7 +274,7 @@ Partial Friend Class frmEscoamentoPermanente
                     'Relatório
                     lblcs_resultados22.Text = v
                     lblcs_resultados33.Text = J
-                    lblcs_resultados44.Text = Ks
+                    lblcs_resultados44.Text = Ks * 1000
                     lblcs_resultados55.Text = Ni
                     lblcs_resultados66.Text = D
                     lblcs_resultados77.Text = Q

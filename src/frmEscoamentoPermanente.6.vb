@@ -92,7 +92,7 @@ Partial Class frmEscoamentoPermanente
                 Case False
                     xlplanilha.Cells(10, 1) = lblcs_resultados1.Text
                     xlplanilha.Range(xlplanilha.Cells(10, 1), xlplanilha.Cells(10, 5)).Merge()
-                    xlplanilha.Cells(10, 7) = lblcs_resultados11.Text
+                    xlplanilha.Cells(10, 6) = lblcs_resultados11.Text
                     xlplanilha.Range(xlplanilha.Cells(10, 6), xlplanilha.Cells(10, 7)).Merge()
                     xlplanilha.Cells(11, 1) = lblcs_resultados2.Text
                     xlplanilha.Range(xlplanilha.Cells(11, 1), xlplanilha.Cells(11, 6)).Merge()
