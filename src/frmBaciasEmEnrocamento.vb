@@ -173,6 +173,8 @@ Public Class frmBaciasEmEnrocamento
 
         GridRelatorioDados.DefaultCellStyle.Font = New System.Drawing.Font("Calibri", 11, FontStyle.Regular)
         GridRelatorioDados.DefaultCellStyle.ForeColor = Color.Black
+        GridRelatorioDados.DefaultCellStyle.SelectionBackColor = Color.White
+        GridRelatorioDados.DefaultCellStyle.SelectionForeColor = Color.Black
         GridRelatorioDados.Rows.Clear()
         For j As Integer = 0 To linhas.GetUpperBound(0)
             If j = 0 Or j = 7 Or j = 8 Then

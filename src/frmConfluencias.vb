@@ -1,5 +1,3 @@
-Imports Excel = Microsoft.Office.Interop.Excel
-
 ''' <summary>
 ''' Confluence of two rectangular channels of equal width: the downstream depth is the normal
 ''' depth of Q3 = Q1 + Q2, and the upstream depth comes from the momentum balance of the junction

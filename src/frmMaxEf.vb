@@ -1,7 +1,3 @@
-#Region "Import(s)"
-Imports Excel = Microsoft.Office.Interop.Excel
-#End Region '"Import(s)"
-
 ''' <summary>
 ''' Máxima Eficiência: the best hydraulic section (R = A/P at its smallest wetted perimeter) that
 ''' carries Q with Manning n on slope S, for the rectangle (b = 2y), the trapezoid with the given
@@ -61,10 +57,10 @@ Partial Friend Class frmMaxEf
     Function Cálculo() As Boolean
         Dim Q, n, S, z, y, b, A, P, T, Rh, V, Fr As Single
         Dim c, r, K0 As Double
-        Q = CSng(Configuração_PV(txtme_variável1.Text))
-        n = CSng(Configuração_PV(txtme_variável2.Text))
-        S = CSng(Configuração_PV(txtme_variável3.Text))
-        If K = 2 Then z = CSng(Configuração_PV(txtme_variável4.Text)) Else z = 1
+        txtme_variável1.Text = Configuração_PV(txtme_variável1.Text) : Q = CSng(txtme_variável1.Text)
+        txtme_variável2.Text = Configuração_PV(txtme_variável2.Text) : n = CSng(txtme_variável2.Text)
+        txtme_variável3.Text = Configuração_PV(txtme_variável3.Text) : S = CSng(txtme_variável3.Text)
+        If K = 2 Then txtme_variável4.Text = Configuração_PV(txtme_variável4.Text) : z = CSng(txtme_variável4.Text) Else z = 1
         K0 = Q * n / Math.Sqrt(S)
         Select Case K
             Case 1 : c = 2 : r = 0.5
@@ -149,7 +145,7 @@ Partial Friend Class frmMaxEf
     Private Sub SSTabme_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles SSTabme.SelectedIndexChanged
         If SSTabme.SelectedIndex <> 0 And cmdOk.Enabled = False Then
             SSTabme.SelectedIndex = 0
-            MessageBox.Show(IIf(K = 0 Or txtme_variável1.Text = "" Or txtme_variável2.Text = "" Or txtme_variável3.Text = "", "Entrada incompleta de dados!", "Clique em Calcular para efetivar os cálculos."), "Aviso!", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            MessageBox.Show(IIf(K = 0 Or txtme_variável1.Text = "" Or txtme_variável2.Text = "" Or txtme_variável3.Text = "" Or (K = 2 And txtme_variável4.Text = ""), "Entrada incompleta de dados!", "Clique em Calcular para efetivar os cálculos."), "Aviso!", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End If
     End Sub
 

@@ -66,6 +66,12 @@ Public Class ControlArray(Of T As Control)
         items(Index) = o
     End Sub
 
+    Default Public ReadOnly Property Item(ByVal Index As Short) As T
+        Get
+            Return items(Index)
+        End Get
+    End Property
+
     Public Sub BeginInit() Implements ISupportInitialize.BeginInit
     End Sub
 
