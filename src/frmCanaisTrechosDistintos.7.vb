@@ -83,8 +83,9 @@ Partial Public Class frmCanaisTrechosDistintos
         ProgressBar1.Value = 0
         controleCanaisDistintos = 0
 
-        'Tabela completa?
+        'Tabela completa e montada com o número de trechos informado?
         If txtProfInicialCanal.Text = "" Or txtLarguraFinalCanal.Text = "" Or numeroTrechos = 0 Then controleCanaisDistintos = 1
+        If Not IsNumeric(txtNumeroTrechos.Text) OrElse CDbl(txtNumeroTrechos.Text) <> numeroTrechos Then controleCanaisDistintos = 1 : cmdMontar.Focus()
         For i = 1 To numeroTrechos
             For Each nome In {"lblVazaoTrecho", "lblLarguraInicialTrecho", "lblAlturaTrecho", "lblEnergiaResidualTrecho", "lblProfFinalTrecho"}
                 If Rotulo(nome, i).Text = "" Then controleCanaisDistintos = 1
@@ -93,6 +94,16 @@ Partial Public Class frmCanaisTrechosDistintos
         If controleCanaisDistintos = 1 Then
             SSTabCanaisDistintos.SelectedIndex = 0
             MessageBox.Show("Entrada incompleta de dados!", "Aviso!", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Exit Sub
+        End If
+
+        'Profundidades e larguras positivas?
+        For i = 1 To numeroTrechos
+            If CDbl(Configuração_PV(Rotulo("lblLarguraInicialTrecho", i).Text)) <= 0 Or CDbl(Configuração_PV(Rotulo("lblProfFinalTrecho", i).Text)) <= 0 Then controleCanaisDistintos = 1
+        Next
+        If controleCanaisDistintos = 1 Or CDbl(Configuração_PV(txtProfInicialCanal.Text)) <= 0 Or CDbl(Configuração_PV(txtLarguraFinalCanal.Text)) <= 0 Then
+            SSTabCanaisDistintos.SelectedIndex = 0
+            MessageBox.Show("Dados incompatíveis para a resolução do problema!", "Aviso!", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Exit Sub
         End If
 
@@ -124,6 +135,11 @@ Partial Public Class frmCanaisTrechosDistintos
         d = vazaoEspecificaUltimoTrecho ^ 2 / (2 * g)
         ReDim [out](3)
         resolve_equacao(a, b, c, d, [out], 0, resp)
+        If resp <= 0 Then 'Sem raiz positiva: Eres abaixo da energia crítica
+            SSTabCanaisDistintos.SelectedIndex = 0
+            MessageBox.Show("Dados incompatíveis para a resolução do problema!", "Aviso!", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Exit Sub
+        End If
         Y_pe = resp
         velocidadeFinal = vazaoEspecificaUltimoTrecho / Y_pe
         numeroFroude = velocidadeFinal / Math.Sqrt(g * Y_pe)

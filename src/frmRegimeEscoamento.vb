@@ -84,6 +84,13 @@ Friend Class frmRegimeEscoamento
         'Ângulo da escada: em radianos para as funções de Escadas, em graus para o usuário
         Dim alfa As Double = Math.Atan(Altura / Comprimento)
         Dim alfa_graus As Double = alfa * 180 / Math.PI
+        'As relações de Escadas valem de 5,7° a 55°
+        If alfa_graus < 5.7 Or alfa_graus > 55 Then
+            Me.SSTabRegime.SelectedIndex = 0
+            MessageBox.Show("O escoamento não ocorre no regime Skimming Flow para os dados fornecidos!", "Aviso!", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            controleRegime = 1
+            Exit Sub
+        End If
         Dim dc As Single = Escadas.Prof_critica_Escadas(Vazao, Largura)
         Dim S_dc As Single = Altura / dc
         Dim Limite As Single = Escadas.Lim_superior_Escadas(alfa)

@@ -51,4 +51,37 @@ Public Class TrechosTests
         f.Close()
     End Sub
 
+    <Fact>
+    Public Sub TabelaNaoMontadaOuDadosIncompativeis_TerminamEmAviso()
+        Dim f = App.frmCanaisTrechosDistintos
+        f.Show()
+        Ui.Answer()
+        f.txtNumeroTrechos.Text = "2"
+        f.txtProfInicialCanal.Text = "0,5"
+        f.txtLarguraFinalCanal.Text = "5"
+        Ui.Click(f.cmdMontar)
+        For i = 0 To 1
+            f.cmboxTrecho.SelectedIndex = i
+            f.txtVazaoEntrada.Text = "10" : f.txtLarguraInicialEntrada.Text = "5" : f.txtAlturaTrechoEntrada.Text = "10"
+            f.txtEnergiaResidualEntrada.Text = "1,0" : f.txtProfFinalEntrada.Text = "0,3"
+            Ui.Click(f.cmdConfirmar)
+        Next
+        ' Número de trechos apagado ou mudado sem Montar Tabela.
+        For Each n In {"", "3"}
+            f.txtNumeroTrechos.Text = n
+            Ui.Click(f.cmdCalcular)
+            Assert.Equal("Entrada incompleta de dados!", Ui.Messages.Last())
+        Next
+        ' Profundidade nula; depois Eres 1,0 abaixo da energia crítica (1,113 m).
+        f.txtNumeroTrechos.Text = "2"
+        For Each y In {"0", "0,5"}
+            f.txtProfInicialCanal.Text = y
+            Ui.Click(f.cmdCalcular)
+            Assert.Equal("Dados incompatíveis para a resolução do problema!", Ui.Messages.Last())
+        Next
+        Assert.Equal(4, Ui.Messages.Count)
+        Assert.False(Ui.WaitFor(Function() f.cmdOk.Enabled, 1.5))
+        f.Close()
+    End Sub
+
 End Class
