@@ -100,6 +100,13 @@ Public Class DegrausTests
         Assert.Equal(9.94, Valor(f.lblAltura_relativa_resp), 2)
         Assert.Equal("Nappe Flow / transição", f.lblRegime_resp.Text)
         Assert.Equal("Nappe Flow / transição", f.GridRelatorioDados(1, f.GridRelatorioDados.RowCount - 2).Value)
+
+        ' 63,4°, beyond the 55° of the relations
+        f.txtVazao_regime.Text = "20"
+        f.txtAltura_regime.Text = "2"
+        Ui.Answer()
+        Ui.Click(f.cmdCalcular_regime)
+        Assert.Equal({"O escoamento não ocorre no regime Skimming Flow para os dados fornecidos!"}, Ui.Messages)
         f.Close()
     End Sub
 
