@@ -193,8 +193,8 @@ Partial Friend Class frmGVariado
             SSTabgv.SelectedIndex = 0
             MessageBox.Show("Entrada de dados incompleta!", "Informação", MessageBoxButtons.OK, MessageBoxIcon.Information)
         ElseIf SSTabgv.SelectedIndex <> 0 And existeErro = True Then
-            ' The result is discarded, but Rotina_erros reassigns existeErro itself. It may also
-            ' rerun cálculo and show another message box.
+            ' The result is discarded: Rotina_erros sets existeErro itself, True on each error path,
+            ' so later clicks stay on tab 0 too. It may also rerun cálculo and show another message.
             Rotina_erros()
             ' Setting index 0 raises this handler again. With index 0 both tests fail, so the
             ' handler does not loop.
@@ -266,6 +266,7 @@ Partial Friend Class frmGVariado
                                 ' After each cálculo the Erro codes route the flow. Codes 1 to 3
                                 ' leave at once, 4 goes to the BT messages, and 5 goes to Erro5.
                                 If Erro = 1 Or Erro = 2 Or Erro = 3 Then
+                                    existeErro = True
                                     Return True
                                 ElseIf Erro = 4 Then
                                     Exit Select
@@ -304,6 +305,7 @@ Partial Friend Class frmGVariado
                                 cálculo()
 
                                 If Erro = 1 Or Erro = 2 Or Erro = 3 Then
+                                    existeErro = True
                                     Return True
                                 ElseIf Erro = 4 Then
                                     Exit Select
@@ -319,6 +321,7 @@ Partial Friend Class frmGVariado
                                 cálculo()
 
                                 If Erro = 1 Or Erro = 2 Or Erro = 3 Then
+                                    existeErro = True
                                     Return True
                                 End If
 

@@ -30,7 +30,8 @@ Partial Friend Class frmRessaltoHidraulico
     Private Sub Secao(ByVal n As Short, ByVal legenda2 As String, ByVal legenda4 As String)
         opcao = n
         chkInclinacao_ressalto.Enabled = (n = 1)
-        If n <> 1 Then chkInclinacao_ressalto.Checked = False
+        'Desmarcar por código não dispara CheckStateChanged no Mono: zera-se cheque aqui também
+        If n <> 1 Then chkInclinacao_ressalto.Checked = False : cheque = 0
         Apresentacao3("Vazão - Q (m³/s)", legenda2, ProfundidadeConhecida(), legenda4)
         Resultados()
         txtRessalto1.Text = Nothing : txtRessalto2.Text = Nothing : txtRessalto3.Text = Nothing : txtRessalto4.Text = Nothing
@@ -80,7 +81,7 @@ Partial Friend Class frmRessaltoHidraulico
     End Sub
 
     Private Sub cmdInformacao_declividade_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdInformacao_declividade.Click
-        MessageBox.Show("Ressalto em canal retangular com fundo inclinado (I ≠ 0): Y2/Y1 = ½·(√(1 + 8·Γ·Fr1²) − 1), com Γ = 10^(0,027·θ) e θ = arctg(I) em graus." & vbCrLf & vbCrLf & _
+        MessageBox.Show("Ressalto em canal retangular com fundo inclinado (I ≠ 0): Y2/Y1 = ½·(√(1 + 8·Γ²·Fr1²) − 1), com Γ = 10^(0,027·θ) e θ = arctg(I) em graus." & vbCrLf & vbCrLf & _
                         "RAJARATNAM, N. Hydraulic jumps. In: CHOW, V. T. (Ed.). Advances in Hydroscience, v. 4. New York: Academic Press, 1967. p. 197-280.", "Informação!", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
@@ -165,12 +166,70 @@ Partial Friend Class frmRessaltoHidraulico
         Return (3.141592654 + 2 * Math.Atan(x / Math.Sqrt(-x * x + 1))) * 180 / 3.141592654
     End Function
 
-    'Bisseção: raiz de f entre lo e hi (f muda de sinal no intervalo)
-    Private Function Bissecao(ByVal f As Func(Of Double, Double), ByVal lo As Double, ByVal hi As Double) As Double
-        Dim meio As Double, positivo As Boolean = f(lo) > 0
+    'Dados do cálculo, lidos pelas funções da profundidade y abaixo (Calculo_ressalto os atribui)
+    Const g As Double = 9.81
+    Dim Q, L, z, Gama As Double
+
+    Private Function Area(ByVal y As Double) As Double
+        Select Case opcao
+            Case 1 : Return Área(L, y, 0, "Retangular")
+            Case 2 : Return Área(L, y, z, "Trapezoidal")
+            Case 3 : Return Área(y, L, 0, "Triangular")
+            Case Else : Return Área(AnguloCircular(y, L), L, 0, "Circular")
+        End Select
+    End Function
+
+    Private Function Topo(ByVal y As Double) As Double
+        Select Case opcao
+            Case 1 : Return L
+            Case 2 : Return Largura_Superficial(L, y, z, "Trapezoidal")
+            Case 3 : Return Largura_Superficial(y, L, 0, "Triangular")
+            Case Else : Return Largura_Superficial(AnguloCircular(y, L), L, 0, "Circular")
+        End Select
+    End Function
+
+    'Momento da área molhada em relação à superfície livre (A·ȳ)
+    Private Function Momento(ByVal y As Double) As Double
+        Dim t As Double
+        Select Case opcao
+            Case 1 : Return L * y ^ 2 / 2
+            Case 2 : Return L * y ^ 2 / 2 + z * y ^ 3 / 3
+            Case 3 : Return L * y ^ 3 / 3
+            Case Else
+                t = AnguloCircular(y, L) * Math.PI / 360
+                Return L ^ 3 / 24 * (3 * Math.Sin(t) - Math.Sin(t) ^ 3 - 3 * t * Math.Cos(t))
+        End Select
+    End Function
+
+    'Força específica Q²/(gA) + A·ȳ
+    Private Function ForcaEspecifica(ByVal y As Double) As Double
+        Return Q ^ 2 / (g * Area(y)) + Momento(y)
+    End Function
+
+    Private Function Fr(ByVal y As Double) As Double
+        Return Froude(Velocidade(Q, Area(y)), Area(y) / Topo(y))
+    End Function
+
+    'Conjugada de y no canal retangular (Rajaratnam: Γ² multiplica Fr², Γ = 1 no fundo horizontal)
+    Private Function Conjugada(ByVal y As Double) As Double
+        Return y / 2 * (Math.Sqrt(1 + 8 * Gama ^ 2 * Fr(y) ^ 2) - 1)
+    End Function
+
+    'Equação da bisseção, nula na raiz: 1 - Fr(y) = alvo; 2 - força específica = alvo; 3 - conjugada = alvo
+    Private Function Equacao(ByVal caso As Short, ByVal y As Double, ByVal alvo As Double) As Double
+        Select Case caso
+            Case 1 : Return Fr(y) - alvo
+            Case 2 : Return ForcaEspecifica(y) - alvo
+            Case Else : Return Conjugada(y) - alvo
+        End Select
+    End Function
+
+    'Bisseção: raiz da equação entre lo e hi (ela muda de sinal no intervalo)
+    Private Function Bissecao(ByVal caso As Short, ByVal alvo As Double, ByVal lo As Double, ByVal hi As Double) As Double
+        Dim meio As Double, positivo As Boolean = Equacao(caso, lo, alvo) > 0
         For i As Integer = 1 To 100
             meio = (lo + hi) / 2
-            If (f(meio) > 0) = positivo Then lo = meio Else hi = meio
+            If (Equacao(caso, meio, alvo) > 0) = positivo Then lo = meio Else hi = meio
         Next
         Return (lo + hi) / 2
     End Function
@@ -184,13 +243,12 @@ Partial Friend Class frmRessaltoHidraulico
     ''' <summary>
     ''' Profundidade conjugada pelo equilíbrio das forças específicas Q²/(gA) + A·ȳ (seção
     ''' retangular horizontal: Y2 = Y1/2·(√(1 + 8Fr1²) − 1) e a inversa; fundo inclinado: Fr1² vezes
-    ''' Γ = 10^(0,027θ), Rajaratnam, 1967), depois U, Fr, Lr = 6,9·(Y2 − Y1), ∆h = E1 − E2 e a
+    ''' Γ², Γ = 10^(0,027θ), Rajaratnam, 1967), depois U, Fr, Lr = 6,9·(Y2 − Y1), ∆h = E1 − E2 e a
     ''' classificação pelo Fr1.
     ''' </summary>
     Sub Calculo_ressalto()
-        Const g As Double = 9.81
         Dim secao As String = {"", "Retangular", "Trapezoidal", "Triangular", "Circular"}(opcao)
-        Dim Q, L, z, yk, Y1, Y2, yc, hi, Mk, Gama, U1, U2, Fr1, Fr2, Lr, dh As Double
+        Dim yk, Y1, Y2, yc, hi, Mk, U1, U2, Fr1, Fr2, Lr, dh As Double
         Dim classe As String
 
         Q = CDbl(txtRessalto1.Text)
@@ -199,38 +257,6 @@ Partial Friend Class frmRessaltoHidraulico
         If opcao = 2 Then z = CDbl(txtRessalto4.Text)
         Gama = 1
         If opcao = 1 And cheque = 1 Then Gama = 10 ^ (0.027 * Math.Atan(CDbl(txtRessalto4.Text)) * 180 / Math.PI)
-
-        Dim Area As Func(Of Double, Double) = Function(y As Double) As Double
-                                                  Select Case opcao
-                                                      Case 1 : Return Área(L, y, 0, secao)
-                                                      Case 2 : Return Área(L, y, z, secao)
-                                                      Case 3 : Return Área(y, L, 0, secao)
-                                                      Case Else : Return Área(AnguloCircular(y, L), L, 0, secao)
-                                                  End Select
-                                              End Function
-        Dim Topo As Func(Of Double, Double) = Function(y As Double) As Double
-                                                  Select Case opcao
-                                                      Case 1 : Return L
-                                                      Case 2 : Return Largura_Superficial(L, y, z, secao)
-                                                      Case 3 : Return Largura_Superficial(y, L, 0, secao)
-                                                      Case Else : Return Largura_Superficial(AnguloCircular(y, L), L, 0, secao)
-                                                  End Select
-                                              End Function
-        'Momento da área molhada em relação à superfície livre (A·ȳ)
-        Dim Momento As Func(Of Double, Double) = Function(y As Double) As Double
-                                                     Dim t As Double
-                                                     Select Case opcao
-                                                         Case 1 : Return L * y ^ 2 / 2
-                                                         Case 2 : Return L * y ^ 2 / 2 + z * y ^ 3 / 3
-                                                         Case 3 : Return L * y ^ 3 / 3
-                                                         Case Else
-                                                             t = AnguloCircular(y, L) * Math.PI / 360
-                                                             Return L ^ 3 / 24 * (3 * Math.Sin(t) - Math.Sin(t) ^ 3 - 3 * t * Math.Cos(t))
-                                                     End Select
-                                                 End Function
-        Dim M As Func(Of Double, Double) = Function(y As Double) Q ^ 2 / (g * Area(y)) + Momento(y)
-        Dim Fr As Func(Of Double, Double) = Function(y As Double) Froude(Velocidade(Q, Area(y)), Area(y) / Topo(y))
-        Dim Conjugada As Func(Of Double, Double) = Function(y As Double) y / 2 * (Math.Sqrt(1 + 8 * Gama * Fr(y) ^ 2) - 1)
 
         'Profundidade crítica (Fr = 1)
         If opcao = 4 Then
@@ -241,7 +267,7 @@ Partial Friend Class frmRessaltoHidraulico
                 hi = 2 * hi
             Loop
         End If
-        yc = Bissecao(Function(y) Fr(y) - 1, hi / 1000, hi)
+        yc = Bissecao(1, 1, hi / 1000, hi)
 
         If opcao1 = 6 Then
             'Y2 desejada: Y1 deve ser supercrítica
@@ -253,9 +279,9 @@ Partial Friend Class frmRessaltoHidraulico
             If opcao = 1 Then
                 Y2 = Conjugada(Y1)
             Else
-                Mk = M(Y1)
+                Mk = ForcaEspecifica(Y1)
                 hi = yc
-                Do While M(hi) < Mk
+                Do While ForcaEspecifica(hi) < Mk
                     If opcao = 4 And hi >= 0.999 * L Then
                         SemRessalto("Dados incompatíveis para a resolução do problema!")
                         Exit Sub
@@ -263,7 +289,7 @@ Partial Friend Class frmRessaltoHidraulico
                     hi = 2 * hi
                     If opcao = 4 And hi > 0.999 * L Then hi = 0.999 * L
                 Loop
-                Y2 = Bissecao(Function(y) M(y) - Mk, yc, hi)
+                Y2 = Bissecao(2, Mk, yc, hi)
             End If
         Else
             'Y1 desejada: Y2 deve ser subcrítica
@@ -275,10 +301,15 @@ Partial Friend Class frmRessaltoHidraulico
             If opcao = 1 And cheque = 0 Then
                 Y1 = Y2 / 2 * (Math.Sqrt(1 + 8 * Fr(Y2) ^ 2) - 1)
             ElseIf opcao = 1 Then
-                Y1 = Bissecao(Function(y) Conjugada(y) - Y2, yc / 1000, yc)
+                'A conjugada decresce de infinito até a de yc: abaixo desta não há Y1 supercrítica
+                If Not Conjugada(yc) < Y2 Then
+                    SemRessalto("Não há ressalto: a profundidade jusante deve superar a conjugada da profundidade crítica.")
+                    Exit Sub
+                End If
+                Y1 = Bissecao(3, Y2, yc / 1000, yc)
             Else
-                Mk = M(Y2)
-                Y1 = Bissecao(Function(y) M(y) - Mk, yc / 1000, yc)
+                Mk = ForcaEspecifica(Y2)
+                Y1 = Bissecao(2, Mk, yc / 1000, yc)
             End If
         End If
 
@@ -320,6 +351,10 @@ Partial Friend Class frmRessaltoHidraulico
         lblClassif_ressalto.Text = "Ressalto " & classe
 
         'Relatório
+        With GridRelatorioDados.DefaultCellStyle
+            .Font = New System.Drawing.Font("Calibri", 11, Drawing.FontStyle.Regular)
+            .ForeColor = Color.Black
+        End With
         GridRelatorioDados.Rows.Clear()
         LinhaRelatorio("Ressalto Hidráulico - Seção " & secao)
         LinhaRelatorio("Dados de entrada")

@@ -37,13 +37,18 @@ Public Class GVariadoTests
     End Sub
 
     <Fact>
-    Public Sub Circulo_ProfundidadeInicialNoDiametro_AvisaSemDesenharNemLiberarOk()
+    Public Sub Circulo_ProfundidadeInicialNoDiametro_AvisaSemDesenharNemAbrirResultados()
         Dim f = App.frmGVariado
         f.Show()
         Ui.Answer()
         Assert.False(Calcula(f, f.optgv_circular, "2", "0,015", "0,001", "2", "2", "0,05"))
         Assert.Contains("Profundidade inicial superior a 99.9% do diâmetro da seção!", Ui.Messages)
         Assert.Equal(0, f.GridRelatorioDados.Rows.Count)
+        For i As Integer = 1 To 2
+            f.SSTabgv.SelectedIndex = 1
+            Ui.WaitFor(Function() False, 0.3)
+            Assert.Equal(0, f.SSTabgv.SelectedIndex)
+        Next
         f.Close()
     End Sub
 

@@ -45,6 +45,18 @@ Public Class RessaltoTests
     End Sub
 
     <Fact>
+    Public Sub RetanguloInclinado_Y2ComGamaAoQuadrado()
+        Dim f = App.frmRessaltoHidraulico
+        f.Show()
+        f.optRetangular_Ressalto.Checked = True
+        f.chkInclinacao_ressalto.CheckState = CheckState.Checked
+        f = Calcula(f.optRetangular_Ressalto, "6", "3", "0,3", "0,1")
+        Assert.True(Ui.WaitFor(Function() f.cmdOk.Enabled, 10))
+        Assert.Equal(2.206, Num(f.lblResposta2_ressalto), 3)
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub Trapezio_Y2PeloEquilibrioDeForcas()
         Dim f = App.frmRessaltoHidraulico
         f = Calcula(f.optTrapezoidal_ressalto, "10", "5", "0,5", "1")
