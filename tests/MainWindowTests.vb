@@ -59,11 +59,14 @@ Public Class MainWindowTests
         Dim janela = App.frmDownload
         janela.Show()
         Dim clique = GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance)
-        clique.Invoke(janela.lblpimenta, {EventArgs.Empty})
-        clique.Invoke(janela.lblehr, {EventArgs.Empty})
-        Assert.True(Ui.WaitFor(Function() IO.File.Exists(registro) AndAlso IO.File.ReadAllLines(registro).Length = 2))
-        Assert.Equal({"http://www.engineering-firm.example/", "http://www.hydraulics-lab.example/"}, IO.File.ReadAllLines(registro))
+        Dim links = {janela.lblpimenta, janela.lblehr}
+        For i = 1 To 2
+            Dim abertos = i
+            clique.Invoke(links(i - 1), {EventArgs.Empty})
+            Ui.WaitFor(Function() IO.File.Exists(registro) AndAlso IO.File.ReadAllLines(registro).Length = abertos)
+        Next
         janela.Close()
+        Assert.Equal({"http://www.engineering-firm.example/", "http://www.hydraulics-lab.example/"}, IO.File.ReadAllLines(registro))
     End Sub
 
     ''' <summary>Checks the options in turn, presses Ok, and gives the window that opened.</summary>
