@@ -4,6 +4,16 @@
 ''' </summary>
 Module Relatorio
 
+    'Estilo das células do relatório: Calibri 11 preto, seleção branca
+    Public Sub Estilo_relatorio(ByVal grade As DataGridView)
+        With grade.DefaultCellStyle
+            .Font = New System.Drawing.Font("Calibri", 11, Drawing.FontStyle.Regular)
+            .ForeColor = Color.Black
+            .SelectionBackColor = Color.White
+            .SelectionForeColor = Color.Black
+        End With
+    End Sub
+
     'Linha de título ocupando as duas colunas
     Public Sub Linha_titulo(ByVal grade As DataGridView, ByVal titulo As String)
         Dim linha As Integer = grade.Rows.Add()

@@ -171,10 +171,7 @@ Public Class frmBaciasEmEnrocamento
             {lblVelocidadeMedia.Text, lblVelocidadeMediaResp.Text}, {lblVelocidadeFundo.Text, lblVelocidadeFundoResp.Text}, {lblCoefTurbulencia.Text, lblCoefTurbulenciaResp.Text}, {lblD50.Text, lblD50Resp.Text},
             {lblD0.Text, lblD0Resp.Text}, {lblD100.Text, lblD100Resp.Text}, {lblEenrocamento.Text, lblEenrocamentoResp.Text}}
 
-        GridRelatorioDados.DefaultCellStyle.Font = New System.Drawing.Font("Calibri", 11, FontStyle.Regular)
-        GridRelatorioDados.DefaultCellStyle.ForeColor = Color.Black
-        GridRelatorioDados.DefaultCellStyle.SelectionBackColor = Color.White
-        GridRelatorioDados.DefaultCellStyle.SelectionForeColor = Color.Black
+        Estilo_relatorio(GridRelatorioDados)
         GridRelatorioDados.Rows.Clear()
         For j As Integer = 0 To linhas.GetUpperBound(0)
             If j = 0 Or j = 7 Or j = 8 Then

@@ -90,11 +90,7 @@ Friend Class frmConfluencias
         Dim resultados() As Label = {lblProfJusante, lblVelocidade, lblFroude, lblProfCritica, lblRelacao, lblProfMontante}
         Dim respostas() As Label = {lblProfJusanteResp, lblVelocidadeResp, lblFroudeResp, lblProfCriticaResp, lblRelacaoResp, lblProfMontanteResp}
 
-        With GridRelatorioDados.DefaultCellStyle
-            .Font = New Font("Calibri", 11, FontStyle.Regular)
-            .SelectionBackColor = Color.White
-            .SelectionForeColor = Color.Black
-        End With
+        Estilo_relatorio(GridRelatorioDados)
         GridRelatorioDados.Rows.Clear()
         Linha_titulo(GridRelatorioDados, "Dados de Entrada")
         For i As Integer = 0 To 5

@@ -123,12 +123,7 @@ Friend Class frmRegimeEscoamento
     '------------------------------------------------
     Sub Relatório_regime()
 
-        With GridRelatorioDados.DefaultCellStyle
-            .Font = New System.Drawing.Font("Calibri", 11, Drawing.FontStyle.Regular)
-            .ForeColor = Color.Black
-            .SelectionBackColor = Color.White
-            .SelectionForeColor = Color.Black
-        End With
+        Estilo_relatorio(GridRelatorioDados)
         GridRelatorioDados.Rows.Clear()
 
         Linha_titulo(GridRelatorioDados, "Dados de Entrada")

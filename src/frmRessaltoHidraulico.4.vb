@@ -351,10 +351,7 @@ Partial Friend Class frmRessaltoHidraulico
         lblClassif_ressalto.Text = "Ressalto " & classe
 
         'Relatório
-        With GridRelatorioDados.DefaultCellStyle
-            .Font = New System.Drawing.Font("Calibri", 11, Drawing.FontStyle.Regular)
-            .ForeColor = Color.Black
-        End With
+        Estilo_relatorio(GridRelatorioDados)
         GridRelatorioDados.Rows.Clear()
         LinhaRelatorio("Ressalto Hidráulico - Seção " & secao)
         LinhaRelatorio("Dados de entrada")
