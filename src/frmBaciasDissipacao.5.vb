@@ -223,7 +223,7 @@ Partial Friend Class frmBaciasDissipacao
             oSheet.Range(oSheet.Cells(11, 1), oSheet.Cells(11, 6)).Merge()
             oSheet.Cells(12, 1) = "Velocidade de entrada (m/s)"
             oSheet.Cells(12, 7) = lblVelocidadeEntradaResp.Text
-            oSheet.Range(oSheet.Cells(13, 1), oSheet.Cells(13, 6)).Merge()
+            oSheet.Range(oSheet.Cells(12, 1), oSheet.Cells(12, 6)).Merge()
             oSheet.Cells(14, 1) = "Profundidade jusante D2 (m)"
             oSheet.Cells(14, 7) = lblResp_Y2_bacias.Text
             oSheet.Range(oSheet.Cells(14, 1), oSheet.Cells(14, 6)).Merge()
