@@ -182,7 +182,7 @@ Module Diversos
         ColFin = CSng(X) + ColunaFin * (P.ScaleWidth - CSng(X)) / TotColunas
         P.CurrentY = CSng(Y)
         P.DrawWidth = 4
-        P.Line(ColIni, P.CurrentY - ColFin, CSng(Y))
+        P.Line(ColIni, P.CurrentY, ColFin, CSng(Y))
         P.DrawWidth = 1
     End Sub
     Sub DesRetangulo(ByRef P As Object, ByRef CseY As Short, ByRef CseX As Short, ByRef CidY As Short, ByRef CidX As Short, ByRef TotCol As Short, ByRef TotLin As Short, ByRef MEsq As Single, ByRef MTop As Single)
@@ -195,7 +195,7 @@ Module Diversos
         Yi = MTop + CSng(CseY) * (P.ScaleHeight - MTop) / TotLin
         Yf = MTop + CSng(CidY) * (P.ScaleHeight - MTop) / TotLin
         P.DrawWidth = 4
-        P.Line(Xi, Yi - Xf, Yf, Vazio)
+        P.Line(Xi, Yi, Xf, Yf, Vazio)
         P.DrawWidth = 1
     End Sub
 
