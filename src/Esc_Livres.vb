@@ -148,9 +148,9 @@ Module Esc_Livres
             For U = 0 To Num Step 1
                 T2 = T2 + (CoefS(U) * A ^ U)
             Next U
-            ' x / |x| reduces each value to +1 or -1. A value of exactly zero gives NaN, the
-            ' product test is then false, and that step is not recorded.
-            If (T1 / Math.Abs(T1)) * (T2 / Math.Abs(T2)) < 0 Then
+            ' x / |x| reduces each value to +1 or -1. A value of exactly zero gives NaN, so a zero
+            ' is recorded only when it lies on the lower end B of the step.
+            If T1 = 0 Or (T1 / Math.Abs(T1)) * (T2 / Math.Abs(T2)) < 0 Then
                 TMP(q) = B
                 TMP(q + 1) = A
                 q = q + 2
@@ -244,7 +244,7 @@ Module Esc_Livres
             Tmp1(X) = TMP(X) + 1
             ' Tmp1 starts one unit away so the loop is entered. It is set equal to TMP when the
             ' Newton step drops below 1e-6 or after 5000 total iterations.
-            While Tmp1(X) <> TMP(X)
+            While Tmp1(X) <> TMP(X) And K <= Limite
 
                 F = 0
                 For k1 = 0 To Num Step 1
@@ -253,7 +253,7 @@ Module Esc_Livres
 
                 'Cálculo da derivada em Xi
                 Fdl = 0
-                For k1 = 0 To Num Step 1
+                For k1 = 1 To Num Step 1
                     Fdl = Fdl + k1 * CoefS(k1) * TMP(X) ^ (k1 - 1)
                 Next
                 'Determinação do Xi+1
@@ -355,9 +355,11 @@ Module Esc_Livres
     Public Function Largura_Superficial(ByVal Variável1 As Object, ByVal variável2 As Object, ByRef Variável3 As Single, ByRef Variável4 As String) As Single
         Dim LS As Single, b As Object, Theta As Double, a As Single, h As Single
         Dim X As Single
-        ' "Retangular" has no case here, so it returns 0. Profundidade_Hidráulica then divides by
-        ' that value.
+        ' Profundidade_Hidráulica divides by the value returned here.
         Select Case Variável4
+            Case Is = "Retangular"
+                b = Variável1
+                LS = b
             Case Is = "Trapezoidal"
                 b = Variável1
                 a = variável2
