@@ -18,13 +18,13 @@ Module SV
     Public Sub IniciarPrograma()
 
         DiretorioAtual = CurDir()
-        ' GetURL must run first; otherwise URL is Nothing and the drive extraction below throws.
+        ' GetURL must run first; otherwise URL is Nothing and PATH_DLL(True) has no folder to move to.
         DiretorioDLL = URL
 
         ' Takes the drive letter before the first colon, e.g. "C" from "C:\Dados". A path without
-        ' a colon throws here.
-        UnidadeAtual = Left(DiretorioAtual, InStr(1, DiretorioAtual, ":", 1) - 1)
-        UnidadeDLL = Left(DiretorioDLL, InStr(1, DiretorioDLL, ":", 1) - 1)
+        ' a colon gives an empty drive.
+        UnidadeAtual = Left(DiretorioAtual, Math.Max(0, InStr(1, DiretorioAtual, ":", 1) - 1))
+        UnidadeDLL = Left(DiretorioDLL, Math.Max(0, InStr(1, DiretorioDLL, ":", 1) - 1))
 
     End Sub
 
