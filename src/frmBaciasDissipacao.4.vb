@@ -290,9 +290,11 @@ Partial Friend Class frmBaciasDissipacao
             Dim QQ, b, Y1, A1, Froude1 As Double
 
             'Dados de Entrada
-            QQ = CSng(txtVazao_Bacias.Text)
-            b = CSng(txtLargura_bacias.Text)
-            Y1 = CSng(txtY1_bacias.Text)
+            If IsNumeric(txtVazao_Bacias.Text) And IsNumeric(txtLargura_bacias.Text) And IsNumeric(txtY1_bacias.Text) Then
+                QQ = CSng(txtVazao_Bacias.Text)
+                b = CSng(txtLargura_bacias.Text)
+                Y1 = CSng(txtY1_bacias.Text)
+            End If
 
             'Cálculos Iniciais
             A1 = b * Y1
@@ -360,7 +362,7 @@ Partial Friend Class frmBaciasDissipacao
         If Froude >= 1.2 And Froude <= 2.5 Then
 
             Tipo_bacia = "USBR Tipo I"
-            Y2 = 2 * Y1
+            Y2 = Prof_conjugada_bacias(Froude, Y1)
             L = 4 * Y2
             drop_Hdelta = Delta_H(Y1, Y2)
             V2 = QQ / (b * Y2)

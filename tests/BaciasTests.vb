@@ -24,6 +24,22 @@ Public Class BaciasTests
     End Sub
 
     <Fact>
+    Public Sub BaciaDissipacao_TipoI_ProfundidadeConjugada()
+        Dim f = App.frmBaciasDissipacao
+        f.Show()
+        f.txtVazao_Bacias.Text = "1"
+        f.txtLargura_bacias.Text = "1"
+        f.txtY1_bacias.Text = "0,3"
+        Ui.Answer()
+        Ui.Click(f.cmdCalcular_bacias)
+        Assert.True(Ui.WaitFor(Function() f.cmdOk.Enabled))
+        Assert.Equal("USBR Tipo I", f.lblResp_Tipo_bacias.Text)
+        Assert.Equal(0.69, CDbl(f.lblResp_Y2_bacias.Text), 2)
+        Assert.Equal(2.75, CDbl(f.lblResp_lL_bacias.Text), 2)
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub BaciaDissipacao_CampoVazio_Recusa()
         Dim f = App.frmBaciasDissipacao
         f.Show()
@@ -32,6 +48,12 @@ Public Class BaciasTests
         Ui.Answer()
         Ui.Click(f.cmdCalcular_bacias)
         Assert.Equal({"Entrada incompleta de dados!"}, Ui.Messages)
+        Assert.False(f.Timer1.Enabled)
+        ' A lone comma passes the key filter but is no number.
+        f.txtVazao_Bacias.Text = ","
+        Ui.Answer()
+        Ui.Click(f.cmdCalcular_bacias)
+        Assert.Equal({"Dados incompatíveis para a resolução do problema!"}, Ui.Messages)
         Assert.False(f.Timer1.Enabled)
         f.Close()
     End Sub
