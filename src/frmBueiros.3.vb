@@ -366,7 +366,7 @@ Partial Friend Class frmBueiros
                 cbocs_TabCoefCe.Items.Clear()
                 cbocs_TabCoefCe.Enabled = False
                 txtCoef_entrada.Enabled = False
-                txtCoef_saida.Enabled = True
+                txtCoef_saida.Enabled = False
                 LabeCe.Enabled = False
                 txtCoef_entrada.Text = ""
                 lblCs.Enabled = False
