@@ -40,6 +40,13 @@ Partial Friend Class frmBueiros
         lblResultado7_bueiro.Text = Resultado_Bueiros7
         cmdVisualizar_bueiro.Focus()
 
+        ' Canal moves the aterro labels onto the places Orifício gives h2 and Conduto Forçado gives
+        ' Hj, so every call puts them back at their designer places first.
+        lblHaterro_bueiros.Location = New System.Drawing.Point(374, 68)
+        lblaterro_bueiros.Location = New System.Drawing.Point(387, 76)
+        lblMaterro_bueiros.Location = New System.Drawing.Point(419, 67)
+        lblH_aterro_bueiro.Location = New System.Drawing.Point(450, 62)
+
         Select Case Funcionamento_bueiro
             Case "Canal"
                 GroupBox6.Enabled = True

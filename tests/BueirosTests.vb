@@ -52,6 +52,12 @@ Public Class BueirosTests
         Assert.Equal(2.758, Num(f.lblResposta7_bueiro), 3)
         ' The report lists the fill height among the inputs.
         Assert.Equal(f.lbbueiro7.Text, f.GridRelatorioDados(0, 7).Value)
+        ' A larger flow turns it into an orifice; h2 must not sit on Hm or on the fill height.
+        Calcular(f, "8")
+        Assert.True(Ui.WaitFor(Function() f.cmdOk.Enabled))
+        Assert.Equal("Orifício", f.lblResposta2_bueiro.Text)
+        Assert.False(f.lblh2_bueiro.Bounds.IntersectsWith(f.lblH_aterro_bueiro.Bounds))
+        Assert.False(f.lblh2_bueiro.Bounds.IntersectsWith(f.lblHm2_bueiros.Bounds))
         f.Close()
     End Sub
 
