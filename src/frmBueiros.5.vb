@@ -13,6 +13,7 @@ Partial Class frmBueiros
         ' skipped.
         controleBueiros = 0
         Dim coef_entr_bueiros, coef_sai_bueiros, bu1, bu2, bu3, bu4, bu5, bu6, bu7, bu8 As Double
+        On Error GoTo Dados_incompativeis
 
         ' With no culvert shape selected, control falls through to the incomplete-data warning.
         If optTubular_Simples.Checked = True Or optTubular_duplo.Checked = True Or optTubular_triplo.Checked = True Or optCelular_simples.Checked = True Or optCelular_duplo.Checked = True Or _
@@ -44,8 +45,8 @@ Partial Class frmBueiros
                                     Else
 
                                         ' CSng throws InvalidCastException on text that is not a
-                                        ' number, such as "abc". That leaves the Sub before either
-                                        ' warning and before controleBueiros is set to 1.
+                                        ' number, such as "abc". The On Error handler then goes to
+                                        ' the incompatible-data warning, which sets controleBueiros to 1.
                                         coef_entr_bueiros = CSng(txtCoef_entrada.Text)
                                         coef_sai_bueiros = CSng(txtCoef_saida.Text)
                                         bu1 = CSng(txtbueiro1.Text)
@@ -76,6 +77,7 @@ Partial Class frmBueiros
 
                                             ' The jump to Fim after the calculation skips both
                                             ' warning blocks, so controleBueiros stays 0.
+                                            On Error GoTo 0
                                             Calculo_bueiros()
                                             GoTo Fim
                                         End If
@@ -108,6 +110,7 @@ Partial Class frmBueiros
                                         If bu1 <= 0 Or bu2 <= 0 Or bu3 <= 0 Or bu4 <= 0 Or bu5 <= 0 Or bu6 <= 0 Then
                                             GoTo Dados_incompativeis
                                         Else
+                                            On Error GoTo 0
                                             Calculo_bueiros()
                                             GoTo Fim
 
@@ -161,6 +164,7 @@ Partial Class frmBueiros
                                         If coef_entr_bueiros <= 0 Or coef_sai_bueiros <= 0 Or bu1 <= 0 Or bu2 <= 0 Or bu3 <= 0 Or bu4 <= 0 Or bu5 <= 0 Or bu6 <= 0 Or bu7 <= 0 Or bu8 <= 0 Then
                                             GoTo Dados_incompativeis
                                         Else
+                                            On Error GoTo 0
                                             Calculo_bueiros()
                                             GoTo Fim
 
@@ -195,6 +199,7 @@ Partial Class frmBueiros
                                         If bu1 <= 0 Or bu2 <= 0 Or bu3 <= 0 Or bu4 <= 0 Or bu5 <= 0 Or bu6 <= 0 Or bu7 <= 0 Then
                                             GoTo Dados_incompativeis
                                         Else
+                                            On Error GoTo 0
                                             Calculo_bueiros()
                                             GoTo Fim
 
@@ -216,8 +221,8 @@ Partial Class frmBueiros
         controleBueiros = 1
         GoTo Fim
 
-' This is reached only through GoTo, when every required value is present but at least one is zero
-' or negative.
+' This is reached through GoTo when every required value is present but at least one is zero
+' or negative, or through On Error when a value cannot be converted to a number.
 Dados_incompativeis:
         SSTabBueiros.SelectedIndex = 0
         MessageBox.Show("Dados incompatíveis para a resolução do problema!", "Aviso!", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)

@@ -71,6 +71,10 @@ Public Class BueirosTests
         Calcular(f, "", "0,015", "0,01", "30", "1", "3")
         Assert.Equal({"Entrada incompleta de dados!"}, Ui.Messages)
         Assert.False(f.cmdOk.Enabled)
+        ' A lone comma passes the key filter but is no number.
+        Calcular(f, ",")
+        Assert.Equal({"Dados incompatíveis para a resolução do problema!"}, Ui.Messages)
+        Assert.False(f.Timer1.Enabled)
         f.Close()
     End Sub
 
