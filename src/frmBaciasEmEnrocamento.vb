@@ -58,6 +58,7 @@ Public Class frmBaciasEmEnrocamento
         Else
             If (eventArgs.KeyChar < "0"c Or eventArgs.KeyChar > "9"c) And Not AscW(eventArgs.KeyChar) = 8 And Not eventArgs.KeyChar = ","c Then eventArgs.KeyChar = ChrW(0)
 
+            Timer1.Enabled = False
             ProgressBar1.Value = 0
             cmdOk.Enabled = False
         End If
@@ -74,12 +75,13 @@ Public Class frmBaciasEmEnrocamento
     Private Sub cboxIT_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboxIT.SelectedIndexChanged
         lblIntensidadeTurbulenciaAdotada.Text = valoresIT(cboxIT.SelectedIndex)
         txtIntensidadeTurbulencia.Text = Strings.Right(valoresIT(cboxIT.SelectedIndex), 4)
+        Timer1.Enabled = False
         ProgressBar1.Value = 0
         cmdOk.Enabled = False
     End Sub
 
     Private Sub rotinaErro()
-        If txtVazaoProjeto.Text = Nothing Or txtLargura.Text = Nothing Or txtProfJusante.Text = Nothing Or txtDensidadeMedia.Text = Nothing Or txtFatorCorrecao.Text = Nothing Or txtIntensidadeTurbulencia.Text = Nothing Then
+        If Not IsNumeric(txtVazaoProjeto.Text) Or Not IsNumeric(txtLargura.Text) Or Not IsNumeric(txtProfJusante.Text) Or Not IsNumeric(txtDensidadeMedia.Text) Or Not IsNumeric(txtFatorCorrecao.Text) Or Not IsNumeric(txtIntensidadeTurbulencia.Text) Then
             MessageBox.Show("Entrada incompleta de dados!", "Aviso!", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
             SSTabBaciasEnrocamento.SelectedIndex = 0
             txtVazaoProjeto.Focus()
@@ -112,6 +114,7 @@ Public Class frmBaciasEmEnrocamento
     Private Sub cmdCalcular_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCalcular.Click
         existeErro = False
         cmdOk.Enabled = False
+        Timer1.Enabled = False
         ProgressBar1.Value = 0
 
         rotinaErro()

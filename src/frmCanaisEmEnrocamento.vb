@@ -23,7 +23,7 @@ Public Class frmCanaisEmEnrocamento
     Private areaMolhada As Double
     Private velocidadeEscoamento As Double
     'atributos para criação do Excel
-    Dim xl As New Microsoft.Office.Interop.Excel.Application()
+    Dim xl As Microsoft.Office.Interop.Excel.Application = Nothing
     Dim xlw As Microsoft.Office.Interop.Excel.Workbook = Nothing
     Dim xsheet As Microsoft.Office.Interop.Excel.Worksheet = Nothing
     Dim xrange As Microsoft.Office.Interop.Excel.Range = Nothing
@@ -130,6 +130,7 @@ Public Class frmCanaisEmEnrocamento
         Else
             If (eventArgs.KeyChar < "0"c Or eventArgs.KeyChar > "9"c) And Not AscW(eventArgs.KeyChar) = 8 And Not eventArgs.KeyChar = ","c Then eventArgs.KeyChar = ChrW(0)
 
+            Timer1.Enabled = False
             ProgressBar1.Value = 0
             cmdOk.Enabled = False
             txtd50Adotado.Text = Nothing
@@ -158,6 +159,7 @@ Public Class frmCanaisEmEnrocamento
         Else
             If (eventArgs.KeyChar < "0"c Or eventArgs.KeyChar > "9"c) And Not AscW(eventArgs.KeyChar) = 8 And Not eventArgs.KeyChar = ","c Then eventArgs.KeyChar = ChrW(0)
 
+            Timer1.Enabled = False
             ProgressBar1.Value = 0
             cmdOk.Enabled = False
             txtd50Adotado.Text = Nothing
@@ -186,6 +188,7 @@ Public Class frmCanaisEmEnrocamento
         Else
             If (eventArgs.KeyChar < "0"c Or eventArgs.KeyChar > "9"c) And Not AscW(eventArgs.KeyChar) = 8 And Not eventArgs.KeyChar = ","c Then eventArgs.KeyChar = ChrW(0)
 
+            Timer1.Enabled = False
             ProgressBar1.Value = 0
             cmdOk.Enabled = False
             txtd50Adotado.Text = Nothing
@@ -214,6 +217,7 @@ Public Class frmCanaisEmEnrocamento
         Else
             If (eventArgs.KeyChar < "0"c Or eventArgs.KeyChar > "9"c) And Not AscW(eventArgs.KeyChar) = 8 And Not eventArgs.KeyChar = ","c Then eventArgs.KeyChar = ChrW(0)
 
+            Timer1.Enabled = False
             ProgressBar1.Value = 0
             cmdOk.Enabled = False
             txtd50Adotado.Text = Nothing
@@ -242,6 +246,7 @@ Public Class frmCanaisEmEnrocamento
         Else
             If (eventArgs.KeyChar < "0"c Or eventArgs.KeyChar > "9"c) And Not AscW(eventArgs.KeyChar) = 8 And Not eventArgs.KeyChar = ","c Then eventArgs.KeyChar = ChrW(0)
 
+            Timer1.Enabled = False
             ProgressBar1.Value = 0
             cmdOk.Enabled = False
             txtd50Adotado.Text = Nothing
@@ -276,14 +281,22 @@ Public Class frmCanaisEmEnrocamento
 
         Else
 
-            ' The text-to-Double assignments below use the current culture, and text that does not
-            ' parse, such as a lone comma, throws. Zero and negative values are rejected so that
+            ' The text-to-Double assignments below use the current culture; text that does not
+            ' parse, such as a lone comma, is rejected first. Zero and negative values are rejected so that
             ' Q/b and the fractional powers stay defined.
             Dim f As Double
             Dim g As Double
             Dim h As Double
             Dim i As Double
             Dim j As Double
+
+            If Not IsNumeric(txtVazaoProjeto.Text) Or Not IsNumeric(txtBaseMenor.Text) Or Not IsNumeric(txtInclinacaoLateral.Text) Or Not IsNumeric(txtDeclividade.Text) Or Not IsNumeric(txtCu.Text) Then
+                MessageBox.Show("Dados incompatíveis para a resolução do problema!", "Aviso!", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
+                SSTabCanaisEnrocamento.SelectedIndex = 0
+                txtVazaoProjeto.Focus()
+                existeErro = True
+                Exit Sub
+            End If
 
             ' Pegando os valores dos campos de texto
             f = txtVazaoProjeto.Text
@@ -544,6 +557,7 @@ Public Class frmCanaisEmEnrocamento
         lblProfNormalResp.Text = Nothing
         lblVelocidadeEscoamentoResp.Text = Nothing
         lblEenrocamentoResp.Text = Nothing
+        lblEenroc2Resp.Text = Nothing
         frameDmaxDmin.Enabled = False
     End Sub
 
@@ -556,6 +570,7 @@ Public Class frmCanaisEmEnrocamento
         erroDeclividade = False
         existeErro = False
         cmdOk.Enabled = False
+        Timer1.Enabled = False
         ProgressBar1.Value = 0
 
         limpaRespostas()
@@ -659,8 +674,8 @@ Public Class frmCanaisEmEnrocamento
 
         Dim naoCalculaResultados As Boolean = False
 
-        ' Configuração_PV runs before the empty check, so the check sees its output.
-        If txtd100Adotado.Text = Nothing Or txtd0Adotado.Text = Nothing Then
+        ' Configuração_PV runs before the check, so the check sees its output.
+        If Not IsNumeric(txtd100Adotado.Text) Or Not IsNumeric(txtd0Adotado.Text) Then
 
             MessageBox.Show("Digite o D0 e o D100 adotado!", "Aviso!", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
         Else
@@ -697,7 +712,7 @@ Public Class frmCanaisEmEnrocamento
     Private Sub cmdOkD50_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOkD50.Click
 
         txtd50Adotado.Text = Configuração_PV(txtd50Adotado.Text)
-        If txtd50Adotado.Text = Nothing Then
+        If Not IsNumeric(txtd50Adotado.Text) Then
             MessageBox.Show("Digite o D50 adotado!", "Aviso!", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
         Else
             d50Adotado = txtd50Adotado.Text
@@ -762,6 +777,8 @@ Public Class frmCanaisEmEnrocamento
             lblBaseInferiorResp.Text = Nothing
             lblBaseSuperiorResp.Text = Nothing
             lblEenrocamentoResp.Text = Nothing
+            lblEenroc2Resp.Text = Nothing
+            lblVelocidadeEscoamentoResp.Text = Nothing
         End If
     End Sub
 

@@ -8,8 +8,15 @@ Public Class EnrocamentoTests
         f.txtBaseMenor.Text = "5"
         f.txtInclinacaoLateral.Text = "2"
         f.txtDeclividade.Text = "0,05"
-        f.txtCu.Text = "2,12"
+        f.txtCu.Text = ","
         Ui.Answer()
+        Ui.Click(f.cmdCalcular)
+        Assert.Contains("Dados incompatíveis para a resolução do problema!", Ui.Messages)
+        f.txtCu.Text = "2,12"
+        Ui.Click(f.cmdCalcular)
+        ' A key typed while the bar runs calls for a new Calcular.
+        GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.txtDeclividade, {New KeyPressEventArgs("5"c)})
+        Assert.False(Ui.WaitFor(Function() f.cmdOk.Enabled, 3.5))
         Ui.Click(f.cmdCalcular)
         Assert.True(Ui.WaitFor(Function() f.cmdOk.Enabled))
         Ui.Click(f.cmdOk)
