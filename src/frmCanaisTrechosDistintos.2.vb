@@ -31,8 +31,8 @@ Partial Public Class frmCanaisTrechosDistintos
 
         ' Focus is given to the container first and then to the text box inside it. Because
         ' txtNumeroTrechos is focused last, it is the control that holds focus after this handler.
-        frameNumeroTrechos.Focus()
-        txtNumeroTrechos.Focus()
+        frameNumeroTrechos.Select()
+        txtNumeroTrechos.Select()
     End Sub
 
 #End Region
