@@ -145,6 +145,7 @@ Trata_Erro:
                     txtNumeroFroude.Text = Nothing
                     txtLarguraCanal.Text = Nothing
                     txtRaioEixo.Text = Nothing
+                    txtInclinacao.Text = Nothing
                     ProgressBar1.Value = 0
                     cmdOk.Enabled = False
                     GoTo Cancela_Alteração
