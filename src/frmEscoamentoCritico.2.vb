@@ -293,6 +293,7 @@ Partial Friend Class frmEscoamentoCritico
         Me.txtcr_variável1.Enabled = False
         Me.txtcr_variável2.Enabled = False
         Me.txtcr_variável3.Enabled = False
+        Me.cmdOk.Enabled = False
         Call Interface3()
     End Sub
     

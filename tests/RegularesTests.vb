@@ -23,6 +23,17 @@ Public Class RegularesTests
         Assert.Equal("Resultados", f.GridRelatorioDados(0, 4).Value)
         Ui.Click(f.cmdExcel)
         Assert.Equal({"Deseja exportar o relatório para uma planilha do Excel?"}, Ui.Messages)
+        ' Another shape without a new calculation keeps the old results locked.
+        Ui.Answer()
+        f.optcr_trapezoidal.Checked = True
+        f.optcr_profundidade.Checked = True
+        f.txtcr_variável1.Text = "10"
+        f.txtcr_variável2.Text = "2"
+        f.txtcr_variável3.Text = "1"
+        f.SSTabcr.SelectedIndex = 1
+        Ui.WaitFor(Function() False, 0.3)
+        Assert.Equal(0, f.SSTabcr.SelectedIndex)
+        Assert.Equal({"Entrada incompleta de dados!"}, Ui.Messages)
         f.Close()
     End Sub
 
