@@ -153,6 +153,7 @@ Partial Friend Class frmEscoamentoCritico
 								RT = Esc_Livres.Bisseção(Polinomio, v_vara, 1, 6)
 								' An RT of 0 jumps to the full-section warning at label 4.
 								If RT = 0 Then GoTo 4
+								Y = RT
 								Area = Esc_Livres.Área(D_CIN, Y, D_CAI, "Trapezoidal")
 							End If
 							B = Esc_Livres.Largura_Superficial(D_CIN, Y, D_CAI, "Trapezoidal")
