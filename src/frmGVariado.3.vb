@@ -411,7 +411,7 @@ Erro5:
                 'usuário. Esta rotina apanha os casos das janelas acima
                 'Trechos com declive negativo na auxiliar não identificados no programa principal e Área molhada maior que 30% da total no PP
 
-                If SSTabgv.TabIndex > 1 Then
+                If SSTabgv.SelectedIndex > 1 Then
                     msg1 = "Dados incompatíveis para a resolução do problema!"
                     tit1 = "Aviso!"
                     MsgBox(msg1, MsgBoxStyle.Information, tit1)
