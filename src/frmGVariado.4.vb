@@ -335,8 +335,8 @@ Partial Class frmGVariado
                 If (Z > 0.01) Then
                     SQ(1) = (VV - 0.8)
                     SQ(2) = (VV + 0.5)
-                    i = Bisseção(SF, SQ, 1, 6)
-                    If (i = 0) Then GoTo 4
+                    VV = Bisseção(SF, SQ, 1, 6)
+                    If (VV = 0) Then GoTo 4
                     AM = Área(L, VV, M, "Trapezoidal")
                 End If
 
@@ -577,8 +577,8 @@ Partial Class frmGVariado
 
                 ' A residual still above 0.01 after all passes is reported as full-section flow.
                 If (Z > 0.01) Then GoTo 5
-43:
                 HT = AB
+43:
                 ' Depth from the central angle is y = (D/2)·(1 − cos(θ/2)), with θ in degrees
                 ' converted by π/360. D = 1 gives 0.5 at 180 degrees and 0.25 at 120.
                 bb = (1 - Math.Cos((HT * 3.141592654) / 360)) * (0.5 * HH)
