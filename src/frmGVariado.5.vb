@@ -52,11 +52,11 @@ Partial Class frmGVariado
                 Select Case i
                     Case Is = 0
                         Tipo = "H"
-                        If Yi > Yc Then Tipo += "2"
+                        If Yi >= Yc Then Tipo += "2"
                         If Yi < Yc Then Tipo += "3"
                     Case Is < 0
                         Tipo = "A"
-                        If Yi > Yc Then Tipo += "2"
+                        If Yi >= Yc Then Tipo += "2"
                         If Yi < Yc Then Tipo += "3"
                 End Select
             Case Is > Yc
@@ -64,19 +64,19 @@ Partial Class frmGVariado
                 ' curves).
                 If Math.Abs(Yn - Yc) < 0.001 Then GoTo Erro_Arbitramento
                 Tipo = "M"
-                If Yi > Yn Then Tipo += "1"
-                If Yi > Yc And Yi < Yn Then Tipo += "2"
+                If Yi >= Yn Then Tipo += "1"
+                If Yi >= Yc And Yi < Yn Then Tipo += "2"
                 If Yi < Yc Then Tipo += "3"
             Case Is < Yc
                 If Math.Abs(Yn - Yc) < 0.001 Then GoTo Erro_Arbitramento
                 Tipo = "S"
-                If Yi > Yc Then Tipo += "1"
-                If Yi > Yn And Yi < Yc Then Tipo += "2"
+                If Yi >= Yc Then Tipo += "1"
+                If Yi >= Yn And Yi < Yc Then Tipo += "2"
                 If Yi < Yn Then Tipo += "3"
             Case Is = Yc
 Erro_Arbitramento:
                 Tipo = "C"
-                If Yi > Yc Then Tipo += "1"
+                If Yi >= Yc Then Tipo += "1"
                 If Yi < Yc Then Tipo += "3"
         End Select
 
@@ -251,6 +251,13 @@ Leitura:
                     M(1) = Froude(v, d)
                     GoTo fim
                 Case 3, 4
+                    If K = 4 Then
+                        kk = 1 - (2 * (Y / Diâmetro))
+                        V2__b = 2 * (Math.Atan(-kk / Math.Sqrt(-kk * kk + 1)) + 2 * Math.Atan(1))
+                        V2__b = V2__b * 180 / 3.141592654
+                    End If
+                    A = Área(V2__b, V2__Y, V2__Z, V2__Seção)
+                    v = Velocidade(Q, A)
                     H(1) = v
                     Dif_A = Largura_Superficial(V2__b, V2__Y, V2__Z, V2__Seção)
                     d = Profundidade_Hidráulica(A, Dif_A)

@@ -37,6 +37,21 @@ Public Class GVariadoTests
     End Sub
 
     <Fact>
+    Public Sub Circulo_ProfundidadeInicialJuntoACritica_UmPontoComVelocidadeEFroudeDaCritica()
+        Dim f = App.frmGVariado
+        f.Show()
+        Ui.Answer()
+        ' yc = 0.66634 for Q = 2 and D = 2; a start within 0.01 of it is snapped onto it.
+        Assert.True(Calcula(f, f.optgv_circular, "2", "0,015", "0,001", "2", "0,67", "0,05"))
+        Assert.Equal("-", f.lblgv_tipocurva.Text)
+        Assert.Equal(1, f.GridPontosGV.Rows.Count)
+        Assert.Equal(0.66634, CDbl(f.GridPontosGV(1, 0).Value), 4)
+        Assert.Equal(2.183, CDbl(f.GridPontosGV(2, 0).Value), 2)
+        Assert.Equal(1.0, CDbl(f.GridPontosGV(3, 0).Value), 2)
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub Circulo_ProfundidadeInicialNoDiametro_AvisaSemDesenharNemAbrirResultados()
         Dim f = App.frmGVariado
         f.Show()
