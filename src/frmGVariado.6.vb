@@ -14,6 +14,7 @@ Partial Friend Class frmGVariado
         Dim CosTeta As Double, Teta As Double, Teta2 As Double
         Dim E As Single, Vel As Single, EE As Single
         Dim Pn As Single, A2 As Single, P2 As Single, Rh As Single, Rh2 As Single, Dm As Single
+        Dim ay1 As Single
         Dim Vel2 As Single, E2 As Single, A23 As Single, R23 As Single
         Dim Yant As Double, Ynew As Double
         Dim Trav As String
@@ -310,6 +311,7 @@ Var002:
         ' Ynew. Rectangular width is constant and needs no recompute.
         If DiscYn = 2 Then
             VL(1) = Vel
+            ay1 = ay
             Select Case K
                 Case 2
                     ay = Largura_Superficial(y, Yant, P, "Trapezoidal")
@@ -320,6 +322,7 @@ Var002:
             End Select
             Dm = Profundidade_Hidráulica(A, ay)
             Frr(1) = Froude(Vel, Dm)
+            ay = ay1
             If Controle2 = 1 Then GoTo Var004
         End If
         If Controle2 <> 1 Then
@@ -362,6 +365,7 @@ Var004:
                 JJ = DiscYn
                 For ene = 1 To DiscYn - 1
                     If JJ <> 2 Then
+                        ENN(ene) = XX(JJ - 1) - XX(JJ - 2)
                     Else
                         ENN(ene) = XX(JJ - 1)
                     End If
