@@ -640,14 +640,12 @@ Module Redes
     'Rotinas dos RadioButtons da aba calcular
     Sub roterro1()
         ' An empty C is replaced by 60, the lower limit.
-        If frmRedesRamificadas.Textc.Text = "" Then
+        If Not IsNumeric(frmRedesRamificadas.Textc.Text) Then
             MsgBox("Entre com valores apropriados para C. Valores entre 60 e 140.", MsgBoxStyle.Exclamation, "Entrada incorreta de dados!")
             frmRedesRamificadas.Textc.Text = 60
             Exit Sub
         End If
 
-        ' The text is converted to a number for the comparison, so non-numeric text raises an
-        ' InvalidCastException instead of showing the message.
         If frmRedesRamificadas.Textc.Text < 60 Or frmRedesRamificadas.Textc.Text > 140 Then
             MsgBox("Entre com valores apropriados para C. Valores entre 60 e 140.", MsgBoxStyle.Exclamation, "Entrada incorreta de dados!")
             frmRedesRamificadas.Textc.Focus()
@@ -659,12 +657,12 @@ Module Redes
     Sub roterro2()
         Dim x1 As Double
 
-        x1 = Configuração_PV(frmRedesRamificadas.Texte.Text)
-        If frmRedesRamificadas.Texte.Text = "" Then
+        If Not IsNumeric(Configuração_PV(frmRedesRamificadas.Texte.Text)) Then
             MsgBox("Entre com valores apropriados para e. Valores entre 0.0015 e 13.", MsgBoxStyle.Exclamation, "Entrada incorreta de dados!")
             frmRedesRamificadas.Texte.Text = 0.0015
             Exit Sub
         End If
+        x1 = Configuração_PV(frmRedesRamificadas.Texte.Text)
 
         ' Out-of-range roughness is reset to 0.0015, the lower limit, and the temperature is not
         ' checked on this pass.

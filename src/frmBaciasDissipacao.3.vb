@@ -23,6 +23,7 @@ Partial Friend Class frmBaciasDissipacao
         ' Only the value 1 stops the calculation below, so the flag is cleared first to keep a
         ' value left from an earlier click from blocking this run.
         controle = 0
+        Timer1.Enabled = False
         ProgressBar1.Value = 0
         ' OK is switched off before the input check, so an exit on errors never leaves OK enabled
         ' for an earlier result.
@@ -180,6 +181,7 @@ Partial Friend Class frmBaciasDissipacao
             End If
             ' Every key reaching this branch, even one just refused, resets the progress and
             ' disables OK, since the shown result no longer matches the input.
+            Timer1.Enabled = False
             ProgressBar1.Value = 0
             cmdOk.Enabled = False
         End If
@@ -200,6 +202,7 @@ Partial Friend Class frmBaciasDissipacao
             End If
             ' Every key reaching this branch, even one just refused, resets the progress and
             ' disables OK, since the shown result no longer matches the input.
+            Timer1.Enabled = False
             ProgressBar1.Value = 0
             cmdOk.Enabled = False
         End If
@@ -220,6 +223,7 @@ Partial Friend Class frmBaciasDissipacao
             End If
             ' Every key reaching this branch, even one just refused, resets the progress and
             ' disables OK, since the shown result no longer matches the input.
+            Timer1.Enabled = False
             ProgressBar1.Value = 0
             cmdOk.Enabled = False
         End If

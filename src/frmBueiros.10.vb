@@ -68,6 +68,7 @@ Partial Friend Class frmBueiros
 
     Private Sub cmdCalcular_bueiro_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCalcular_bueiro.Click
 
+        Timer1.Enabled = False
         ProgressBar1.Value = 0
         cmdOk.Enabled = False
         Rotina_erros_bueiros()
@@ -103,6 +104,7 @@ Partial Friend Class frmBueiros
         txtbueiro8.Text = ""
         txtCoef_entrada.Text = ""
         txtCoef_saida.Text = ""
+        Timer1.Enabled = False
         ProgressBar1.Value = 0
         cmdOk.Enabled = False
         SSTabBueiros.SelectedIndex = 0
@@ -155,6 +157,7 @@ Partial Friend Class frmBueiros
             If (e.KeyChar < "0"c Or e.KeyChar > "9"c) And e.KeyChar <> ChrW(8) And e.KeyChar <> ","c Then
                 e.KeyChar = Chr(0)
             End If
+            Timer1.Enabled = False
             ProgressBar1.Value = 0
             cmdOk.Enabled = False
         End If

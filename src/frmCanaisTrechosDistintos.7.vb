@@ -11,7 +11,7 @@ Partial Public Class frmCanaisTrechosDistintos
 
     Private Sub cmdMontar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdMontar.Click
         Dim i As Integer, nome As String
-        If txtNumeroTrechos.Text = "" Then
+        If Not IsNumeric(txtNumeroTrechos.Text) Then
             MessageBox.Show("Entrada incompleta de dados!", "Aviso!", MessageBoxButtons.OK, MessageBoxIcon.Information)
             txtNumeroTrechos.Focus()
             Exit Sub
@@ -42,6 +42,7 @@ Partial Public Class frmCanaisTrechosDistintos
         cmdLimparTabela.Enabled = True
         cmdConfirmar.Enabled = True
         cmdCalcular.Enabled = True
+        Timer1.Enabled = False
         ProgressBar1.Value = 0
         cmdOk.Enabled = False
     End Sub
@@ -53,13 +54,14 @@ Partial Public Class frmCanaisTrechosDistintos
                 Rotulo(nome, i).Text = ""
             Next
         Next
+        Timer1.Enabled = False
         ProgressBar1.Value = 0
         cmdOk.Enabled = False
     End Sub
 
     Private Sub cmdConfirmar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdConfirmar.Click
         Dim i As Integer
-        If cmboxTrecho.Text = "" Or txtVazaoEntrada.Text = "" Or txtLarguraInicialEntrada.Text = "" Or txtAlturaTrechoEntrada.Text = "" Or txtEnergiaResidualEntrada.Text = "" Or txtProfFinalEntrada.Text = "" Then
+        If cmboxTrecho.Text = "" Or Not IsNumeric(txtVazaoEntrada.Text) Or Not IsNumeric(txtLarguraInicialEntrada.Text) Or Not IsNumeric(txtAlturaTrechoEntrada.Text) Or Not IsNumeric(txtEnergiaResidualEntrada.Text) Or Not IsNumeric(txtProfFinalEntrada.Text) Then
             MessageBox.Show("Entrada incompleta de dados!", "Aviso!", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Exit Sub
         End If
@@ -70,6 +72,7 @@ Partial Public Class frmCanaisTrechosDistintos
         Rotulo("lblAlturaTrecho", i).Text = txtAlturaTrechoEntrada.Text
         Rotulo("lblEnergiaResidualTrecho", i).Text = txtEnergiaResidualEntrada.Text
         Rotulo("lblProfFinalTrecho", i).Text = txtProfFinalEntrada.Text
+        Timer1.Enabled = False
         ProgressBar1.Value = 0
         cmdOk.Enabled = False
     End Sub
@@ -80,11 +83,12 @@ Partial Public Class frmCanaisTrechosDistintos
         Dim energiaAnterior As Double
 
         cmdOk.Enabled = False
+        Timer1.Enabled = False
         ProgressBar1.Value = 0
         controleCanaisDistintos = 0
 
         'Tabela completa e montada com o número de trechos informado?
-        If txtProfInicialCanal.Text = "" Or txtLarguraFinalCanal.Text = "" Or numeroTrechos = 0 Then controleCanaisDistintos = 1
+        If Not IsNumeric(txtProfInicialCanal.Text) Or Not IsNumeric(txtLarguraFinalCanal.Text) Or numeroTrechos = 0 Then controleCanaisDistintos = 1
         If Not IsNumeric(txtNumeroTrechos.Text) OrElse CDbl(txtNumeroTrechos.Text) <> numeroTrechos Then controleCanaisDistintos = 1 : cmdMontar.Focus()
         For i = 1 To numeroTrechos
             For Each nome In {"lblVazaoTrecho", "lblLarguraInicialTrecho", "lblAlturaTrecho", "lblEnergiaResidualTrecho", "lblProfFinalTrecho"}
@@ -185,6 +189,7 @@ Partial Public Class frmCanaisTrechosDistintos
             If (eventArgs.KeyChar < "0"c Or eventArgs.KeyChar > "9"c) And eventArgs.KeyChar <> Chr(8) And eventArgs.KeyChar <> ","c Then
                 eventArgs.KeyChar = Chr(0)
             End If
+            Timer1.Enabled = False
             ProgressBar1.Value = 0
             cmdOk.Enabled = False
         End If

@@ -16,6 +16,7 @@ Friend Class frmConfluencias
 
     Private Sub cmdCalcular_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCalcular.Click
         cmdOk.Enabled = False
+        Timer1.Enabled = False
         ProgressBar1.Value = 0
         controleConfluencias = 0
         Rotina_erros_confluencias()
@@ -24,8 +25,8 @@ Friend Class frmConfluencias
     Sub Rotina_erros_confluencias()
         Dim Q1, Q2, b, S0, n, delta As Double
 
-        If txtVazaoPrincipal.Text = vbNullString Or txtVazaoLateral.Text = vbNullString Or txtLargura.Text = vbNullString Or _
-                txtDeclividade.Text = vbNullString Or txtCoefRugosidade.Text = vbNullString Or txtAnguloJuncao.Text = vbNullString Then
+        If Not IsNumeric(txtVazaoPrincipal.Text) Or Not IsNumeric(txtVazaoLateral.Text) Or Not IsNumeric(txtLargura.Text) Or _
+                Not IsNumeric(txtDeclividade.Text) Or Not IsNumeric(txtCoefRugosidade.Text) Or Not IsNumeric(txtAnguloJuncao.Text) Then
             Me.SSTabConfluencias.SelectedIndex = 0
             MessageBox.Show("Entrada incompleta de dados!", "Aviso!", MessageBoxButtons.OK, MessageBoxIcon.Information)
             controleConfluencias = 1
@@ -142,6 +143,7 @@ Friend Class frmConfluencias
             eventArgs.KeyChar = Chr(0)
         Else
             If (eventArgs.KeyChar < "0"c Or eventArgs.KeyChar > "9"c) And eventArgs.KeyChar <> Chr(8) And eventArgs.KeyChar <> ","c Then eventArgs.KeyChar = Chr(0)
+            Timer1.Enabled = False
             ProgressBar1.Value = 0
             cmdOk.Enabled = False
         End If

@@ -17,6 +17,7 @@ Partial Public Class frmCurvas
         ' failure from an earlier click does not block this run.
         controleErro = 0
         cmdOk.Enabled = False
+        Timer1.Enabled = False
         ProgressBar1.Value = 0
         rotinaErro()
         If controleErro = 1 Then

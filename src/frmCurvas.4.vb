@@ -135,6 +135,7 @@ Trata_Erro:
                     secaoRetangular()
                     ' Resetting the bar and disabling Ok forces a new run before result tabs open,
                     ' since the tab handler treats a disabled Ok as missing input.
+                    Timer1.Enabled = False
                     ProgressBar1.Value = 0
                     cmdOk.Enabled = False
                     GoTo Cancela_Alteração
@@ -146,6 +147,7 @@ Trata_Erro:
                     txtLarguraCanal.Text = Nothing
                     txtRaioEixo.Text = Nothing
                     txtInclinacao.Text = Nothing
+                    Timer1.Enabled = False
                     ProgressBar1.Value = 0
                     cmdOk.Enabled = False
                     GoTo Cancela_Alteração
@@ -167,6 +169,7 @@ Cancela_Alteração:
                 ' stays disabled until the bar refills.
                 If resposta = Windows.Forms.DialogResult.Yes Then
                     secaoTrapezoidal()
+                    Timer1.Enabled = False
                     ProgressBar1.Value = 0
                     cmdOk.Enabled = False
                     Exit Sub
@@ -178,6 +181,7 @@ Cancela_Alteração:
                     txtLarguraCanal.Text = Nothing
                     txtRaioEixo.Text = Nothing
                     txtInclinacao.Text = Nothing
+                    Timer1.Enabled = False
                     ProgressBar1.Value = 0
                     cmdOk.Enabled = False
                 End If
@@ -297,8 +301,8 @@ Cancela_Alteração:
                 Select Case controleSecao
                     'parte de tratamento de erro
                     Case 1
-                        If txtVelocidade.Text = "" Or txtLarguraCanal.Text = "" Or txtRaioEixo.Text = "" _
-                            Or txtNumeroFroude.Text = "" Or txtYnormal.Text = "" Then
+                        If Not IsNumeric(txtVelocidade.Text) Or Not IsNumeric(txtLarguraCanal.Text) Or Not IsNumeric(txtRaioEixo.Text) _
+                            Or Not IsNumeric(txtNumeroFroude.Text) Or Not IsNumeric(txtYnormal.Text) Then
                             ' Sends the user back to the input tab before the message, as the tab
                             ' handler does.
                             SSTabCurvas.SelectedIndex = 0
@@ -313,8 +317,8 @@ Cancela_Alteração:
                             Exit Sub
                         End If
                     Case 2 'até aqui é tratamento de erro
-                        If txtVelocidade.Text = "" Or txtLarguraCanal.Text = "" Or txtRaioEixo.Text = "" _
-                             Or txtNumeroFroude.Text = "" Or txtInclinacao.Text = "" Or txtYnormal.Text = "" Or txtBaseMenor.Text = "" Then
+                        If Not IsNumeric(txtVelocidade.Text) Or Not IsNumeric(txtLarguraCanal.Text) Or Not IsNumeric(txtRaioEixo.Text) _
+                             Or Not IsNumeric(txtNumeroFroude.Text) Or Not IsNumeric(txtInclinacao.Text) Or Not IsNumeric(txtYnormal.Text) Or Not IsNumeric(txtBaseMenor.Text) Then
                             SSTabCurvas.SelectedIndex = 0
                             MessageBox.Show("Entrada incompleta de dados!", "Aviso!", MessageBoxButtons.OK, MessageBoxIcon.Information)
                             controleErro = 1
@@ -499,6 +503,7 @@ Cancela_Alteração:
             ' just rejected. A refused second comma does not reset it.
             If (eventArgs.KeyChar < "0"c Or eventArgs.KeyChar > "9"c) And Not (eventArgs.KeyChar = Chr(8)) And Not (eventArgs.KeyChar = ","c) Then eventArgs.KeyChar = Chr(0)
             'Verificação de champ txtYnormal
+            Timer1.Enabled = False
             ProgressBar1.Value = 0
             cmdOk.Enabled = False
         End If
@@ -510,6 +515,7 @@ Cancela_Alteração:
         Else
             If (eventArgs.KeyChar < "0"c Or eventArgs.KeyChar > "9"c) And Not (eventArgs.KeyChar = Chr(8)) And Not (eventArgs.KeyChar = ","c) Then eventArgs.KeyChar = Chr(0)
             'Verificação de champ txtVelocidade
+            Timer1.Enabled = False
             ProgressBar1.Value = 0
             cmdOk.Enabled = False
         End If
@@ -521,6 +527,7 @@ Cancela_Alteração:
         Else
             If (eventArgs.KeyChar < "0"c Or eventArgs.KeyChar > "9"c) And Not (eventArgs.KeyChar = Chr(8)) And Not (eventArgs.KeyChar = ","c) Then eventArgs.KeyChar = Chr(0)
             'Verificação de champ txtNumeroFroude
+            Timer1.Enabled = False
             ProgressBar1.Value = 0
             cmdOk.Enabled = False
         End If
@@ -532,6 +539,7 @@ Cancela_Alteração:
         Else
             If (eventArgs.KeyChar < "0"c Or eventArgs.KeyChar > "9"c) And Not (eventArgs.KeyChar = Chr(8)) And Not (eventArgs.KeyChar = ","c) Then eventArgs.KeyChar = Chr(0)
             'Verificação de champ txtLarguraCanal
+            Timer1.Enabled = False
             ProgressBar1.Value = 0
             cmdOk.Enabled = False
         End If

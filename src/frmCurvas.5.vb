@@ -18,6 +18,7 @@ Partial Public Class frmCurvas
             ' and a single comma get through.
             If (eventArgs.KeyChar < "0"c Or eventArgs.KeyChar > "9"c) And eventArgs.KeyChar <> Chr(8) And eventArgs.KeyChar <> ","c Then eventArgs.KeyChar = Nothing
             ' Backspace and comma count as edits too and also force a reset.
+            Timer1.Enabled = False
             ProgressBar1.Value = 0
             cmdOk.Enabled = False
         End If
@@ -34,6 +35,7 @@ Partial Public Class frmCurvas
             eventArgs.KeyChar = Nothing
         Else
             If (eventArgs.KeyChar < "0"c Or eventArgs.KeyChar > "9"c) And eventArgs.KeyChar <> Chr(8) And eventArgs.KeyChar <> ","c Then eventArgs.KeyChar = Nothing
+            Timer1.Enabled = False
             ProgressBar1.Value = 0
             cmdOk.Enabled = False
         End If

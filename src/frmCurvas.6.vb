@@ -10,6 +10,7 @@ Partial Class frmCurvas
             ' Only digits, backspace (code 8) and a comma pass; even rejected keys reset the
             ' progress and disable Ok.
             If (eventArgs.KeyChar < "0"c Or eventArgs.KeyChar > "9"c) And Not (AscW(eventArgs.KeyChar) = 8) And Not (eventArgs.KeyChar = ","c) Then eventArgs.KeyChar = ChrW(0)
+            Timer1.Enabled = False
             ProgressBar1.Value = 0
             cmdOk.Enabled = False
         End If

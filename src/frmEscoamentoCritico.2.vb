@@ -15,6 +15,7 @@ Partial Friend Class frmEscoamentoCritico
 	''' </summary>
 	Private Sub cmdcr_calcular_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdcr_calcular.Click
 		BT = 0
+		Timer1.Enabled = False
 		ProgressBar1.Value = 0
 		controleCritico = 0
 		cmdOk.Enabled = False

@@ -272,6 +272,7 @@ Partial Friend Class frmEscoamentoCritico
             ' This runs for every key except a second comma, including keys that were just
             ' rejected. The progress bar is cleared and cmdOk is disabled even when the text does
             ' not change.
+            Timer1.Enabled = False
             ProgressBar1.Value = 0
             cmdOk.Enabled = False
         End If
@@ -288,6 +289,7 @@ Partial Friend Class frmEscoamentoCritico
                 eventArgs.KeyChar = Chr(0)
             End If
 
+            Timer1.Enabled = False
             ProgressBar1.Value = 0
             cmdOk.Enabled = False
         End If
@@ -304,6 +306,7 @@ Partial Friend Class frmEscoamentoCritico
                 eventArgs.KeyChar = Chr(0)
             End If
 
+            Timer1.Enabled = False
             ProgressBar1.Value = 0
             cmdOk.Enabled = False
         End If

@@ -252,6 +252,7 @@ Partial Friend Class frmEscoamentoPermanente
             ' This reset runs for every key except a second comma, including keys just suppressed.
             ' Any edit clears the total head loss and disables OK until it is computed again.
             cmdOk.Enabled = 0
+            Timer1.Enabled = False
             ProgressBar1.Value = 0
             txtcs_Hf.Text = Nothing
             lblcs_Hf3.Text = Nothing
@@ -273,6 +274,7 @@ Partial Friend Class frmEscoamentoPermanente
                 End If
             End If
             cmdOk.Enabled = 0
+            Timer1.Enabled = False
             ProgressBar1.Value = 0
             txtcs_Hf.Text = Nothing
             lblcs_Hf3.Text = Nothing
@@ -294,6 +296,7 @@ Partial Friend Class frmEscoamentoPermanente
                 End If
             End If
             cmdOk.Enabled = 0
+            Timer1.Enabled = False
             ProgressBar1.Value = 0
             txtcs_Hf.Text = Nothing
             lblcs_Hf3.Text = Nothing
@@ -315,6 +318,7 @@ Partial Friend Class frmEscoamentoPermanente
                 End If
             End If
             cmdOk.Enabled = 0
+            Timer1.Enabled = False
             ProgressBar1.Value = 0
             txtcs_Hf.Text = Nothing
             lblcs_Hf3.Text = Nothing

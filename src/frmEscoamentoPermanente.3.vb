@@ -85,6 +85,7 @@ Partial Friend Class frmEscoamentoPermanente
     ''' </summary>
     Private Sub cmdcs_calcular_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdcs_calcular.Click
         cmdOk.Enabled = False
+        Timer1.Enabled = False
         ProgressBar1.Value = 0
         controleEscPermanente = 0
         ' Both a friction formula and one of the six unknowns must be chosen; otherwise the input

@@ -143,6 +143,7 @@ Partial Friend Class frmGVariado
         ' A value of 2 marks a run started from the Calcular button. Rotina_erros lowers it to 1
         ' when the section, the mode or a field is missing.
         Calcular = 2
+        Timer1.Enabled = False
         ProgressBar1.Value = Nothing
         cmdOk.Enabled = False
 

@@ -245,6 +245,7 @@ Partial Class frmGVariado
             ' even a key the filter turns away. Shown results therefore never outlast an edit to
             ' the inputs.
             If (eventArgs.KeyChar < CChar("0") Or eventArgs.KeyChar > CChar("9")) And eventArgs.KeyChar <> vbBack And eventArgs.KeyChar <> CChar(",") Then eventArgs.KeyChar = ""
+            Timer1.Enabled = False
             ProgressBar1.Value = 0
             cmdOk.Enabled = False
             GridPontosGV.Rows.Clear()
@@ -259,6 +260,7 @@ Partial Class frmGVariado
             eventArgs.KeyChar = ""
         Else
             If (eventArgs.KeyChar < CChar("0") Or eventArgs.KeyChar > CChar("9")) And eventArgs.KeyChar <> vbBack And eventArgs.KeyChar <> CChar(",") Then eventArgs.KeyChar = ""
+            Timer1.Enabled = False
             ProgressBar1.Value = 0
             cmdOk.Enabled = False
             GridPontosGV.Rows.Clear()
@@ -273,6 +275,7 @@ Partial Class frmGVariado
             eventArgs.KeyChar = ""
         Else
             If (eventArgs.KeyChar < CChar("0") Or eventArgs.KeyChar > CChar("9")) And eventArgs.KeyChar <> vbBack And eventArgs.KeyChar <> CChar(",") Then eventArgs.KeyChar = ""
+            Timer1.Enabled = False
             ProgressBar1.Value = 0
             cmdOk.Enabled = False
             GridPontosGV.Rows.Clear()
@@ -287,6 +290,7 @@ Partial Class frmGVariado
             eventArgs.KeyChar = ""
         Else
             If (eventArgs.KeyChar < CChar("0") Or eventArgs.KeyChar > CChar("9")) And eventArgs.KeyChar <> vbBack And eventArgs.KeyChar <> CChar(",") Then eventArgs.KeyChar = ""
+            Timer1.Enabled = False
             ProgressBar1.Value = 0
             cmdOk.Enabled = False
             GridPontosGV.Rows.Clear()
@@ -301,6 +305,7 @@ Partial Class frmGVariado
             eventArgs.KeyChar = ""
         Else
             If (eventArgs.KeyChar < CChar("0") Or eventArgs.KeyChar > CChar("9")) And eventArgs.KeyChar <> vbBack And eventArgs.KeyChar <> CChar(",") Then eventArgs.KeyChar = ""
+            Timer1.Enabled = False
             ProgressBar1.Value = 0
             cmdOk.Enabled = False
             GridPontosGV.Rows.Clear()
@@ -315,6 +320,7 @@ Partial Class frmGVariado
             eventArgs.KeyChar = ""
         Else
             If (eventArgs.KeyChar < CChar("0") Or eventArgs.KeyChar > CChar("9")) And eventArgs.KeyChar <> vbBack And eventArgs.KeyChar <> CChar(",") Then eventArgs.KeyChar = ""
+            Timer1.Enabled = False
             ProgressBar1.Value = 0
             cmdOk.Enabled = False
             GridPontosGV.Rows.Clear()
@@ -331,6 +337,7 @@ Partial Class frmGVariado
             ' Unlike the other inputs, editing the interval resets the bar and disables OK but
             ' leaves the results grid as it is.
             If (eventArgs.KeyChar < CChar("0") Or eventArgs.KeyChar > CChar("9")) And eventArgs.KeyChar <> vbBack And eventArgs.KeyChar <> CChar(",") Then eventArgs.KeyChar = ""
+            Timer1.Enabled = False
             ProgressBar1.Value = 0
             cmdOk.Enabled = False
         End If

@@ -22,6 +22,7 @@ Partial Friend Class frmMaxEf
             For I As Integer = 0 To 7
                 lblme_resultados(I).Text = "" : lblme_valores(I).Text = ""
             Next
+            Timer1.Enabled = False
             ProgressBar1.Value = 0
             cmdOk.Enabled = False
         End If
@@ -33,9 +34,10 @@ Partial Friend Class frmMaxEf
     End Sub
 
     Private Sub cmdme_calcular_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdme_calcular.Click
+        Timer1.Enabled = False
         ProgressBar1.Value = 0
         cmdOk.Enabled = False
-        If K = 0 Or txtme_variável1.Text = "" Or txtme_variável2.Text = "" Or txtme_variável3.Text = "" Or (K = 2 And txtme_variável4.Text = "") Then
+        If K = 0 Or Not IsNumeric(txtme_variável1.Text) Or Not IsNumeric(txtme_variável2.Text) Or Not IsNumeric(txtme_variável3.Text) Or (K = 2 And Not IsNumeric(txtme_variável4.Text)) Then
             SSTabme.SelectedIndex = 0
             MessageBox.Show("Entrada incompleta de dados!", "Aviso!", MessageBoxButtons.OK, MessageBoxIcon.Information)
         ElseIf Not Cálculo() Then
@@ -156,6 +158,7 @@ Partial Friend Class frmMaxEf
             eventArgs.KeyChar = ""
         Else
             If (eventArgs.KeyChar < "0" Or eventArgs.KeyChar > "9") And eventArgs.KeyChar <> "" & vbBack And eventArgs.KeyChar <> "," Then eventArgs.KeyChar = ""
+            Timer1.Enabled = False
             ProgressBar1.Value = 0
             cmdOk.Enabled = False
         End If

@@ -14,6 +14,7 @@ Friend Class frmNappeFlow
 
     Private Sub cmdCalcular_nappe_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdCalcular_nappe.Click
         cmdOk.Enabled = False
+        Timer1.Enabled = False
         ProgressBar1.Value = 0 'Inicializa a barra de progresso
         controleNappe = 0
         Rotina_erros_nappe()
@@ -40,6 +41,7 @@ Friend Class frmNappeFlow
             If (eventArgs.KeyChar < "0"c Or eventArgs.KeyChar > "9"c) And eventArgs.KeyChar <> Chr(8) And eventArgs.KeyChar <> ","c Then
                 eventArgs.KeyChar = Chr(0)
             End If
+            Timer1.Enabled = False
             ProgressBar1.Value = 0 ' Zera o progresso
             cmdOk.Enabled = False
         End If
@@ -47,8 +49,8 @@ Friend Class frmNappeFlow
 
     Sub Rotina_erros_nappe()
         'Rotina de verificações dos dados de entrada: erros comuns
-        If txtVazao_nappe.Text = vbNullString Or txtLargura_nappe.Text = vbNullString Or txtAltura_nappe.Text = vbNullString Or _
-                    txtComprimento_nappe.Text = vbNullString Or txtAltura_total_nappe.Text = vbNullString Then
+        If Not IsNumeric(txtVazao_nappe.Text) Or Not IsNumeric(txtLargura_nappe.Text) Or Not IsNumeric(txtAltura_nappe.Text) Or _
+                    Not IsNumeric(txtComprimento_nappe.Text) Or Not IsNumeric(txtAltura_total_nappe.Text) Then
             Me.SSTabNappe.SelectedIndex = 0
             MessageBox.Show("Entrada incompleta de dados!", "Aviso!", MessageBoxButtons.OK, MessageBoxIcon.Information)
             controleNappe = 1

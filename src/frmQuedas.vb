@@ -11,6 +11,7 @@ Friend Class frmQuedas
     Private Sub cmdCalcular_degrau_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdCalcular_degrau.Click
         'Efetua os cálculos para uma seção retangular
         cmdOk.Enabled = False
+        Timer1.Enabled = False
         ProgressBar1.Value = 0 'Inicializa a barra de progresso
         ' Reset before validating; otherwise a failure from an earlier run would leave
         ' controleQuedas at 1 and block every later calculation.
@@ -88,6 +89,7 @@ Friend Class frmQuedas
             End If
             ' This runs for every key except a duplicate comma, including keys just suppressed, so
             ' any edit forces a new Calcular before the results tabs can be opened again.
+            Timer1.Enabled = False
             ProgressBar1.Value = 0 ' Zera o progresso
             cmdOk.Enabled = False
         End If
@@ -104,6 +106,7 @@ Friend Class frmQuedas
             If (eventArgs.KeyChar < "0"c Or eventArgs.KeyChar > "9"c) And eventArgs.KeyChar <> Chr(8) And eventArgs.KeyChar <> ","c Then
                 eventArgs.KeyChar = Chr(0)
             End If
+            Timer1.Enabled = False
             ProgressBar1.Value = 0
             cmdOk.Enabled = False
         End If
@@ -120,6 +123,7 @@ Friend Class frmQuedas
             If (eventArgs.KeyChar < "0"c Or eventArgs.KeyChar > "9"c) And eventArgs.KeyChar <> Chr(8) And eventArgs.KeyChar <> ","c Then
                 eventArgs.KeyChar = Chr(0)
             End If
+            Timer1.Enabled = False
             ProgressBar1.Value = 0
             cmdOk.Enabled = False
         End If
@@ -136,6 +140,7 @@ Friend Class frmQuedas
             If (eventArgs.KeyChar < "0"c Or eventArgs.KeyChar > "9"c) And eventArgs.KeyChar <> Chr(8) And eventArgs.KeyChar <> ","c Then
                 eventArgs.KeyChar = Chr(0)
             End If
+            Timer1.Enabled = False
             ProgressBar1.Value = 0
             cmdOk.Enabled = False
         End If
@@ -165,6 +170,11 @@ Friend Class frmQuedas
                     txtAltura_degrau.Text = vbNullString Or txtProf_Montante_degrau.Text = vbNullString Then
             Me.SSTabDegrau.SelectedIndex = 0
             MessageBox.Show("Entrada incompleta de dados!", "Aviso!", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            controleQuedas = 1
+        ElseIf Not IsNumeric(txtVazao_degrau.Text) Or Not IsNumeric(txtLargura_degrau.Text) Or _
+                    Not IsNumeric(txtAltura_degrau.Text) Or Not IsNumeric(txtProf_Montante_degrau.Text) Then
+            Me.SSTabDegrau.SelectedIndex = 0
+            MessageBox.Show("Dados incompatíveis para a resolução do problema!", "Aviso!", MessageBoxButtons.OK, MessageBoxIcon.Information)
             controleQuedas = 1
         Else
             Vazao = CDbl(txtVazao_degrau.Text)

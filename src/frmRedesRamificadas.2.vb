@@ -191,7 +191,7 @@ Partial Friend Class frmRedesRamificadas
             Combodados.Text = 1
             Exit Sub
         End If
-        If Textcomtre.Text = "" Then 'Verifica se os arquivos contem dados
+        If Not IsNumeric(Textcomtre.Text) Then 'Verifica se os arquivos contem dados
 
             ' não há dados necessários para se realizar os cálculos
 
@@ -204,11 +204,11 @@ Partial Friend Class frmRedesRamificadas
         ' between 20 and 2000.
         If textdia.Text = "" Then
             textdia.Text = 0
-        ElseIf textdia.Text = 0 Then
+        ElseIf IsNumeric(textdia.Text) AndAlso textdia.Text = 0 Then
 
             ' não há dados necessários para se realizar os cálculos
 
-        ElseIf textdia.Text < 20 Or textdia.Text > 2000 Then
+        ElseIf Not IsNumeric(textdia.Text) OrElse textdia.Text < 20 OrElse textdia.Text > 2000 Then
             MsgBox("Entre com valor apropriado para o diâmetro. Consulte a ajuda.", MsgBoxStyle.Exclamation, "Entrada incorreta de dados!")
             textdia.Focus()
             textdia.Text = ""
@@ -241,7 +241,7 @@ Partial Friend Class frmRedesRamificadas
         ' Every node row needs an elevation in column 1 before any segment data is written.
         For contanos = 0 To contano1 - 1
             cotano = GridNos.Item(1, contanos).Value
-            If cotano = "" Then
+            If Not IsNumeric(cotano) Then
                 MsgBox("Entre com todas as cotas dos nós.", MsgBoxStyle.Exclamation, "Entrada incorreta de dados!")
                 SSTab1.SelectedIndex = 0
                 txtcotano.Focus()

@@ -14,6 +14,7 @@ Friend Class frmRegimeEscoamento
 
     Private Sub cmdCalcular_regime_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdCalcular_regime.Click
         cmdOk.Enabled = False
+        Timer1.Enabled = False
         ProgressBar1.Value = 0 'Inicializa a barra de progresso
         controleRegime = 0
         Rotina_erros_regime()
@@ -40,6 +41,7 @@ Friend Class frmRegimeEscoamento
             If (eventArgs.KeyChar < "0"c Or eventArgs.KeyChar > "9"c) And eventArgs.KeyChar <> Chr(8) And eventArgs.KeyChar <> ","c Then
                 eventArgs.KeyChar = Chr(0)
             End If
+            Timer1.Enabled = False
             ProgressBar1.Value = 0 ' Zera o progresso
             cmdOk.Enabled = False
         End If
@@ -47,8 +49,8 @@ Friend Class frmRegimeEscoamento
 
     Sub Rotina_erros_regime()
         'Rotina de verificações dos dados de entrada: erros comuns
-        If txtVazao_regime.Text = vbNullString Or txtLargura_regime.Text = vbNullString Or _
-                    txtAltura_regime.Text = vbNullString Or txtComprimento_regime.Text = vbNullString Then
+        If Not IsNumeric(txtVazao_regime.Text) Or Not IsNumeric(txtLargura_regime.Text) Or _
+                    Not IsNumeric(txtAltura_regime.Text) Or Not IsNumeric(txtComprimento_regime.Text) Then
             Me.SSTabRegime.SelectedIndex = 0
             MessageBox.Show("Entrada incompleta de dados!", "Aviso!", MessageBoxButtons.OK, MessageBoxIcon.Information)
             controleRegime = 1

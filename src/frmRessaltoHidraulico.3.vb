@@ -28,7 +28,7 @@ Partial Friend Class frmRessaltoHidraulico
                                 Select Case cheque
                                     Case 0
                                         'Nome do dado - 17 - Criar para cada modulo
-                                        If txtRessalto1.Text = vbNullString Or txtRessalto2.Text = vbNullString Or txtRessalto3.Text = vbNullString Then
+                                        If Not IsNumeric(txtRessalto1.Text) Or Not IsNumeric(txtRessalto2.Text) Or Not IsNumeric(txtRessalto3.Text) Then
                                             GoTo label
                                         End If
 
@@ -54,7 +54,7 @@ Partial Friend Class frmRessaltoHidraulico
                                         End If
                                     Case 1
                                         'Nome do dado - 17 - Criar para cada modulo
-                                        If txtRessalto1.Text = vbNullString Or txtRessalto2.Text = vbNullString Or txtRessalto3.Text = vbNullString Or txtRessalto4.Text = vbNullString Then
+                                        If Not IsNumeric(txtRessalto1.Text) Or Not IsNumeric(txtRessalto2.Text) Or Not IsNumeric(txtRessalto3.Text) Or Not IsNumeric(txtRessalto4.Text) Then
                                             GoTo label
                                         End If
 
@@ -80,7 +80,7 @@ Partial Friend Class frmRessaltoHidraulico
                                 End Select
                             Case 2   'Trapezoidal
                                 'Nome do dado - 17 - Criar para cada modulo
-                                If txtRessalto1.Text = vbNullString Or txtRessalto2.Text = vbNullString Or txtRessalto3.Text = vbNullString Or txtRessalto4.Text = vbNullString Then
+                                If Not IsNumeric(txtRessalto1.Text) Or Not IsNumeric(txtRessalto2.Text) Or Not IsNumeric(txtRessalto3.Text) Or Not IsNumeric(txtRessalto4.Text) Then
                                     GoTo label
                                 End If
 
@@ -106,7 +106,7 @@ Partial Friend Class frmRessaltoHidraulico
 
                             Case 3   'Triangular
                                 'Nome do dado - 17 - Criar para cada modulo
-                                If txtRessalto1.Text = vbNullString Or txtRessalto2.Text = vbNullString Or txtRessalto3.Text = vbNullString Then
+                                If Not IsNumeric(txtRessalto1.Text) Or Not IsNumeric(txtRessalto2.Text) Or Not IsNumeric(txtRessalto3.Text) Then
                                     GoTo label
                                 End If
 
@@ -131,7 +131,7 @@ Partial Friend Class frmRessaltoHidraulico
 
                             Case 4   'Seção Circular
                                 'Nome do dado - 17 - Criar para cada modulo
-                                If txtRessalto1.Text = vbNullString Or txtRessalto2.Text = vbNullString Or txtRessalto3.Text = vbNullString Then
+                                If Not IsNumeric(txtRessalto1.Text) Or Not IsNumeric(txtRessalto2.Text) Or Not IsNumeric(txtRessalto3.Text) Then
                                     GoTo label
                                 End If
 

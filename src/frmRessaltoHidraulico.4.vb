@@ -35,6 +35,7 @@ Partial Friend Class frmRessaltoHidraulico
         Apresentacao3("Vazão - Q (m³/s)", legenda2, ProfundidadeConhecida(), legenda4)
         Resultados()
         txtRessalto1.Text = Nothing : txtRessalto2.Text = Nothing : txtRessalto3.Text = Nothing : txtRessalto4.Text = Nothing
+        Timer1.Enabled = False
         ProgressBar1.Value = 0
         cmdOk.Enabled = False
     End Sub
@@ -59,6 +60,7 @@ Partial Friend Class frmRessaltoHidraulico
         If eventSender.Checked Then
             opcao1 = 5
             lblRessalto3.Text = ProfundidadeConhecida()
+            Timer1.Enabled = False
             ProgressBar1.Value = 0
             cmdOk.Enabled = False
         End If
@@ -68,6 +70,7 @@ Partial Friend Class frmRessaltoHidraulico
         If eventSender.Checked Then
             opcao1 = 6
             lblRessalto3.Text = ProfundidadeConhecida()
+            Timer1.Enabled = False
             ProgressBar1.Value = 0
             cmdOk.Enabled = False
         End If
@@ -76,6 +79,7 @@ Partial Friend Class frmRessaltoHidraulico
     Private Sub chkInclinacao_ressalto_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkInclinacao_ressalto.CheckStateChanged
         cheque = If(chkInclinacao_ressalto.Checked, 1, 0)
         Resultados()
+        Timer1.Enabled = False
         ProgressBar1.Value = 0
         cmdOk.Enabled = False
     End Sub
@@ -91,6 +95,7 @@ Partial Friend Class frmRessaltoHidraulico
 
     Private Sub cmdCalcular_ressalto_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdCalcular_ressalto.Click
         controleRessalto = 0
+        Timer1.Enabled = False
         ProgressBar1.Value = 0
         cmdOk.Enabled = False
         Rotina_erros_ressalto()
@@ -151,6 +156,7 @@ Partial Friend Class frmRessaltoHidraulico
             If (eventArgs.KeyChar < "0"c Or eventArgs.KeyChar > "9"c) And eventArgs.KeyChar <> Chr(8) And eventArgs.KeyChar <> ","c Then
                 eventArgs.KeyChar = Chr(0)
             End If
+            Timer1.Enabled = False
             ProgressBar1.Value = 0
             cmdOk.Enabled = False
         End If

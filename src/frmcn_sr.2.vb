@@ -76,6 +76,7 @@ Partial Friend Class frmcn_sr
             Interface4("Área molhada (m²)", "Coeficiente de Manning", "Declividade (m/m)", "Diâmetro (m)", "Número de Froude", "Profundidade do fluxo (m)", "Relação Y/D", "Vazão (m³/s)", "Velocidade (m/s)", "")
             ' Any earlier result belongs to the previous section, so progress is cleared and OK
             ' stays off until a new solve is set up.
+            Timer1.Enabled = False
             ProgressBar1.Value = 0
             cmdOk.Enabled = False
         End If
@@ -85,6 +86,7 @@ Partial Friend Class frmcn_sr
             Interface1()
             K = 1
             Interface4("Área molhada (m²)", "Coeficiente de Manning", "Declividade (m/m)", "Largura superficial (m)", "Número de Froude", "Profundidade do fluxo (m)", "Vazão (m³/s)", "Velocidade (m/s)", "", "")
+            Timer1.Enabled = False
             ProgressBar1.Value = 0
             cmdOk.Enabled = False
         End If
@@ -95,6 +97,7 @@ Partial Friend Class frmcn_sr
             Interface1()
             K = 2
             Interface4("Área molhada (m²)", "Coeficiente de Manning", "Declividade (m/m)", "Inclinação lateral (h/v)", "Largura superior (m)", "Largura do fundo (m)", "Número de Froude", "Profundidade do fluxo (m)", "Vazão (m³/s)", "Velocidade (m/s)")
+            Timer1.Enabled = False
             ProgressBar1.Value = 0
             cmdOk.Enabled = False
         End If
@@ -105,6 +108,7 @@ Partial Friend Class frmcn_sr
             Interface1()
             K = 3
             Interface4("Área molhada (m²)", "Coeficiente de Manning", "Declividade (m/m)", "Inclinação lateral (h/v)", "Largura superior (m)", "Número de Froude", "Profundidade do fluxo (m)", "Vazão (m³/s)", "Velocidade (m/s)", "")
+            Timer1.Enabled = False
             ProgressBar1.Value = 0
             cmdOk.Enabled = False
         End If

@@ -242,6 +242,7 @@ Partial Friend Class frmcn_sr
 		' These are reset before every run, so the progress bar and the counter behind the loop
 		' message start from zero. cmdOk stays disabled unless the calculation enables it again.
 		BT = 0
+		Timer1.Enabled = False
 		ProgressBar1.Value = 0
 		controleSecoes = 0
 		

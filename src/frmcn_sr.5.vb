@@ -34,8 +34,8 @@ Partial Friend Class frmcn_sr
                             GoTo Fim
                         End If
                     Case 4
-                        If txtsr_variável1.Text = Nothing Or txtsr_variável2.Text = Nothing Or _
-                            txtsr_variável3.Text = Nothing Or txtsr_variável4.Text = Nothing Then
+                        If Not IsNumeric(txtsr_variável1.Text) Or Not IsNumeric(txtsr_variável2.Text) Or _
+                            Not IsNumeric(txtsr_variável3.Text) Or Not IsNumeric(txtsr_variável4.Text) Then
                         Else
 
                             ' The converted text is written back to the boxes before CSng parses

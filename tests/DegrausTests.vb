@@ -15,6 +15,9 @@ Public Class DegrausTests
         f.txtProf_Montante_degrau.Text = "0,5"
         Ui.Click(f.cmdCalcular_degrau)
         Assert.Contains("Entrada incompleta de dados!", Ui.Messages)
+        f.txtAltura_degrau.Text = ","
+        Ui.Click(f.cmdCalcular_degrau)
+        Assert.Contains("Dados incompatíveis para a resolução do problema!", Ui.Messages)
 
         f.txtAltura_degrau.Text = "1"
         Ui.Click(f.cmdCalcular_degrau)

@@ -9,9 +9,13 @@ Public Class MaxEfTests
         Assert.Contains("Entrada incompleta de dados!", Ui.Messages)
 
         f.optme_retangular.Checked = True
-        f.txtme_variável1.Text = "2"
+        ' A lone comma passes the key filter but is no number.
+        f.txtme_variável1.Text = ","
         f.txtme_variável2.Text = "0,015"
         f.txtme_variável3.Text = "0,001"
+        Ui.Click(f.cmdme_calcular)
+        Assert.Equal({"Entrada incompleta de dados!", "Entrada incompleta de dados!"}, Ui.Messages)
+        f.txtme_variável1.Text = "2"
         Ui.Click(f.cmdme_calcular)
         Assert.True(Ui.WaitFor(Function() f.cmdOk.Enabled))
         Ui.Click(f.cmdOk)

@@ -62,8 +62,10 @@ Public Class RedesTests
 
     <Fact>
     Public Sub DiameterOutOfRangeIsRefused()
-        Dim f = Rede("10")
-        Assert.Equal({"Entre com valor apropriado para o diâmetro. Consulte a ajuda."}, Ui.Messages)
-        f.Close()
+        For Each diametro In {"10", ","}
+            Dim f = Rede(diametro)
+            Assert.Equal({"Entre com valor apropriado para o diâmetro. Consulte a ajuda."}, Ui.Messages)
+            f.Close()
+        Next
     End Sub
 End Class

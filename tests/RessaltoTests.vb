@@ -72,6 +72,10 @@ Public Class RessaltoTests
         f = Calcula(f.optRetangular_Ressalto, "10", "", "0,5")
         Assert.Contains("Entrada incompleta de dados!", Ui.Messages)
         Assert.False(f.cmdOk.Enabled)
+        ' A lone comma passes the key filter but is no number.
+        f.txtRessalto2.Text = ","
+        Ui.Click(f.cmdCalcular_ressalto)
+        Assert.Equal({"Entrada incompleta de dados!", "Entrada incompleta de dados!"}, Ui.Messages)
         f.Close()
     End Sub
 

@@ -122,6 +122,10 @@ Public Class SingularidadesTests
         f.txtBaseMenor.Text = ""
         Ui.Click(f.cmdCalcular)
         Assert.Equal({"Entrada incompleta de dados!"}, Ui.Messages)
+        ' A lone comma passes the key filter but is no number.
+        f.txtBaseMenor.Text = ","
+        Ui.Click(f.cmdCalcular)
+        Assert.Equal({"Entrada incompleta de dados!", "Entrada incompleta de dados!"}, Ui.Messages)
         f.Close()
     End Sub
 

@@ -72,14 +72,17 @@ Public Class TrechosTests
             Ui.Click(f.cmdCalcular)
             Assert.Equal("Entrada incompleta de dados!", Ui.Messages.Last())
         Next
-        ' Profundidade nula; depois Eres 1,0 abaixo da energia crítica (1,113 m).
+        ' Profundidade só com vírgula, depois nula; depois Eres 1,0 abaixo da energia crítica (1,113 m).
         f.txtNumeroTrechos.Text = "2"
+        f.txtProfInicialCanal.Text = ","
+        Ui.Click(f.cmdCalcular)
+        Assert.Equal("Entrada incompleta de dados!", Ui.Messages.Last())
         For Each y In {"0", "0,5"}
             f.txtProfInicialCanal.Text = y
             Ui.Click(f.cmdCalcular)
             Assert.Equal("Dados incompatíveis para a resolução do problema!", Ui.Messages.Last())
         Next
-        Assert.Equal(4, Ui.Messages.Count)
+        Assert.Equal(5, Ui.Messages.Count)
         Assert.False(Ui.WaitFor(Function() f.cmdOk.Enabled, 1.5))
         f.Close()
     End Sub
