@@ -49,7 +49,7 @@ Partial Friend Class frmRedesRamificadas
         ' Both options start cleared, so neither choice is preselected when the screen opens.
         Me.Option1.Checked = False
         Me.Option2.Checked = False
-        Me.Text1.Focus()
+        Me.ActiveControl = Me.Text1
         ' Water temperatures (°C) for the Universal formula; roterro2 falls back to 20.
         Me.tempa.Items.AddRange(New Object() {"0", "5", "10", "15", "20", "25", "30", "35", "40"})
 
