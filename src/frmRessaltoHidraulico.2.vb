@@ -50,7 +50,7 @@ Partial Friend Class frmRessaltoHidraulico
 				lblRessalto3.Top = VB6.TwipsToPixelsY(1670)
 				txtRessalto1.Top = VB6.TwipsToPixelsY(730)
 				txtRessalto2.Top = VB6.TwipsToPixelsY(1190)
-				txtRessalto3.Top = VB6.TwipsToPixelsY(1670)
+				txtRessalto3.Top = VB6.TwipsToPixelsY(1650)
 				' The fourth input is only hidden, not cleared, so any text typed into it stays in
 				' the box.
 				lblRessalto4.Visible = False
@@ -173,7 +173,7 @@ Partial Friend Class frmRessaltoHidraulico
 				lblRessalto3.Top = VB6.TwipsToPixelsY(1670)
 				txtRessalto1.Top = VB6.TwipsToPixelsY(730)
 				txtRessalto2.Top = VB6.TwipsToPixelsY(1190)
-				txtRessalto3.Top = VB6.TwipsToPixelsY(1670)
+				txtRessalto3.Top = VB6.TwipsToPixelsY(1650)
 				lblResultado1_ressalto.BackColor = Color.Transparent
 				lblResultado2_ressalto.BackColor = Color.Transparent
 				lblResultado3_ressalto.BackColor = Color.Transparent
@@ -209,7 +209,7 @@ Partial Friend Class frmRessaltoHidraulico
 				lblRessalto3.Top = VB6.TwipsToPixelsY(1670)
 				txtRessalto1.Top = VB6.TwipsToPixelsY(730)
 				txtRessalto2.Top = VB6.TwipsToPixelsY(1190)
-				txtRessalto3.Top = VB6.TwipsToPixelsY(1670)
+				txtRessalto3.Top = VB6.TwipsToPixelsY(1650)
 				lblRessalto4.Visible = False
 				txtRessalto4.Visible = False
 				lblResultado1_ressalto.BackColor = Color.Transparent
