@@ -82,6 +82,7 @@ Friend Class frmSecoesCDTabM
 		optsr_TM_1.Checked = False
 		optsr_TM_2.Checked = False
 		optsr_TM_3.Checked = False
+		cmdsr_TM_Inserir.Enabled = False
 		If optsr_TM_artificial.Checked = True Then
 			With Me.cbosr_TM_1
 				Select Case .SelectedIndex
@@ -214,8 +215,7 @@ Friend Class frmSecoesCDTabM
 	End Sub
 	
 	''' <summary>
-	''' The label text is copied as shown into the calculation form's default instance. If no option
-	''' is checked, nothing is written and the dialog still closes.
+	''' The label text is copied as shown into the calculation form's default instance.
 	''' </summary>
 	Private Sub cmdsr_TM_Inserir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdsr_TM_Inserir.Click
 		If optsr_TM_1.Checked Then

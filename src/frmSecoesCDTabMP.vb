@@ -92,6 +92,7 @@ Friend Class frmSecoesCDTabMP
         optsr_TM_1.Checked = False
         optsr_TM_2.Checked = False
         optsr_TM_3.Checked = False
+        cmdsr_TM_Inserir.Enabled = False
 
         ' False covers Natural. The combo stays disabled until Artificial or Natural is picked.
         Select Case optsr_TM_artificial.Checked
@@ -227,8 +228,7 @@ Friend Class frmSecoesCDTabMP
     Private Sub frmSecoesIrregularesTabM_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
     End Sub
     ''' <summary>
-    ''' The label text is copied as shown, including its culture's decimal separator. If no option
-    ''' is checked, nothing is copied and the dialog still closes.
+    ''' The label text is copied as shown, including its culture's decimal separator.
     ''' </summary>
     Private Sub cmdsr_TM_Inserir_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdsr_TM_Inserir.Click
 

@@ -81,6 +81,7 @@ Friend Class frmSecoesCDTabMPP
         optsr_TM_1.Checked = False
         optsr_TM_2.Checked = False
         optsr_TM_3.Checked = False
+        cmdsr_TM_Inserir.Enabled = False
         ' Select Case True takes the first true branch, so any state other than artificial checked
         ' reads the natural table.
         Select Case True
@@ -213,8 +214,7 @@ Friend Class frmSecoesCDTabMPP
     End Sub
 
     ''' <summary>
-    ''' The label text is copied as displayed. With no option checked, the form closes without
-    ''' changing coefplan.
+    ''' The label text is copied as displayed.
     ''' </summary>
     Private Sub cmdsr_TM_Inserir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdsr_TM_Inserir.Click
         If optsr_TM_1.Checked Then

@@ -86,6 +86,7 @@ Friend Class frmSecoesGVTabM
         optsr_TM_1.Checked = False
         optsr_TM_2.Checked = False
         optsr_TM_3.Checked = False
+        cmdsr_TM_Inserir.Enabled = False
 
         ' Case Else is the natural channel, since the list is only enabled after one of the two
         ' nature options is checked.

@@ -87,6 +87,7 @@ Friend Class frmSecoesGVTabMP
         optsr_TM_1.Checked = False
         optsr_TM_2.Checked = False
         optsr_TM_3.Checked = False
+        cmdsr_TM_Inserir.Enabled = False
         If optsr_TM_artificial.Checked = True Then
             Select Case cbosr_TM_1.SelectedIndex
                 Case 0
@@ -215,7 +216,6 @@ Friend Class frmSecoesGVTabMP
     End Sub
 
     Private Sub cmdsr_TM_Inserir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdsr_TM_Inserir.Click
-        ' If no option is checked, txtVariavel04 is left unchanged and the dialog still closes.
         If optsr_TM_1.Checked Then
             ' Writes through the default form instance of frmSecoesIrregularesGV.
             frmSecoesIrregularesGV.txtVariavel04.Text = lblsr_TM_11.Text

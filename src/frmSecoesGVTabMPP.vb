@@ -84,6 +84,8 @@ Friend Class frmSecoesGVTabMPP
         optsr_TM_2.Checked = False
         optsr_TM_3.Checked = False
 
+        cmdsr_TM_Inserir.Enabled = False
+
         'SEÇAO ARTIFICIAL
         If optsr_TM_artificial.Checked Then
             ' Cases follow the order of the Items.Add calls in the artificial handler; reordering
@@ -219,8 +221,7 @@ Friend Class frmSecoesGVTabMPP
     End Sub
 	
     ''' <summary>
-    ''' The value is copied as the label's text; if no option is checked, nothing is written and the
-    ''' form just closes.
+    ''' The value is copied as the label's text.
     ''' </summary>
     Private Sub cmdsr_TM_Inserir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdsr_TM_Inserir.Click
         If optsr_TM_1.Checked Then

@@ -98,6 +98,7 @@ Friend Class frmSecoesIrregularesTabM
         optsr_TM_1.Checked = False
         optsr_TM_2.Checked = False
         optsr_TM_3.Checked = False
+        cmdsr_TM_Inserir.Enabled = False
 
 
         Dim Option1 As Boolean
@@ -265,8 +266,7 @@ Friend Class frmSecoesIrregularesTabM
 
     ''' <summary>
     ''' Copies the label text exactly as shown into txtVariavel03 on the default instance of
-    ''' frmSecoesIrregularesUniforme. If no option is checked, nothing is copied and the dialog just
-    ''' closes.
+    ''' frmSecoesIrregularesUniforme.
     ''' </summary>
     Private Sub cmdsr_TM_Inserir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdsr_TM_Inserir.Click
         If optsr_TM_1.Checked Then

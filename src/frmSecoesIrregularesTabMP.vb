@@ -96,6 +96,7 @@ Friend Class frmSecoesIrregularesTabMP
         optsr_TM_1.Checked = False
         optsr_TM_2.Checked = False
         optsr_TM_3.Checked = False
+        cmdsr_TM_Inserir.Enabled = False
 		
 		If optsr_TM_artificial.Checked = cbo1 Then
 			
@@ -246,8 +247,7 @@ Friend Class frmSecoesIrregularesTabMP
 	
 	Private Sub cmdsr_TM_Inserir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdsr_TM_Inserir.Click
 		
-		' The label text is copied as shown, not parsed. If no option is checked, nothing is
-		' written and the form still closes.
+		' The label text is copied as shown, not parsed.
 		If optsr_TM_1.Checked = True Then
 			frmSecoesIrregularesUniforme.txtVariavel04.Text = lblsr_TM_11.Text
 		Else

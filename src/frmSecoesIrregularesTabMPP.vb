@@ -86,6 +86,7 @@ Friend Class frmSecoesIrregularesTabMPP
         optsr_TM_1.Checked = False
         optsr_TM_2.Checked = False
         optsr_TM_3.Checked = False
+        cmdsr_TM_Inserir.Enabled = False
 
         ' Under Option Strict Off each number becomes label text through the current culture. For
         ' example, 0.02 shows as "0.02", not "0.020", and may use a comma as the decimal
@@ -223,8 +224,7 @@ Friend Class frmSecoesIrregularesTabMPP
 	Private Sub frmSecoesIrregularesTabM_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 	End Sub
 	''' <summary>
-	''' Copies the label text as displayed into coefplan. If no option is checked, nothing is copied
-	''' and the dialog still closes.
+	''' Copies the label text as displayed into coefplan.
 	''' </summary>
 	Private Sub cmdsr_TM_Inserir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdsr_TM_Inserir.Click
 		If optsr_TM_1.Checked = True Then

@@ -113,6 +113,7 @@ Friend Class frmSecoesRegularesTabM
         optsr_TM_1.Checked = False
         optsr_TM_2.Checked = False
         optsr_TM_3.Checked = False
+        cmdsr_TM_Inserir.Enabled = False
 
 
         ' The nature is read from optsr_TM_artificial alone, so any state where it is unchecked

@@ -83,6 +83,7 @@ Friend Class frmTuneisCD
 		optsr_TM_1.Checked = False
 		optsr_TM_2.Checked = False
 		optsr_TM_3.Checked = False
+		cmdsr_TM_Inserir.Enabled = False
 		
 		' The combo index is read against the table for the checked channel nature. Each Case
 		' number must match the position of the item added in the matching CheckedChanged handler,

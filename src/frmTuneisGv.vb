@@ -80,6 +80,7 @@ Friend Class frmTuneisGv
         optsr_TM_1.Checked = False
         optsr_TM_2.Checked = False
         optsr_TM_3.Checked = False
+        cmdsr_TM_Inserir.Enabled = False
 
         Select Case optsr_TM_artificial.Checked
             Case True
@@ -223,7 +224,7 @@ Friend Class frmTuneisGv
 
     ''' <summary>
     ''' Writes the text of the chosen label, unchanged, into the default instance of the section
-    ''' form. If no option is checked, nothing is written and the dialog still closes.
+    ''' form.
     ''' </summary>
     Private Sub cmdsr_TM_Inserir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdsr_TM_Inserir.Click
         If optsr_TM_1.Checked Then

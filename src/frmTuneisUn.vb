@@ -100,6 +100,7 @@ Friend Class frmTuneisUn
 		optsr_TM_1.Checked = False
 		optsr_TM_2.Checked = False
 		optsr_TM_3.Checked = False
+		cmdsr_TM_Inserir.Enabled = False
 		
 		' The combo is enabled only after a nature is chosen, so Case Else here means the natural
 		' list.
@@ -231,8 +232,7 @@ Friend Class frmTuneisUn
 
     Private Sub cmdsr_TM_Inserir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdsr_TM_Inserir.Click
         
-        ' The label text is copied as displayed. If no option is checked, the target field is left
-        ' as it was and the dialog still closes.
+        ' The label text is copied as displayed.
         If optsr_TM_1.Checked = True Then
             My.Forms.frmSecoesTuneisUniforme.txtVariavel03.Text = lblsr_TM_11.Text
         ElseIf optsr_TM_2.Checked = True Then
