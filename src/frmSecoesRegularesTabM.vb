@@ -267,8 +267,8 @@ Friend Class frmSecoesRegularesTabM
 
         Select Case True
             ' Select Case True takes the first case that is true. The geometry options of all
-            ' three forms are tested together, so a form that is not the target can decide r. If
-            ' no option is checked, r stays 0 and nothing is written.
+            ' three forms are tested together here; the uniform-flow form takes r from its own
+            ' options below. If no option is checked, r stays 0 and nothing is written.
             Case frmcn_sr.optsr_retangular.Checked Or frmGVariado.optgv_retangular.Checked Or frmMaxEf.optme_retangular.Checked
                 r = 1
 
@@ -289,6 +289,11 @@ Friend Class frmSecoesRegularesTabM
         Select Case Esc_Livres.Form
 
             Case "Uniforme - Seções regulares"
+                r = 0
+                If frmcn_sr.optsr_retangular.Checked Then r = 1
+                If frmcn_sr.optsr_trapezoidal.Checked Then r = 2
+                If frmcn_sr.optsr_triangular.Checked Then r = 3
+                If frmcn_sr.optsr_circular.Checked Then r = 4
                 Select Case True
                     ' v is the unknown chosen on the uniform-flow form. When v = 3 the Manning
                     ' coefficient itself is the unknown, so no case below writes anything.
