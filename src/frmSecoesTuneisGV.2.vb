@@ -71,6 +71,7 @@ Partial Public Class frmSecoesTuneisGV
             ' A run above 100 iterations stops here with btnOk disabled. No results are shown for
             ' it.
             If interacoes > 100.0# Then
+                Me.TimerModulo.Enabled = False
                 Me.Cursor = Cursors.Default
                 btnOk.Enabled = False
                 Me.ProgressBarModulo.Value = 0
@@ -160,6 +161,7 @@ Partial Public Class frmSecoesTuneisGV
         txtVariavel01.Text = SisCCoH.Esc_Livres.Configuração_PV(txtVariavel01.Text)
         txtVariavel02.Text = SisCCoH.Esc_Livres.Configuração_PV(txtVariavel02.Text)
         txtVariavel03.Text = SisCCoH.Esc_Livres.Configuração_PV(txtVariavel03.Text)
+        TextBox1.Text = SisCCoH.Esc_Livres.Configuração_PV(TextBox1.Text)
 
 
         vazao = CDbl(txtVariavel01.Text)
