@@ -20,6 +20,7 @@ Partial Friend Class frmSkimmingFlow
         ' Ok stays off until a new calculation has run, so a result from earlier inputs cannot be
         ' confirmed.
         cmdOk.Enabled = False
+        Timer1.Enabled = False
         Call Rotina_erros_Escadas()
 
     End Sub
@@ -130,6 +131,7 @@ Partial Friend Class frmSkimmingFlow
             ' Every keystroke except a rejected second comma clears the progress bar and disables
             ' Ok, even when the key itself is rejected. Any edit therefore invalidates the shown
             ' result.
+            Timer1.Enabled = False
             ProgressBar1.Value = 0
             cmdOk.Enabled = False
         End If
@@ -148,6 +150,7 @@ Partial Friend Class frmSkimmingFlow
             If (eventArgs.KeyChar < Chr(48) Or eventArgs.KeyChar > Chr(57)) And eventArgs.KeyChar <> Chr(8) And eventArgs.KeyChar <> Chr(44) Then
                 eventArgs.KeyChar = Chr(0)
             End If
+            Timer1.Enabled = False
             ProgressBar1.Value = 0
             cmdOk.Enabled = False
         End If
@@ -166,6 +169,7 @@ Partial Friend Class frmSkimmingFlow
             If (eventArgs.KeyChar < Chr(48) Or eventArgs.KeyChar > Chr(57)) And eventArgs.KeyChar <> Chr(8) And eventArgs.KeyChar <> Chr(44) Then
                 eventArgs.KeyChar = Chr(0)
             End If
+            Timer1.Enabled = False
             ProgressBar1.Value = 0
             cmdOk.Enabled = False
         End If
@@ -184,6 +188,7 @@ Partial Friend Class frmSkimmingFlow
             If (eventArgs.KeyChar < Chr(48) Or eventArgs.KeyChar > Chr(57)) And eventArgs.KeyChar <> Chr(8) And eventArgs.KeyChar <> Chr(44) Then
                 eventArgs.KeyChar = Chr(0)
             End If
+            Timer1.Enabled = False
             ProgressBar1.Value = 0
             cmdOk.Enabled = False
         End If
@@ -201,6 +206,7 @@ Partial Friend Class frmSkimmingFlow
             If (eventArgs.KeyChar < Chr(48) Or eventArgs.KeyChar > Chr(57)) And eventArgs.KeyChar <> Chr(8) And eventArgs.KeyChar <> Chr(44) Then
                 eventArgs.KeyChar = Chr(0)
             End If
+            Timer1.Enabled = False
             ProgressBar1.Value = 0
             cmdOk.Enabled = False
         End If
@@ -216,9 +222,9 @@ Partial Friend Class frmSkimmingFlow
 
         Dim Q, Y, L, S, Aux As Double
 
-        ' Only empty fields are caught here. The key filter keeps out everything but digits and
-        ' commas.
-        If txtVazao_Escadas.Text = vbNullString Or txtAltura_Escadas.Text = vbNullString Or txtComprimento_Escada.Text = vbNullString Or txtLargura_Escadas.Text = vbNullString Or txtAltura_degr_Escadas.Text = vbNullString Then
+        ' Empty fields and fields that do not form a number, such as a lone comma, are caught
+        ' here. The key filter keeps out everything but digits and commas.
+        If Not IsNumeric(txtVazao_Escadas.Text) Or Not IsNumeric(txtAltura_Escadas.Text) Or Not IsNumeric(txtComprimento_Escada.Text) Or Not IsNumeric(txtLargura_Escadas.Text) Or Not IsNumeric(txtAltura_degr_Escadas.Text) Then
             SSTabEscadas.SelectedIndex = 0
             MessageBox.Show("Entrada incompleta de dados!", "Aviso!", MessageBoxButtons.OK, MessageBoxIcon.Information)
             txtVazao_Escadas.Focus()
