@@ -15,6 +15,7 @@ Partial Friend Class frmEscoamentoCritico
 	''' </summary>
 	Private Sub cmdcr_calcular_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdcr_calcular.Click
 		BT = 0
+		Timer1.Enabled = False
 		ProgressBar1.Value = 0
 		controleCritico = 0
 		cmdOk.Enabled = False
@@ -293,6 +294,7 @@ Partial Friend Class frmEscoamentoCritico
         Me.txtcr_variável1.Enabled = False
         Me.txtcr_variável2.Enabled = False
         Me.txtcr_variável3.Enabled = False
+        Me.cmdOk.Enabled = False
         Call Interface3()
     End Sub
     

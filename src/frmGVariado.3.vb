@@ -143,6 +143,7 @@ Partial Friend Class frmGVariado
         ' A value of 2 marks a run started from the Calcular button. Rotina_erros lowers it to 1
         ' when the section, the mode or a field is missing.
         Calcular = 2
+        Timer1.Enabled = False
         ProgressBar1.Value = Nothing
         cmdOk.Enabled = False
 
@@ -411,7 +412,7 @@ Erro5:
                 'usuário. Esta rotina apanha os casos das janelas acima
                 'Trechos com declive negativo na auxiliar não identificados no programa principal e Área molhada maior que 30% da total no PP
 
-                If SSTabgv.TabIndex > 1 Then
+                If SSTabgv.SelectedIndex > 1 Then
                     msg1 = "Dados incompatíveis para a resolução do problema!"
                     tit1 = "Aviso!"
                     MsgBox(msg1, MsgBoxStyle.Information, tit1)

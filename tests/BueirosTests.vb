@@ -52,6 +52,12 @@ Public Class BueirosTests
         Assert.Equal(2.758, Num(f.lblResposta7_bueiro), 3)
         ' The report lists the fill height among the inputs.
         Assert.Equal(f.lbbueiro7.Text, f.GridRelatorioDados(0, 7).Value)
+        ' A larger flow turns it into an orifice; h2 must not sit on Hm or on the fill height.
+        Calcular(f, "8")
+        Assert.True(Ui.WaitFor(Function() f.cmdOk.Enabled))
+        Assert.Equal("Orifício", f.lblResposta2_bueiro.Text)
+        Assert.False(f.lblh2_bueiro.Bounds.IntersectsWith(f.lblH_aterro_bueiro.Bounds))
+        Assert.False(f.lblh2_bueiro.Bounds.IntersectsWith(f.lblHm2_bueiros.Bounds))
         f.Close()
     End Sub
 
@@ -65,6 +71,10 @@ Public Class BueirosTests
         Calcular(f, "", "0,015", "0,01", "30", "1", "3")
         Assert.Equal({"Entrada incompleta de dados!"}, Ui.Messages)
         Assert.False(f.cmdOk.Enabled)
+        ' A lone comma passes the key filter but is no number.
+        Calcular(f, ",")
+        Assert.Equal({"Dados incompatíveis para a resolução do problema!"}, Ui.Messages)
+        Assert.False(f.Timer1.Enabled)
         f.Close()
     End Sub
 
