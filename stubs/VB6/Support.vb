@@ -1,6 +1,6 @@
 ' Stand-in for the VB6 compatibility library (Microsoft.VisualBasic.Compatibility.VB6), which cannot
-Imports System.Collections.Generic
 ' be had here: only the members SisCCoH calls. A Module, so VB6.X, Support.X and bare X all resolve.
+Imports System.Collections.Generic
 Imports System.ComponentModel
 Imports System.Windows.Forms
 
