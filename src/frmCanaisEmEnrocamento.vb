@@ -414,7 +414,7 @@ Public Class frmCanaisEmEnrocamento
     Private Sub calcProfEscoamento()
 
         Dim i As Object
-        Dim Q1, b1, m1, i1, base1, limsup1, limsup2, liminf1, AlgumaCoisa, tempor1 As Single
+        Dim Q1, b1, m1, i1, base1, limsup1, limsup2, liminf1, An, Bn As Single
         Dim An_1(361), F(11), F_inverso(11) As Single
         Dim F_grau As Short
         Dim Raizes(2) As Single
@@ -461,11 +461,11 @@ Public Class frmCanaisEmEnrocamento
         Next
 
         ' Encontrando o An de acordo com a Carência (Grau1) do polinômio de F(Yi)
-        tempor1 = Bn_Calculo(F, 10)
-        AlgumaCoisa = An_Calculo(F, 10)
+        Bn = Bn_Calculo(F, 10)
+        An = An_Calculo(F, 10)
         F_grau = Grau_Calculo(F, 10)
 
-        limsup1 = LimSuperior(tempor1, AlgumaCoisa, F_grau)
+        limsup1 = LimSuperior(Bn, An, F_grau)
 
         '-------------------------------------------------------------------------------------------------
         ' Polinômio com os coeficientes em ordem inversa
@@ -486,12 +486,12 @@ Public Class frmCanaisEmEnrocamento
             F_inverso(i) = Verificação_An(F_inverso, F_inverso(i), 10)
         Next
 
-        tempor1 = Bn_Calculo(F_inverso, 10)
-        AlgumaCoisa = An_Calculo(F_inverso, 10)
+        Bn = Bn_Calculo(F_inverso, 10)
+        An = An_Calculo(F_inverso, 10)
         F_grau = Grau_Calculo(F_inverso, 10)
 
         ' Encontrando o Yi = Limite inferior
-        limsup2 = LimSuperior(tempor1, AlgumaCoisa, F_grau)
+        limsup2 = LimSuperior(Bn, An, F_grau)
         liminf1 = LimInferior(limsup2)
 
         '-------------------------------------------------------------------------------------------------
