@@ -12,16 +12,13 @@ Module Quedas
         Dim Q As Single
         Dim h As Single
         Dim B As Single
-        Dim D As Single
 
         Q = Var_Quedas1
         h = Var_Quedas2
         B = Var_Quedas3
 
         'Número de queda: D = q² / (g h³), com q = Q / B
-        D = (Q / B) ^ 2 / (9.81 * h ^ 3)
-
-        Return D
+        Return (Q / B) ^ 2 / (9.81 * h ^ 3)
 
     End Function
 
@@ -29,14 +26,11 @@ Module Quedas
 
         Dim D As Single
         Dim h As Single
-        Dim Ld As Single
 
         D = Var_Quedas1
         h = Var_Quedas2
 
-        Ld = 4.3 * h * D ^ 0.27
-
-        Return Ld
+        Return 4.3 * h * D ^ 0.27
 
     End Function
 
@@ -44,15 +38,12 @@ Module Quedas
 
         Dim D As Single
         Dim h As Single
-        Dim Yp As Single
 
         D = Var_Quedas1
         h = Var_Quedas2
 
         'Profundidade do colchão sob a lâmina
-        Yp = h * D ^ 0.22
-
-        Return Yp
+        Return h * D ^ 0.22
 
     End Function
 
@@ -60,15 +51,12 @@ Module Quedas
 
         Dim D As Single
         Dim h As Single
-        Dim y1 As Single
 
         D = Var_Quedas1
         h = Var_Quedas2
 
         'Profundidade no pé da queda
-        y1 = 0.54 * h * D ^ 0.425
-
-        Return y1
+        Return 0.54 * h * D ^ 0.425
 
     End Function
 
@@ -76,15 +64,12 @@ Module Quedas
 
         Dim D As Single
         Dim h As Single
-        Dim y2 As Single
 
         D = Var_Quedas1
         h = Var_Quedas2
 
         'Profundidade a jusante do ressalto
-        y2 = 1.66 * h * D ^ 0.27
-
-        Return y2
+        Return 1.66 * h * D ^ 0.27
 
     End Function
 
@@ -92,14 +77,11 @@ Module Quedas
 
         Dim y1 As Single
         Dim y2 As Single
-        Dim Lj As Single
 
         y1 = Var_Quedas1
         y2 = Var_Quedas2
 
-        Lj = 6.9 * (y2 - y1)
-
-        Return Lj
+        Return 6.9 * (y2 - y1)
 
     End Function
 
