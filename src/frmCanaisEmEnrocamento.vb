@@ -282,28 +282,22 @@ Public Class frmCanaisEmEnrocamento
         Else
 
             ' The text-to-Double assignments below use the current culture; text that does not
-            ' parse, such as a lone comma, is rejected first. Zero and negative values are rejected so that
-            ' Q/b and the fractional powers stay defined.
+            ' parse, such as a lone comma, leaves its value at 0. Zero and negative values are
+            ' rejected so that Q/b and the fractional powers stay defined.
             Dim f As Double
             Dim g As Double
             Dim h As Double
             Dim i As Double
             Dim j As Double
 
-            If Not IsNumeric(txtVazaoProjeto.Text) Or Not IsNumeric(txtBaseMenor.Text) Or Not IsNumeric(txtInclinacaoLateral.Text) Or Not IsNumeric(txtDeclividade.Text) Or Not IsNumeric(txtCu.Text) Then
-                MessageBox.Show("Dados incompatíveis para a resolução do problema!", "Aviso!", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
-                SSTabCanaisEnrocamento.SelectedIndex = 0
-                txtVazaoProjeto.Focus()
-                existeErro = True
-                Exit Sub
-            End If
-
             ' Pegando os valores dos campos de texto
-            f = txtVazaoProjeto.Text
-            g = txtBaseMenor.Text
-            h = txtInclinacaoLateral.Text
-            i = txtDeclividade.Text
-            j = txtCu.Text
+            If IsNumeric(txtVazaoProjeto.Text) And IsNumeric(txtBaseMenor.Text) And IsNumeric(txtInclinacaoLateral.Text) And IsNumeric(txtDeclividade.Text) And IsNumeric(txtCu.Text) Then
+                f = txtVazaoProjeto.Text
+                g = txtBaseMenor.Text
+                h = txtInclinacaoLateral.Text
+                i = txtDeclividade.Text
+                j = txtCu.Text
+            End If
 
             ' Verificando a compatibilidade de dados
             If (((f < 0) Or (f = 0)) Or ((g < 0) Or (g = 0)) Or ((h < 0) Or (h = 0)) Or ((i < 0) Or (i = 0)) Or ((j < 0) Or (j = 0))) Then

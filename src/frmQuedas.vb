@@ -171,18 +171,16 @@ Friend Class frmQuedas
             Me.SSTabDegrau.SelectedIndex = 0
             MessageBox.Show("Entrada incompleta de dados!", "Aviso!", MessageBoxButtons.OK, MessageBoxIcon.Information)
             controleQuedas = 1
-        ElseIf Not IsNumeric(txtVazao_degrau.Text) Or Not IsNumeric(txtLargura_degrau.Text) Or _
-                    Not IsNumeric(txtAltura_degrau.Text) Or Not IsNumeric(txtProf_Montante_degrau.Text) Then
-            Me.SSTabDegrau.SelectedIndex = 0
-            MessageBox.Show("Dados incompatíveis para a resolução do problema!", "Aviso!", MessageBoxButtons.OK, MessageBoxIcon.Information)
-            controleQuedas = 1
         Else
-            Vazao = CDbl(txtVazao_degrau.Text)
-            Largura = CDbl(txtLargura_degrau.Text)
-            Altura = CDbl(txtAltura_degrau.Text)
-            Y_Montante = CDbl(txtProf_Montante_degrau.Text)
-            ' Zero or negative values in any field never reach Calculo_degrau; they give the
-            ' incompatible-data warning and set controleQuedas to 1.
+            If IsNumeric(txtVazao_degrau.Text) And IsNumeric(txtLargura_degrau.Text) And _
+                    IsNumeric(txtAltura_degrau.Text) And IsNumeric(txtProf_Montante_degrau.Text) Then
+                Vazao = CDbl(txtVazao_degrau.Text)
+                Largura = CDbl(txtLargura_degrau.Text)
+                Altura = CDbl(txtAltura_degrau.Text)
+                Y_Montante = CDbl(txtProf_Montante_degrau.Text)
+            End If
+            ' Zero, negative or non-numeric values in any field never reach Calculo_degrau; they
+            ' give the incompatible-data warning and set controleQuedas to 1.
             If Vazao > 0 And Largura > 0 And Altura > 0 And Y_Montante > 0 Then
                 Calculo_degrau()
 
