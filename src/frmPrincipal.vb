@@ -25,7 +25,7 @@ Friend Class frmPrincipal
         Else
             ' The pattern deletes every file in that folder, whatever created it; subfolders are
             ' not touched.
-            Kill(frmSecoesTuneisUniforme.path & "\*.*")
+            If Dir(frmSecoesTuneisUniforme.path & "\*.*") <> "" Then Kill(frmSecoesTuneisUniforme.path & "\*.*")
         End If
     End Sub
 
