@@ -141,7 +141,7 @@ Module Redes
         Dim moto, mot, movm, qj, qi As Double
         Dim I, jj, xj, X2 As Integer
         Dim Q1, Q2, movd, Q, movad, hg, movae, uG As Double
-        Dim uI As Integer
+        Dim uI As Double
         Dim movad1, uQ, uD As Double
         Dim uM, co1, hg1 As Double
         For jj = 0 To numt - 1
@@ -198,7 +198,7 @@ Module Redes
                 If xj = I Then
 
                     movad = CDec(frmRedesRamificadas.GridVazoes(1, j1).Value)
-                    If Not frmRedesRamificadas.GridVazoes(3, Z).Value = "" Then
+                    If Not CStr(frmRedesRamificadas.GridVazoes(3, Z).Value) = "" Then
                         mot = frmRedesRamificadas.GridVazoes(3, Z).Value
                     End If
                     uG = mot + movad

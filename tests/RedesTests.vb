@@ -8,29 +8,33 @@ Public Class RedesTests
         f.Command1.PerformClick()
     End Sub
 
-    Private Shared Function Rede(ByVal diametro2 As String) As SisCCoH.frmRedesRamificadas
+    ''' <param name="ramo">Adds node 4 and a third segment 2-4, so node 2 has two branches.</param>
+    Private Shared Function Rede(ByVal diametro2 As String, Optional ByVal ramo As Boolean = False) As SisCCoH.frmRedesRamificadas
+        Dim n = If(ramo, 3, 2)
         Dim f = App.frmRedesRamificadas
         f.Show()
         Ui.Answer()
-        f.Text1.Text = "3"
+        f.Text1.Text = CStr(n + 1)
         f.Comnumno.PerformClick()
-        f.Textrecho.Text = "2"
+        f.Textrecho.Text = CStr(n)
         f.Comnumtrecho.PerformClick()
-        Dim cotas = {"100", "85", "60"}
-        For no = 0 To 2
+        Dim cotas = {"100", "85", "60", "70"}
+        For no = 0 To n
             f.Nos.SelectedIndex = no
             f.txtcotano.Text = cotas(no)
             f.Comentradados.PerformClick()
         Next
         f.SSTab1.SelectedIndex = 1
-        For t = 0 To 1
+        For t = 0 To n - 1
             f.Trecho.SelectedIndex = t
+            If t = 2 Then f.No2.SelectedIndex = 1
             f.Comcriatrecho.PerformClick()
         Next
         f.Option1.Checked = True
         f.Textc.Text = "130"
         Trecho(f, 1, "200", "100")
         Trecho(f, 2, "100", diametro2)
+        If ramo Then Trecho(f, 3, "50", "50")
         f.SSTab1.SelectedIndex = 2
         f.Textqm.Text = "0,02"
         f.Commandgeral.PerformClick()
@@ -57,6 +61,15 @@ Public Class RedesTests
         f.SSTab1.SelectedIndex = 2
         f.Comcal.PerformClick()
         Assert.Equal({6.0, 4, 2, 4}, Valores(f.GridVazoes, 0, 1, 2, 3, 4))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub NodeWithTwoBranches()
+        Dim f = Rede("50", True)
+        f.Comcal.PerformClick()
+        ' Segment 1 carries both branches leaving node 2 (2 and 1 l/s) plus its own 4 l/s.
+        Assert.Equal({7.0, 4, 3, 5}, Valores(f.GridVazoes, 0, 1, 2, 3, 4))
         f.Close()
     End Sub
 
