@@ -15,7 +15,7 @@ Partial Friend Class frmGVariado
         Dim Número_iterações As Short = 1
         Dim Número_Máximo As Short = 50
         Dim Prec As Single = 0.000001
-        Dim Novo As Single
+        Dim Novo As Double
         ' Y arrives as Object and is converted to Double here, so a non-numeric value throws
         ' before the loop.
         Dim Antigo As Double = Y
@@ -328,6 +328,7 @@ TrataErro:
                 Área2 = Área(Base2, Raio, 0, "Circular")
                 Perímetro2 = Perímetro_Molhado(Base2, Raio, 0, "Circular")
                 RH2 = Raio_Hidráulico(Área2, Perímetro2)
+                Base2 = Base2 * 3.141592654 / 180 '   Em Radianos   '
                 T1 = 0.25 * Raio * Math.Sin(Base2 / 2)
                 Temp1 = Math.Pow(Vazão, 2) * 0.125 * (1 - Math.Cos(Base2))
                 Temp2 = 9.81 * Math.Pow(0.125 * (Base2 - Math.Sin(Base2)), 3)
@@ -347,7 +348,9 @@ TrataErro:
                 Temp2 = Math.Pow(Média(Área1, Área2), 3)
                 Temp4 = Temp1 * Temp2
                 T4 = Temp3 / Temp4
-                GV_EqDerivada = T1 - T2 + T3 + T4
+                ' The terms are slopes with respect to the angle Base2; T1 is dY2/dBase2, so dividing
+                ' by it gives the slope with respect to Y2 that Newton_Raphson steps.
+                GV_EqDerivada = (T1 - T2 + T3 + T4) / T1
         End Select
         Exit Function
 TrataErro:
